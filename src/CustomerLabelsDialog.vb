@@ -1,0 +1,68 @@
+Imports System.Data.OleDb
+Imports System.IO
+Imports System.Drawing.Printing
+Imports System.Drawing.Text
+Imports System.ComponentModel
+''' <summary>
+''' Fills the country dropdown when the form loads and records which radio option the user clicked.
+''' The load handler calls InitComboBoxes, which passes a query for distinct, sorted customer
+''' countries to LoadComboBox along with the SelectCountry combo box. Clicks on either radio button
+''' write 1 or 2 into Me_PrintLabelsFor.
+''' </summary>
+Public Class CustomerLabelsDialog
+
+    '    This file contains routines that were used to process the Command or
+    '    event that caused this form to be selected. You should modify these
+    '    routines to provide any additional processing required.
+    Private Sub InitComboBoxes()
+        Dim successful_load As Integer
+        Dim strSQL As String
+        ' DISTINCT lists each country once, and ORDER BY sets the list order, because
+        ' SelectCountry has Sorted = False and keeps the order the rows arrive in.
+        strSQL = "SELECT DISTINCT Customers.Country FROM Customers " + "ORDER BY [Customers].[Country]; "
+        LoadComboBox("T", strSQL, SelectCountry, successful_load)
+
+    End Sub
+
+    Private Sub SetGroupBoxes(ByVal icurrent As Integer)
+
+    End Sub
+
+    Private Sub DoCmdQuit()
+        ' Dispose goes through the Designer override, which also releases components.
+        Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' 1 means all countries and 2 means one country; it stays 0 until a radio button is clicked.
+    ''' </summary>
+    Private Me_PrintLabelsFor As Integer
+    Public Sub Preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Preview.Click
+    End Sub
+
+    Public Sub Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Print.Click
+    End Sub
+
+    Public Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
+
+    End Sub
+    Private Sub radiobutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllCountries.Click, SpecificCountry.Click
+        'Check which radiobutton raised this event and deal with the value
+        Dim rbButton As RadioButton
+        ' Both buttons share this handler, so sender is compared by reference to tell them apart.
+        rbButton = sender
+        If rbButton Is AllCountries Then Me_PrintLabelsFor = 1
+        If rbButton Is SpecificCountry Then Me_PrintLabelsFor = 2
+    End Sub
+
+    Private Sub CustomerLabelsDialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        InitComboBoxes()
+    End Sub
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+End Class

@@ -1,0 +1,299 @@
+''' <summary>
+''' Shows the Employees table of an Access database one record at a time, using the form's binding
+''' position as the row index for the photo, text boxes and combo boxes. Every button handler
+''' changes the binding position or the dataset and then calls objEmployeesDataSet_PositionChanged,
+''' which redraws the counter, photo and fields. Loading fills a fresh dataset and merges it into
+''' the bound one. Saving sends only the changed rows through the data adapter, then merges the
+''' results back and accepts them.
+''' </summary>
+Public Class Employees
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+    End Sub
+
+    Friend Sub Form_AfterUpdate()
+    End Sub
+
+    Friend Sub Form_Current()
+    End Sub
+
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+        ' Discards unsaved edits on the current row, then redraws. Nothing is read again from the
+        ' database.
+        Me.BindingContext(objEmployeesDataSet, "Employees").CancelCurrentEdit()
+        objEmployeesDataSet_PositionChanged()
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        ' Checking the count first keeps RemoveAt from running on an empty list. The removal only
+        ' marks the row in the dataset, so it reaches the database on the next Update.
+        If Me.BindingContext(objEmployeesDataSet, "Employees").Count > 0 Then
+            Me.BindingContext(objEmployeesDataSet, "Employees").RemoveAt(Me.BindingContext(objEmployeesDataSet, "Employees").Position)
+            objEmployeesDataSet_PositionChanged()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A failed save is reported in a message box. The view is redrawn either way.
+    ''' </summary>
+    Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        Try
+            UpdateDataSet()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+
+        End Try
+        objEmployeesDataSet_PositionChanged()
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        Try
+            ' Commits any pending edit before AddNew appends a blank row and moves the position to
+            ' it.
+            Me.BindingContext(objEmployeesDataSet, "Employees").EndCurrentEdit()
+            Me.BindingContext(objEmployeesDataSet, "Employees").AddNew()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+        objEmployeesDataSet_PositionChanged()
+
+    End Sub
+
+    Private Sub btnNavFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavFirst.Click
+        Me.BindingContext(objEmployeesDataSet, "Employees").Position = 0
+        objEmployeesDataSet_PositionChanged()
+    End Sub
+    Private Sub btnNavLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavLast.Click
+        BindingContext(objEmployeesDataSet, "Employees").Position = _
+         objEmployeesDataSet.Tables("Employees").Rows.Count - 1
+        objEmployeesDataSet_PositionChanged()
+    End Sub
+
+
+    Private Sub btnNavPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavPrev.Click
+        ' The binding position is clamped to the valid range, so Prev on the first row stays at 0
+        ' and Next on the last row stays put.
+        BindingContext(objEmployeesDataSet, "Employees").Position -= 1
+        objEmployeesDataSet_PositionChanged()
+
+    End Sub
+
+    Private Sub btnNavNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavNext.Click
+        BindingContext(objEmployeesDataSet, "Employees").Position += 1
+        objEmployeesDataSet_PositionChanged()
+
+    End Sub
+
+    ''' <summary>
+    ''' Central redraw used by every handler. With Position 2 of 9 rows, the label reads "3 of  9".
+    ''' With no rows, the position is -1, the label reads "0 of  0" and the row-based loads are
+    ''' skipped.
+    ''' </summary>
+    Private Sub objEmployeesDataSet_PositionChanged()
+        Dim I As Integer
+        Try
+            I = Me.BindingContext(objEmployeesDataSet, "Employees").Position
+            lblNavLocation.Text = (I + 1).ToString & " of  " & Me.BindingContext(objEmployeesDataSet, "Employees").Count.ToString
+            If (I >= 0) Then
+                LoadPictureBox(I, Photo, "Employees", "Photo")
+                SetTextBoxes(I)
+                SetComboBoxes(I)
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads the named field of the row at index icurrent as a byte array. It skips the first 78
+    ''' bytes and decodes the rest as a bitmap, so a 10,078-byte field yields a 10,000-byte image
+    ''' stream. A null field or bad data ends up in the message box.
+    ''' </summary>
+    Private Sub LoadPictureBox(ByVal icurrent As Integer, ByVal p As PictureBox, ByVal tablename As String, ByVal fieldname As String)
+        Try
+            Dim b() As Byte = CType(objEmployeesDataSet.Tables(tablename).Rows(icurrent).Item(fieldname), Byte())
+            Dim ms As New System.IO.MemoryStream
+            ms.Write(b, 78, b.Length - 78)
+            With p
+                .Image = New System.Drawing.Bitmap(ms)
+            End With
+            ms.Close()
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills ReportsTo from a query giving each employee's ID and "Last, First" name, and fills
+    ''' TitleOfCourtesy from a fixed semicolon-separated list. lngSelectedItem is never assigned, so
+    ''' 0 is passed both times.
+    ''' </summary>
+    Private Sub InitComboBoxes()
+        Dim lngSelectedItem As Integer
+        Dim strRowSource As String
+
+        strRowSource = "SELECT Employees.EmployeeID, [LastName] & ', ' & [FirstName] AS ReportsTo FROM Employees ORDER BY [Employees].[LastName], [Employees].[FirstName]; "
+        LoadComboBox("T", strRowSource, ReportsTo, lngSelectedItem)
+        strRowSource = "Dr.;Mr.;Mrs.;Ms."
+        LoadComboBox("V", strRowSource, TitleOfCourtesy, lngSelectedItem)
+
+
+    End Sub
+    ''' <summary>
+    ''' ReportsTo goes through SetintComboBox as the row's value in text form. TitleOfCourtesy just
+    ''' takes the stored text.
+    ''' </summary>
+    Private Sub SetComboBoxes(ByVal icurrent As Integer)
+        Dim rowvalue As String
+
+        rowvalue = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("ReportsTo").ToString
+        SetintComboBox(ReportsTo, rowvalue)
+        TitleOfCourtesy.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("TitleOfCourtesy").ToString
+
+    End Sub
+
+    Private Sub SetTextBoxes(ByVal icurrent As Integer)
+
+        Try
+
+            EmployeeName_.Text = FirstName_.Text & " " & LastName_.Text
+
+            EmployeeID_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("EmployeeID").ToString
+            FirstName_.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("FirstName").ToString
+            LastName_.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("LastName").ToString
+            Title_.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Title").ToString
+            HireDate_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("HireDate").ToString
+            Extension_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Extension").ToString
+            Address_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Address").ToString
+            City_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("City").ToString
+            Region_.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Region").ToString
+            PostalCode_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("PostalCode").ToString
+            Country_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Country").ToString
+            HomePhone_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("HomePhone").ToString
+            BirthDate_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("BirthDate").ToString
+            Notes_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Notes").ToString
+
+            ' Reformats both dates as dd-MMM-yyyy. An empty date makes Convert.ToDateTime throw,
+            ' and the catch leaves the raw text. A failure on HireDate also skips the BirthDate
+            ' reformat.
+            HireDate_txt.Text = Convert.ToDateTime(HireDate_txt.Text).ToString("dd-MMM-yyyy")
+            BirthDate_txt.Text = Convert.ToDateTime(BirthDate_txt.Text).ToString("dd-MMM-yyyy")
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub DoCmdQuit()
+        Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Any load error is shown, and the view is still redrawn at the end.
+    ''' </summary>
+    Private Sub Employees_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        InitComboBoxes()
+        Try
+            LoadDataSet()
+            InitComboBoxes()
+            SetTextBoxes(-1)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+        objEmployeesDataSet_PositionChanged()
+
+
+    End Sub
+    ''' <summary>
+    ''' Fills a separate dataset first, then clears and merges into objEmployeesDataSet, so the
+    ''' controls stay bound to the same object. Errors are rethrown to Employees_Load.
+    ''' </summary>
+    Private Sub LoadDataSet()
+        Dim employeesData As Global.northwind.northwind.EmployeesDataSet = New Global.northwind.northwind.EmployeesDataSet
+        Try
+            FillDataSet(employeesData)
+        Catch exc As Exception
+            Throw exc
+        End Try
+
+        Try
+            objEmployeesDataSet.Clear()
+            objEmployeesDataSet.Merge(employeesData)
+        Catch exc As Exception
+            Throw exc
+        End Try
+    End Sub
+
+    Private Sub FillDataSet(ByVal dataSet As Global.northwind.northwind.EmployeesDataSet)
+        ' Constraints are off while filling and are turned back on in Finally. The connection is
+        ' always closed, even when Fill fails.
+        dataSet.EnforceConstraints = False
+        Try
+            OleDbConnection1.Open()
+            OleDbDataAdapter1.Fill(dataSet)
+        Catch exc As Exception
+            Throw exc
+        Finally
+            dataSet.EnforceConstraints = True
+            OleDbConnection1.Close()
+        End Try
+    End Sub
+
+
+    Private Sub UpdateDataSet()
+        Dim changedDataSet As Global.northwind.northwind.EmployeesDataSet = New Global.northwind.northwind.EmployeesDataSet
+
+        ' Ends the current edit so the row being typed into is included in GetChanges. GetChanges
+        ' returns Nothing when there is nothing to save, which skips the update.
+        Me.BindingContext(objEmployeesDataSet, "Employees").EndCurrentEdit()
+
+
+        changedDataSet = objEmployeesDataSet.GetChanges()
+        If Not changedDataSet Is Nothing Then
+            Try
+                UpdateDataSource(changedDataSet)
+
+                ' Merging the saved rows back and then calling AcceptChanges marks every row
+                ' unchanged, so the same changes are not sent again on the next save.
+                objEmployeesDataSet.Merge(changedDataSet)
+                objEmployeesDataSet.AcceptChanges()
+
+            Catch exc As Exception
+                Throw exc
+            End Try
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The adapter runs the insert, update or delete command for each row according to its state.
+    ''' Update and delete match on the original EmployeeID, so a row whose ID was edited is still
+    ''' found.
+    ''' </summary>
+    Public Sub UpdateDataSource(ByVal ChangedRows As Global.northwind.northwind.EmployeesDataSet)
+
+        Try
+            ' Update the data source
+            If Not ChangedRows Is Nothing Then
+                OleDbConnection1.Open()
+                OleDbDataAdapter1.Update(ChangedRows)
+            End If
+        Catch exc As Exception
+            Throw exc
+        Finally
+            OleDbConnection1.Close()
+        End Try
+
+    End Sub
+End Class

@@ -1,0 +1,70 @@
+Partial Public Class SalesbyYearDialog
+   Inherits System.Windows.Forms.Form
+
+
+   ''' <summary>
+   ''' Any error raised by DoCmdClose jumps to L1, which shows its description in a message box and
+   ''' then leaves through ExitRoutine.
+   ''' </summary>
+   Public Sub Cancel_Click(sender As System.Object, e As System.EventArgs) Handles Cancel.Click
+      ' <EhHeader>
+      On Error GoTo L1
+      ' </EhHeader>
+      DoCmdClose()
+      ' <EhFooter>
+ExitRoutine:
+      ' Exit Sub keeps the normal path from falling into the handler below.
+      Exit Sub
+L1:
+      MessageBox.Show(Err.Description)
+      Resume ExitRoutine
+      ' </EhFooter>
+   End Sub
+
+   ''' <summary>
+   ''' Setting Visible to False does not dispose the form, so the date boxes and ShowDetails keep
+   ''' their values.
+   ''' </summary>
+   Public Sub OK_Click(sender As System.Object, e As System.EventArgs) Handles OK.Click
+      ' <EhHeader>
+      On Error GoTo L1
+      ' </EhHeader>
+      Me.Visible = False
+      ' <EhFooter>
+ExitRoutine:
+      Exit Sub
+' If hiding fails, the user gets a fixed message rather than the error text.
+L1:
+      Dim message As String = "To use this form, you must preview or print the Sales by Year " &
+                              "report from the Database window or Design view."
+      Dim title As String = "Open from Report"
+      MessageBox.Show(message, title)
+      Resume ExitRoutine
+      ' </EhFooter>
+   End Sub
+
+   Private Sub SetTextBoxes(icurrent As Integer)
+      ' <EhHeader>
+      Try
+      ' </EhHeader>
+
+      ' <EhFooter>
+      Catch THE_Exception As Exception
+      End Try
+      ' </EhFooter>
+   End Sub
+
+
+   Private Sub SetCheckBoxes(icurrent As Integer)
+
+   End Sub
+
+   Private Sub DoCmdQuit()
+      ' Dispose runs the form's Dispose override, which also releases components.
+      Me.Dispose()
+   End Sub
+
+   Private Sub SalesbyYearDialog_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+   End Sub
+
+End Class
