@@ -1161,7 +1161,7 @@ Partial Class Employees
         Me.btnDelete.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.btnDelete.Name = "btnDelete"
         Me.btnDelete.TabIndex = 103
-        Me.btnDelete.Enabled = False
+        Me.btnDelete.Enabled = True
         Me.btnDelete.Image = CType(resources.GetObject("btnDelete.Image"), System.Drawing.Image)
         Me.btnDelete.Size = New System.Drawing.Size(30, 30)
         Me.btnDelete.Location = New System.Drawing.Point(291, 338)

@@ -40,7 +40,7 @@ Public Class Employeespagebreak
         If Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Count > 0 Then
             ' RemoveAt marks the row as deleted in the dataset, and the database row goes only
             ' when btnUpdate sends the changes. The Count guard stops RemoveAt from being called
-            ' with position -1 on an empty list. btnDelete starts disabled in the designer.
+            ' with position -1 on an empty list.
             Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").RemoveAt(Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Position)
             objEmployeespagebreakDataSet_PositionChanged()
         End If
@@ -265,12 +265,17 @@ Public Class Employeespagebreak
         Me.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' The form is one page that holds both sections, so each button moves the focus to the first
+    ''' box of its own section: Address for Personal Info, Employee ID below the name header for
+    ''' Company Info.
+    ''' </summary>
     Public Sub PersonalInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PersonalInfo.Click
-
+        Me.Address_txt.Focus()
     End Sub
 
     Public Sub CompanyInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompanyInfo.Click
-
+        Me.EmployeeID_txt.Focus()
     End Sub
 
     Private Sub Employeespagebreak_Load( _

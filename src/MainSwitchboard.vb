@@ -129,7 +129,7 @@ Err_doc_Click:
         ' Find_Form and set_Form look up. Renaming a target form means changing its string here
         ' too.
         Dim i As Integer
-        i = OpenForms("SalesReportsDialog")
+        i = OpenForms("Sales Reports Dialog")
     End Sub
 
     Public Sub Categories_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Categories.Click
@@ -157,7 +157,7 @@ Err_doc_Click:
         ' The relative path is resolved against the process's current directory, not the
         ' executable's folder. This handler has no On Error, so a missing or unreadable file
         ' raises its error out of Load.
-        Logo.Image = Image.FromFile("..\Images\Logo.bmp")
+        Logo.Image = Image.FromFile("../Images/Logo.bmp")
     End Sub
 
 End Class

@@ -27,6 +27,6 @@ Public Class Startup
     Private Sub Startup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The relative path resolves against the current working directory, so if the file is
         ' missing there, Image.FromFile throws during Load.
-        Logo.Image = Image.FromFile("..\Images\Logo.bmp")
+        Logo.Image = Image.FromFile("../Images/Logo.bmp")
     End Sub
 End Class

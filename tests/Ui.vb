@@ -9,17 +9,32 @@ Imports System.IO
 Module Ui
 
     ''' <summary>
-    ''' Makes a temporary folder laid out as src/ is: Data/northwind.sql, and bin/ as the working
+    ''' Makes a temporary folder laid out as src/ is: Data/northwind.sql, Images/Logo.bmp, and bin/ as the working
     ''' directory, so that the program's "..\Data\northwind.mdb" is made afresh from the script.
     ''' </summary>
     Function FreshDatabase() As String
+        For Each screen As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            screen.Dispose()
+        Next
         Dim root As String = Path.Combine(Path.GetTempPath(), "northwind-" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Path.Combine(root, "Data"))
+        For Each file As String In {Path.Combine("Data", "northwind.sql"), Path.Combine("Images", "Logo.bmp")}
+            Directory.CreateDirectory(Path.Combine(root, Path.GetDirectoryName(file)))
+            IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, file), Path.Combine(root, file))
+        Next
         Directory.CreateDirectory(Path.Combine(root, "bin"))
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "northwind.sql"), Path.Combine(root, "Data", "northwind.sql"))
         Directory.SetCurrentDirectory(Path.Combine(root, "bin"))
         Return root
     End Function
+
+    ''' <summary>Brings the screen to the front, as a click on it does, and waits for the window manager.</summary>
+    Sub Activate(ByVal screen As Form)
+        screen.Activate()
+        Dim since As DateTime = DateTime.Now
+        While Form.ActiveForm IsNot screen AndAlso (DateTime.Now - since).TotalSeconds < 5
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
 
     ''' <summary>Types into a bound box and leaves it: its bindings write the text to the row.</summary>
     Sub Type(ByVal box As Control, ByVal text As String)

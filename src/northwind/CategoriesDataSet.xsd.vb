@@ -592,6 +592,9 @@ Public Class CategoriesDataSet
             MyBase.Columns.Add(Me.columnDescription)
             Me.columnPicture = New Global.System.Data.DataColumn("Picture", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPicture)
+            ' The key lets Merge find a saved row again instead of adding it twice; a new row takes the next ID.
+            Me.columnCategoryID.AutoIncrement = True
+            Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.columnCategoryID}
         End Sub
         
         ''' <summary>

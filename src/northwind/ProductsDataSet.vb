@@ -660,6 +660,9 @@ Public Class ProductsDataSet
             MyBase.Columns.Add(Me.columnReorderLevel)
             Me.columnDiscontinued = New DataColumn("Discontinued", GetType(String), Nothing, System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDiscontinued)
+            ' The key lets Merge find a saved row again instead of adding it twice; a new row takes the next ID.
+            Me.columnProductID.AutoIncrement = True
+            Me.PrimaryKey = New DataColumn() {Me.columnProductID}
         End Sub
         
         ''' <summary>

@@ -1,0 +1,167 @@
+''' <summary>
+''' Jobs 4 to 10, 13, 14, 16 and 20: each screen opened as the menu opens it (New, then Show) on a
+''' fresh database, and driven through its buttons.
+''' </summary>
+Public Class ScreenTests
+
+    Private Shared Function Open(Of T As {Form, New})() As T
+        Ui.FreshDatabase()
+        Dim screen As New T()
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.Show()))
+        Return screen
+    End Function
+
+    Private Shared Function Rows(ByVal grid As DataGrid) As Integer
+        Return CType(grid.DataSource, DataSet).Tables(grid.DataMember).Rows.Count
+    End Function
+
+    <Fact>
+    Public Sub StartupShowsTheLogoAndOkClosesIt()
+        Dim screen As Startup = Open(Of Startup)()
+        Assert.NotNull(screen.Logo.Image)
+        Ui.Activate(screen)
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.OK.PerformClick()))
+        Assert.True(screen.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub MainSwitchboardOpensItsScreensAndClosesItself()
+        Dim board As MainSwitchboard = Open(Of MainSwitchboard)()
+        Assert.NotNull(board.Logo.Image)
+        For Each button As Button In {board.SalesReportsDialog, board.Categories, board.Products, board.Suppliers, board.Orders}
+            Assert.Empty(Ui.CloseMessageBoxes(Sub() button.PerformClick()))
+        Next
+        Dim opened As String() = Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name).ToArray()
+        Assert.Equal({"MainSwitchboard", "SalesReportsDialog", "Categories", "Products", "Suppliers", "Orders"}, opened)
+        For Each screen As Form In Application.OpenForms.Cast(Of Form)().Skip(1).ToList()
+            screen.Close()
+        Next
+        Ui.Activate(board)
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() board.DisplayDatabaseWindow.PerformClick()))
+        Assert.True(board.IsDisposed)
+
+        board = Open(Of MainSwitchboard)()
+        board.ExitMicrosoftAccess.PerformClick()
+        Assert.True(board.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CategoriesMovesThroughItsRecordsWithTheirProductsAndPicture()
+        Dim screen As Categories = Open(Of Categories)()
+        Assert.Equal("1 of  4", screen.lblNavLocation.Text)
+        Assert.Equal(2, Rows(screen.ProductList))
+        Assert.NotNull(screen.Picture_.Image)
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("2 of  4", screen.lblNavLocation.Text)
+        Assert.Equal("Condiments", screen.CategoryName_.Text)
+        screen.btnNavLast.PerformClick()
+        Assert.Equal("4 of  4", screen.lblNavLocation.Text)
+        screen.btnNavPrev.PerformClick()
+        Assert.Equal("3 of  4", screen.lblNavLocation.Text)
+        screen.btnNavFirst.PerformClick()
+        Assert.Equal("Beverages", screen.CategoryName_.Text)
+        screen.btnClose.PerformClick()
+        Assert.True(screen.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub CategoriesStoresAnAddedRowAndDropsADeletedOne()
+        Dim screen As Categories = Open(Of Categories)()
+        ' A new category has no picture yet, which LoadPictureBox reports in a message box.
+        Ui.CloseMessageBoxes(Sub() screen.btnAdd.PerformClick())
+        Assert.Equal("5 of  5", screen.lblNavLocation.Text)
+        Ui.Type(screen.CategoryName_, "Seafood")
+        Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick())
+        Assert.Equal("5 of  5", screen.lblNavLocation.Text)
+        screen.Close()
+
+        screen = New Categories()
+        screen.Show()
+        Ui.CloseMessageBoxes(Sub() screen.btnNavLast.PerformClick())
+        Assert.Equal("Seafood", screen.CategoryName_.Text)
+        screen.btnDelete.PerformClick()
+        Assert.Equal("4 of  4", screen.lblNavLocation.Text)
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen.Close()
+
+        screen = New Categories()
+        screen.Show()
+        Assert.Equal("1 of  4", screen.lblNavLocation.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CustomersSetsTheCountryListToTheRowAndRefreshDropsAnEdit()
+        Dim screen As Customers = Open(Of Customers)()
+        Assert.Equal("Switzerland", screen.Country.Text)
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("USA", screen.Country.Text)
+        screen.CompanyName_.Text = "Not kept"
+        screen.btnRefresh.PerformClick()
+        Assert.Equal("Bay Market", screen.CompanyName_.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CustomerOrdersShowsTheCustomersOrdersAndTheChosenOrdersLines()
+        Dim screen As CustomerOrders = Open(Of CustomerOrders)()
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("Bay Market", screen.CompanyName_.Text)
+        Assert.Equal(2, Rows(screen.CustomerOrdersSubform1))
+        Assert.Equal(2, Rows(screen.CustomerOrdersSubform2))
+        screen.CustomerOrdersSubform1.CurrentCell = New DataGridCell(1, 0)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.CustomerOrdersSubform1, {EventArgs.Empty})
+        Assert.Equal(3, Rows(screen.CustomerOrdersSubform2))
+    End Sub
+
+    <Fact>
+    Public Sub SubformsShowTheirGrids()
+        Assert.Equal(5, Rows(Open(Of CustomerOrdersSubform1)().xdetail_))
+        Dim details As DataGrid = Open(Of CustomerOrdersSubform2)().xdetail_
+        Assert.Equal(11, Rows(details))
+        Assert.Equal(125.0, CDbl(CType(details.DataSource, DataSet).Tables(details.DataMember).Rows(0)("ExtendedPrice")))
+        Assert.Equal(11, Rows(Open(Of OrdersSubform)().xdetail_))
+    End Sub
+
+    <Fact>
+    Public Sub EmployeesShowsPhotoListsAndDatesAndStoresAnEdit()
+        Dim screen As Employees = Open(Of Employees)()
+        Assert.NotNull(screen.Photo.Image)
+        Assert.Equal("14-Aug-1992", screen.HireDate_txt.Text)
+        Assert.Equal(4, screen.TitleOfCourtesy.Items.Count)
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("Rowe, Nina", screen.ReportsTo.Text)
+        Assert.Equal("Mr.", screen.TitleOfCourtesy.Text)
+        Ui.Type(screen.Extension_txt, "4000")
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        Assert.Equal("29-May-1968", screen.BirthDate_txt.Text)
+        screen.Close()
+        screen = New Employees()
+        screen.Show()
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("4000", screen.Extension_txt.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EmployeesPageBreakMovesToEachSection()
+        Dim screen As Employeespagebreak = Open(Of Employeespagebreak)()
+        Assert.Equal("19-Feb-1960", screen.BirthDate_txt.Text)
+        screen.btnNavLast.PerformClick()
+        Assert.Equal("Rowe, Nina", screen.ReportsTo.Text)
+        Ui.Activate(screen)
+        screen.PersonalInfo.PerformClick()
+        Assert.Same(screen.Address_txt, screen.ActiveControl)
+        screen.CompanyInfo.PerformClick()
+        Assert.Same(screen.EmployeeID_txt, screen.ActiveControl)
+    End Sub
+
+    <Fact>
+    Public Sub SalesByYearOkHidesAndCancelCloses()
+        Dim screen As SalesbyYearDialog = Open(Of SalesbyYearDialog)()
+        screen.OK.PerformClick()
+        Assert.False(screen.Visible)
+        screen.Show()
+        Ui.Activate(screen)
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.Cancel.PerformClick()))
+        Assert.True(screen.IsDisposed)
+    End Sub
+
+End Class
