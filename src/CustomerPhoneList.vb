@@ -7,8 +7,8 @@ Imports northwind.northwind_m
 ''' <summary>
 ''' Shows a grid of all customers' contact, phone, fax and company-name columns, filled once on Load
 ''' by passing the grid and a fixed query to LoadDataGrid. The letter and All radio buttons share
-''' one Click handler, which only records the chosen button as a number in Me_CompanyNameFilters and
-''' does not reload the grid.
+''' one Click handler, which records the chosen button as a number in Me_CompanyNameFilters and
+''' reloads the grid with the companies whose name begins with that letter, or with all of them.
 ''' </summary>
 Public Class CustomerPhoneList
 
@@ -130,14 +130,20 @@ Public Class CustomerPhoneList
         If radiobutton Is All Then
             Me_CompanyNameFilters = 27
         End If
-
+        Dim From As String = "Select [ContactName],[Phone],[Fax],[CompanyName] FROM [Customers]"
+        If Me_CompanyNameFilters = 27 Then
+            LoadDataGrid(xdetail_, " ", From)
+        Else
+            ' 1 is A, so the letter is Chr(64 + n); the name must begin with it.
+            LoadDataGrid(xdetail_, " ", From & " WHERE [CompanyName] LIKE ?", Chr(64 + Me_CompanyNameFilters) & "%")
+        End If
     End Sub
 
     Private Sub CustomerPhoneList_Load(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Try
             Dim From As String
-            ' There is no WHERE clause, so every customer row is selected; the stored letter
-            ' choice is not part of this query.
+            ' There is no WHERE clause, so every customer row is selected until a letter is
+            ' chosen.
             From = "Select [ContactName],[Phone],[Fax],[CompanyName] FROM [Customers]"
             LoadDataGrid(xdetail_, " ", From)
         Catch exp As System.Exception

@@ -35,9 +35,12 @@ Partial Public Class Orders
     '   Handles the LostFocus event of the Customer ID combo box. If they changed the
     '   value we do an AfterUpdate the way we'd do it in Access.
     Friend Sub CustomerIDLostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CustomerID.LostFocus
-        ' This works like an Access AfterUpdate. The copy runs once when the combo is left, and
-        ' only if the selected value changed since the flag was last cleared.
-        If CustomerIDChanged Then
+        ' An empty Bill To is refused, as Access's BeforeUpdate does, and nothing is copied.
+        ' Otherwise this works like an Access AfterUpdate. The copy runs once when the combo is
+        ' left, and only if the selected value changed since the flag was last cleared.
+        If CustomerID.Text = "" Then
+            CustomerID_BeforeUpdate(eventSender, eventArgs)
+        ElseIf CustomerIDChanged Then
             CustomerID_AfterUpdate()
         End If
         ' The flag is cleared whether or not a copy ran, so leaving the combo again without a new

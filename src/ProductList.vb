@@ -86,11 +86,12 @@ Public Class ProductList
     Public Sub setrecordsource()
         Try
 
-            ' The clause is appended after FROM Products, so it must start with a keyword such as
-            ' WHERE. A blank filter leaves the previous command text in place.
+            ' The shared filter is a where condition without the word WHERE, such as
+            ' "[SupplierID] = 3" from Suppliers' Review Products. A blank filter leaves the previous
+            ' command text in place.
             If northwind_m._strwhere.Trim <> "" Then
                 OleDbSelectCommand1.CommandText = "SELECT ProductID, ProductName, SupplierID, CategoryID, QuantityPerUnit, UnitPrice" & _
-       ", UnitsInStock, UnitsOnOrder, ReorderLevel, Discontinued FROM Products " & northwind_m._strwhere
+       ", UnitsInStock, UnitsOnOrder, ReorderLevel, Discontinued FROM Products WHERE " & northwind_m._strwhere
             End If
             LoadDataSet()
             VScrollBar1.SmallChange = 1

@@ -39,7 +39,7 @@ AddProducts_Click_Error:
     End Sub
 
 
-    Friend Sub Form_BeforeUpdate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Friend Function Form_BeforeUpdate(ByVal sender As Object, ByVal e As System.EventArgs) As Boolean
 
         ' Check the postal code for countries with known postal code formats.
 
@@ -79,7 +79,9 @@ AddProducts_Click_Error:
 
                 End If
         End Select
-    End Sub
+        ' True cancels the save.
+        Form_BeforeUpdate = CBool(ctrl)
+    End Function
     Friend Sub Form_Close()
         Dim stDocName As String
         ' Local variable to hold the form name.
@@ -216,6 +218,8 @@ ReviewProducts_Click_Error:
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        ' A postal code that fails the check is not saved.
+        If Form_BeforeUpdate(sender, e) Then Exit Sub
         Try
             Me.UpdateDataSet()
         Catch ex As Exception

@@ -154,7 +154,7 @@ Public _strwhere As String = ""
 
     End Sub
 
-    Public Sub LoadDataGrid(ByVal objdatagrid As System.Windows.Forms.DataGrid, ByVal dgname As String, ByVal strsql As String)
+    Public Sub LoadDataGrid(ByVal objdatagrid As System.Windows.Forms.DataGrid, ByVal dgname As String, ByVal strsql As String, ByVal ParamArray values() As Object)
         Dim objcmd As OleDbCommand
         Dim dgdataset As New System.Data.DataSet()
         Dim dgoledbDataAdapter As New OleDb.OleDbDataAdapter()
@@ -163,6 +163,10 @@ Public _strwhere As String = ""
 
             objcmd = objconn.CreateCommand()
             objcmd.CommandText = strsql
+            ' Each value fills the next ? of strsql.
+            For Each value As Object In values
+                objcmd.Parameters.Add(New OleDbParameter() With {.Value = value})
+            Next
 
             dgoledbDataAdapter.SelectCommand = objcmd
             dgoledbDataAdapter.Fill(dgdataset, dgname)

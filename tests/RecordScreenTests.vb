@@ -1,0 +1,141 @@
+''' <summary>
+''' Jobs 11, 15, 17, 18 and 19: Orders, Products, Product List, Suppliers and Customer Phone List,
+''' each opened as the menu opens it on a fresh database.
+''' </summary>
+Public Class RecordScreenTests
+
+    Private Shared Function Open(Of T As {Form, New})() As T
+        Ui.FreshDatabase()
+        Dim screen As New T()
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.Show()))
+        Return screen
+    End Function
+
+    Private Shared Function Rows(ByVal grid As DataGrid) As DataRowCollection
+        Return CType(grid.DataSource, DataSet).Tables(grid.DataMember).Rows
+    End Function
+
+    <Fact>
+    Public Sub OrdersShowsTheOrderWithItsListsLinesAndTotals()
+        Dim screen As Orders = Open(Of Orders)()
+        Assert.Equal("BAYMA|Bay Market", screen.CustomerID.Text)
+        Assert.Equal("Baker, Tom", screen.EmployeeID.Text)
+        Assert.True(screen.Federal.Checked)
+        Assert.Equal(2, Rows(screen.OrdersSubform).Count)
+        Assert.Equal("$160.10", screen.Subtotal_txt.Text)
+        Assert.Equal("$32.38", screen.Freight_txt.Text)
+        Assert.Equal("$192.48", screen.Total_.Text)
+        Assert.Equal("04-Jul-1996", screen.OrderDate_txt.Text)
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("2 of  5", screen.lblNavLocation.Text)
+        Assert.True(screen.Speedy.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub OrdersStoresAnEditAndADeleteThroughOrdersQry()
+        Dim screen As Orders = Open(Of Orders)()
+        Ui.Type(screen.ShipName_, "Bay Market Annex")
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen.btnNavLast.PerformClick()
+        screen.btnDelete.PerformClick()
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen.Close()
+        screen = New Orders()
+        screen.Show()
+        Assert.Equal("1 of  4", screen.lblNavLocation.Text)
+        Assert.Equal("Bay Market Annex", screen.ShipName_.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OrdersRefusesAnEmptyBillTo()
+        Dim screen As Orders = Open(Of Orders)()
+        screen.CustomerID.Text = ""
+        Dim captions As List(Of String) = Ui.CloseMessageBoxes(
+            Sub() GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.CustomerID, {EventArgs.Empty}))
+        Assert.Equal({"Bill To Customer Required"}, captions)
+    End Sub
+
+    <Fact>
+    Public Sub ProductsShowsItsListsPriceAndDiscontinuedBox()
+        Dim screen As Products = Open(Of Products)()
+        Assert.Equal("$12.50", screen.UnitPrice_txt.Text)
+        screen.btnNavNext.PerformClick()
+        screen.btnNavNext.PerformClick()
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("Chili Relish", screen.ProductName_.Text)
+        Assert.Equal("Condiments", screen.CategoryID.Text)
+        Assert.Equal("Harbour Foods", screen.SupplierID.Text)
+        Assert.True(screen.Discontinued.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub ProductListWalksTheProductsThroughTheScrollBar()
+        Dim screen As ProductList = Open(Of ProductList)()
+        Assert.Equal(7, screen.VScrollBar1.Maximum)
+        screen.VScrollBar1.Value = 3
+        GetType(VScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.VScrollBar1, {New ScrollEventArgs(ScrollEventType.SmallIncrement, 3)})
+        Assert.Equal("Chili Relish", screen.ProductName_.Text)
+        Assert.Equal("$14.00", screen.UnitPrice_txt.Text)
+        Assert.True(screen.Discontinued.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub SuppliersReviewProductsListsOnlyThatSuppliersProducts()
+        Dim screen As Suppliers = Open(Of Suppliers)()
+        screen.btnNavNext.PerformClick()
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.ReviewProducts.PerformClick()))
+        Dim list As ProductList = Application.OpenForms.OfType(Of ProductList)().Single()
+        Assert.Equal(2, list.VScrollBar1.Maximum)
+        Assert.Equal("Lemon Cordial", list.ProductName_.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SuppliersAddProductsOpensProductsAndClosesSuppliers()
+        Dim screen As Suppliers = Open(Of Suppliers)()
+        Ui.Activate(screen)
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.AddProducts.PerformClick()))
+        Assert.True(screen.IsDisposed)
+        Assert.Single(Application.OpenForms.OfType(Of Products)())
+    End Sub
+
+    <Fact>
+    Public Sub SuppliersChecksTheCanadianPostalCodeBeforeASave()
+        Dim screen As Suppliers = Open(Of Suppliers)()
+        screen.btnNavLast.PerformClick()
+        screen.btnNavPrev.PerformClick()
+        Assert.Equal("Canada", screen.Country_txt.Text)
+        Ui.Type(screen.PostalCode_txt, "H2X1X8")
+        Assert.Equal({"Postal Code Error"}, Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        Ui.Type(screen.PostalCode_txt, "H2X 1X9")
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen.Close()
+        screen = New Suppliers()
+        screen.Show()
+        screen.btnNavLast.PerformClick()
+        screen.btnNavPrev.PerformClick()
+        Assert.Equal("H2X 1X9", screen.PostalCode_txt.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SuppliersChecksTheLengthOfOtherCountriesCodes()
+        Dim screen As Suppliers = Open(Of Suppliers)()
+        Ui.Type(screen.PostalCode_txt, "6900")
+        Assert.Equal({"Postal Code Error"}, Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen.btnNavLast.PerformClick()
+        Ui.Type(screen.PostalCode_txt, "05123")
+        Assert.Equal({"Postal Code Error"}, Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub CustomerPhoneListShowsTheCompaniesOfTheChosenInitial()
+        Dim screen As CustomerPhoneList = Open(Of CustomerPhoneList)()
+        Assert.Equal(6, Rows(screen.xdetail_).Count)
+        screen.B.PerformClick()
+        Assert.Equal("Bay Market", Rows(screen.xdetail_).Cast(Of DataRow)().Single()("CompanyName"))
+        screen.Q.PerformClick()
+        Assert.Empty(Rows(screen.xdetail_))
+        screen.All.PerformClick()
+        Assert.Equal(6, Rows(screen.xdetail_).Count)
+    End Sub
+
+End Class
