@@ -38,13 +38,28 @@ Public Class CustomerLabelsDialog
     ''' </summary>
     Private Me_PrintLabelsFor As Integer
     Public Sub Preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Preview.Click
+        PrintLabels(2)
     End Sub
 
     Public Sub Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Print.Click
+        PrintLabels(0)
     End Sub
 
     Public Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
+        DoCmdClose()
+    End Sub
 
+    ''' <summary>
+    ''' Requests the Customer Labels report in the given view (2 preview, 0 print): for the country
+    ''' chosen in the list with Specific Country, else for all countries; then closes the dialog.
+    ''' </summary>
+    Private Sub PrintLabels(ByVal View As Short)
+        If Me_PrintLabelsFor = 2 Then
+            DoCmdOpenReport("Customer Labels", View, "", "Country = '" & Replace(SelectCountry.Text, "'", "''") & "'")
+        Else
+            DoCmdOpenReport("Customer Labels", View, "", "")
+        End If
+        DoCmdClose()
     End Sub
     Private Sub radiobutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllCountries.Click, SpecificCountry.Click
         'Check which radiobutton raised this event and deal with the value

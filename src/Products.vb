@@ -32,6 +32,9 @@ Public Class Products
 
     Sub OutputToHTML_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputToHTML.Click
         On Error GoTo errOutputToHTML_Click
+        ' A View other than 0 (print) and 2 (preview) sends the report down DoCmdOpenReport's
+        ' HTML branch.
+        DoCmdOpenReport("Product List", 1)
 exitOutputToHTML_Click:
         Exit Sub
 errOutputToHTML_Click:

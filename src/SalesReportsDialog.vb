@@ -24,22 +24,24 @@ Public Class SalesReportsDialog
 		Dim stDocName As String
 		Dim stLinkCriteria As String
 
-		stLinkCriteria = "CategoryName = Forms![Sales Reports Dialog]!SelectCategory"
+		' The report runner works outside this form, so the chosen category goes as its value.
+		stLinkCriteria = "CategoryName = '" & Replace(SelectCategory.Text, "'", "''") & "'"
 
+		' PrintMode is the report's view: 2 previews it, 0 prints it.
 		Select Case Me_ReportToPrint
 			Case 1 ' Employee Sales By Country
 				stDocName = "Employee Sales by Country"
-				DoCmdOpenReport(stDocName, 2, "", "")
+				DoCmdOpenReport(stDocName, PrintMode, "", "")
 			Case 2 'Sales Totals by Amount
 				stDocName = "Sales Totals by Amount"
-				DoCmdOpenReport(stDocName, 2, "", "")
+				DoCmdOpenReport(stDocName, PrintMode, "", "")
 			Case 3 'Sales by Category
-				If IsDBNull(SelectCategory) Then
+				If SelectCategory.Text = "" Then
 					stDocName = "Sales by Category"
-					DoCmdOpenReport(stDocName, 2, "", "")
+					DoCmdOpenReport(stDocName, PrintMode, "", "")
 				Else
 					stDocName = "Sales by Category"
-					DoCmdOpenReport(stDocName, 2, "", "")
+					DoCmdOpenReport(stDocName, PrintMode, "", stLinkCriteria)
 				End If
 		End Select
 		DoCmdClose()
@@ -125,6 +127,7 @@ Cancel_Click_Err:
 		If sendingradio Is SalesByCategory Then
 			Me_ReportToPrint = 3
 		End If
+		ReportToPrint_AfterUpdate()
 	End Sub
 
 	Private Sub SalesReportsDialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -131,20 +131,22 @@ Public _strwhere As String = ""
 
     Public Sub DoCmdOpenReport(ByRef Reportname As String, Optional ByRef View As Integer = 2, Optional ByRef FilterName As String = "", Optional ByRef WhereCondition As String = "")
         'to make it easy to develop we run them with normal access
+        'The runner is named with a forward slash and closed by its quote, so that both Windows
+        'and Mono find it
         'This was written to avoid problems with the dialogs or wizards that open and do
         'something automatically
         Dim strcmd As String
         Dim lngRetVal As Object
 
         If View = 0 Or View = 2 Then 'we just use print preview to display it
-            strcmd = """..\runaccessreport.exe ""/dbname:""c:\northwind\northwind.mdb"" /report:""" & Reportname & _
+            strcmd = """../runaccessreport.exe"" /dbname:""c:\northwind\northwind.mdb"" /report:""" & Reportname & _
                     """ /view:" & View & _
                     " /filter:""" & FilterName & _
                     """  /where:""" & WhereCondition & """ "
 
         Else
             'This redirects the report to the web
-            strcmd = """..\runaccessreport.exe ""/dbname:""c:\northwind\northwind.mdb"" /report:""" & Reportname & _
+            strcmd = """../runaccessreport.exe"" /dbname:""c:\northwind\northwind.mdb"" /report:""" & Reportname & _
                     """  /filter:""" & FilterName & _
                     """  /where:""" & WhereCondition & """" & _
                     " /format:HTML /folder:""c:\accessreports"" /extension:htm"

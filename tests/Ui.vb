@@ -9,7 +9,7 @@ Imports System.IO
 Module Ui
 
     ''' <summary>
-    ''' Makes a temporary folder laid out as src/ is: Data/northwind.sql, Images/Logo.bmp, and bin/ as the working
+    ''' Makes a temporary folder laid out as src/ is: Data/northwind.sql, Images/Logo.bmp, the report runner, and bin/ as the working
     ''' directory, so that the program's "..\Data\northwind.mdb" is made afresh from the script.
     ''' </summary>
     Function FreshDatabase() As String
@@ -17,13 +17,27 @@ Module Ui
             screen.Dispose()
         Next
         Dim root As String = Path.Combine(Path.GetTempPath(), "northwind-" & Guid.NewGuid().ToString("N"))
-        For Each file As String In {Path.Combine("Data", "northwind.sql"), Path.Combine("Images", "Logo.bmp")}
+        For Each file As String In {Path.Combine("Data", "northwind.sql"), Path.Combine("Images", "Logo.bmp"), "runaccessreport.exe"}
             Directory.CreateDirectory(Path.Combine(root, Path.GetDirectoryName(file)))
             IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, file), Path.Combine(root, file))
         Next
         Directory.CreateDirectory(Path.Combine(root, "bin"))
         Directory.SetCurrentDirectory(Path.Combine(root, "bin"))
         Return root
+    End Function
+
+    ''' <summary>
+    ''' The requests that the report runner's stand-in logged in the working directory, once it has
+    ''' logged as many as expected (it runs apart from the program).
+    ''' </summary>
+    Function ReportRequests(ByVal expected As Integer) As String()
+        Dim since As DateTime = DateTime.Now
+        Dim lines As String() = {}
+        While lines.Length < expected AndAlso (DateTime.Now - since).TotalSeconds < 20
+            Threading.Thread.Sleep(100)
+            If File.Exists("runaccessreport.log") Then lines = File.ReadAllLines("runaccessreport.log")
+        End While
+        Return lines
     End Function
 
     ''' <summary>Brings the screen to the front, as a click on it does, and waits for the window manager.</summary>
