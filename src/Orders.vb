@@ -55,6 +55,22 @@ Partial Public Class Orders
         ' Column 1 of the chosen entry becomes the ship-to name. The combo is loaded in
         ' InitComboBoxes from a query whose columns are CustomerID and then CompanyName.
         ShipName_.Text = northwind_m.getComboCol(CustomerID, 1)
+        ' The bill-to boxes first show the chosen customer's address, as Access looks up the
+        ' customer's columns of [Orders Qry] when CustomerID changes.
+        Dim connection As New OleDb.OleDbConnection(northwind_m.northwindconnstr)
+        Dim command As New OleDb.OleDbCommand("SELECT Address, City, Region, PostalCode, Country FROM Customers WHERE CustomerID = ?", connection)
+        command.Parameters.Add(New OleDb.OleDbParameter() With {.Value = northwind_m.getComboCol(CustomerID, 0)})
+        connection.Open()
+        Dim customer As OleDb.OleDbDataReader = command.ExecuteReader()
+        If customer.Read() Then
+            Address_txt.Text = customer.GetValue(0).ToString()
+            City_txt.Text = customer.GetValue(1).ToString()
+            Region_.Text = customer.GetValue(2).ToString()
+            PostalCode_txt.Text = customer.GetValue(3).ToString()
+            Country_txt.Text = customer.GetValue(4).ToString()
+        End If
+        customer.Close()
+        connection.Close()
         ' The ship-to address is overwritten from the bill-to text boxes as they stand now,
         ' replacing anything typed into the ship-to fields.
         ShipAddress_txt.Text = Address_txt.Text

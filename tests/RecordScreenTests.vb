@@ -32,27 +32,48 @@ Public Class RecordScreenTests
     End Sub
 
     <Fact>
-    Public Sub OrdersStoresAnEditAndADeleteThroughOrdersQry()
+    Public Sub OrdersStoresAnAddAnEditAndADeleteThroughOrdersQry()
         Dim screen As Orders = Open(Of Orders)()
         Ui.Type(screen.ShipName_, "Bay Market Annex")
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         screen.btnNavLast.PerformClick()
         screen.btnDelete.PerformClick()
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen.btnAdd.PerformClick()
+        Ui.Type(screen.ShipName_, "Fjord Foods")
+        Ui.Type(screen.OrderDate_txt, "1996-08-02")
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         screen.Close()
         screen = New Orders()
         screen.Show()
-        Assert.Equal("1 of  4", screen.lblNavLocation.Text)
+        Assert.Equal("1 of  5", screen.lblNavLocation.Text)
         Assert.Equal("Bay Market Annex", screen.ShipName_.Text)
+        screen.btnNavLast.PerformClick()
+        Assert.Equal("Fjord Foods", screen.ShipName_.Text)
+        Assert.Equal("02-Aug-1996", screen.OrderDate_txt.Text)
+    End Sub
+
+    Private Shared Function LeaveBillTo(ByVal screen As Orders) As List(Of String)
+        Return Ui.CloseMessageBoxes(
+            Sub() GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.CustomerID, {EventArgs.Empty}))
+    End Function
+
+    <Fact>
+    Public Sub OrdersCopiesANewBillToIntoShipTo()
+        Dim screen As Orders = Open(Of Orders)()
+        screen.CustomerID.SelectedIndex = 2
+        Assert.Empty(LeaveBillTo(screen))
+        Assert.Equal("Corner Grocer", screen.ShipName_.Text)
+        Assert.Equal("3 High Street", screen.ShipAddress_txt.Text)
+        Assert.Equal("Leeds", screen.ShipCity_txt.Text)
+        Assert.Equal("UK", screen.ShipCountry_txt.Text)
     End Sub
 
     <Fact>
     Public Sub OrdersRefusesAnEmptyBillTo()
         Dim screen As Orders = Open(Of Orders)()
         screen.CustomerID.Text = ""
-        Dim captions As List(Of String) = Ui.CloseMessageBoxes(
-            Sub() GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.CustomerID, {EventArgs.Empty}))
-        Assert.Equal({"Bill To Customer Required"}, captions)
+        Assert.Equal({"Bill To Customer Required"}, LeaveBillTo(screen))
     End Sub
 
     <Fact>
