@@ -81,6 +81,8 @@ Partial Public Class FormMenu
     ''' </summary>
     Private Sub MfrmProductList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MfrmProductList.Click
         Dim frm As ProductList
+        ' From the menu it lists every product: no supplier filter left by Review Products.
+        _strwhere = ""
         frm = New ProductList
         frm.Show()
 

@@ -87,6 +87,15 @@ Public Class RecordScreenTests
         Assert.Equal("Condiments", screen.CategoryID.Text)
         Assert.Equal("Harbour Foods", screen.SupplierID.Text)
         Assert.True(screen.Discontinued.Checked)
+        screen.btnAdd.PerformClick()
+        Ui.Type(screen.ProductName_, "Oat Crackers")
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen.Close()
+        screen = New Products()
+        screen.Show()
+        screen.btnNavLast.PerformClick()
+        Assert.Equal("9 of  9", screen.lblNavLocation.Text)
+        Assert.Equal("Oat Crackers", screen.ProductName_.Text)
     End Sub
 
     <Fact>
@@ -108,6 +117,12 @@ Public Class RecordScreenTests
         Dim list As ProductList = Application.OpenForms.OfType(Of ProductList)().Single()
         Assert.Equal(2, list.VScrollBar1.Maximum)
         Assert.Equal("Lemon Cordial", list.ProductName_.Text)
+
+        Using menu As New FormMenu()
+            menu.MfrmProductList.PerformClick()
+        End Using
+        list = Application.OpenForms.OfType(Of ProductList)().Last()
+        Assert.Equal(7, list.VScrollBar1.Maximum)
     End Sub
 
     <Fact>

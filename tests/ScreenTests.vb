@@ -98,6 +98,16 @@ Public Class ScreenTests
         screen.CompanyName_.Text = "Not kept"
         screen.btnRefresh.PerformClick()
         Assert.Equal("Bay Market", screen.CompanyName_.Text)
+        screen.btnAdd.PerformClick()
+        Ui.Type(screen.CustomerID_txt, "GARDN")
+        Ui.Type(screen.CompanyName_, "Garden Larder")
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen.Close()
+        screen = New Customers()
+        screen.Show()
+        screen.btnNavLast.PerformClick()
+        Assert.Equal("7 of  7", screen.lblNavLocation.Text)
+        Assert.Equal("Garden Larder", screen.CompanyName_.Text)
     End Sub
 
     <Fact>

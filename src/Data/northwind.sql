@@ -34,7 +34,7 @@ CREATE TABLE Products (
     UnitsInStock SMALLINT DEFAULT 0,
     UnitsOnOrder SMALLINT DEFAULT 0,
     ReorderLevel SMALLINT DEFAULT 0,
-    Discontinued BIT NOT NULL DEFAULT 0
+    Discontinued BIT DEFAULT 0
 );
 
 CREATE TABLE Customers (
