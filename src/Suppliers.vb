@@ -25,8 +25,9 @@ Public Class Suppliers
         If Find_Form(stDocName) Then
             Set_Form(stDocName).Show()
         End If
-        ' DoCmdClose runs whether or not Find_Form found the form.
-        DoCmdClose()
+        ' Suppliers closes whether or not Find_Form found the form. It closes itself: the active
+        ' form that DoCmdClose would close can already be the Products form just shown.
+        Me.Close()
 
 AddProducts_Click_Exit:
         Exit Sub

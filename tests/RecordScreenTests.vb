@@ -4,24 +4,13 @@
 ''' </summary>
 Public Class RecordScreenTests
 
-    Private Shared Function Open(Of T As {Form, New})() As T
-        Ui.FreshDatabase()
-        Dim screen As New T()
-        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.Show()))
-        Return screen
-    End Function
-
-    Private Shared Function Rows(ByVal grid As DataGrid) As DataRowCollection
-        Return CType(grid.DataSource, DataSet).Tables(grid.DataMember).Rows
-    End Function
-
     <Fact>
     Public Sub OrdersShowsTheOrderWithItsListsLinesAndTotals()
-        Dim screen As Orders = Open(Of Orders)()
+        Dim screen As Orders = Ui.Open(Of Orders)()
         Assert.Equal("BAYMA|Bay Market", screen.CustomerID.Text)
         Assert.Equal("Baker, Tom", screen.EmployeeID.Text)
         Assert.True(screen.Federal.Checked)
-        Assert.Equal(2, Rows(screen.OrdersSubform).Count)
+        Assert.Equal(2, Ui.Rows(screen.OrdersSubform).Count)
         Assert.Equal("$160.10", screen.Subtotal_txt.Text)
         Assert.Equal("$32.38", screen.Freight_txt.Text)
         Assert.Equal("$192.48", screen.Total_.Text)
@@ -33,7 +22,7 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub OrdersStoresAnAddAnEditAndADeleteThroughOrdersQry()
-        Dim screen As Orders = Open(Of Orders)()
+        Dim screen As Orders = Ui.Open(Of Orders)()
         Ui.Type(screen.ShipName_, "Bay Market Annex")
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         screen.btnNavLast.PerformClick()
@@ -60,7 +49,7 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub OrdersCopiesANewBillToIntoShipTo()
-        Dim screen As Orders = Open(Of Orders)()
+        Dim screen As Orders = Ui.Open(Of Orders)()
         screen.CustomerID.SelectedIndex = 2
         Assert.Empty(LeaveBillTo(screen))
         Assert.Equal("Corner Grocer", screen.ShipName_.Text)
@@ -71,14 +60,14 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub OrdersRefusesAnEmptyBillTo()
-        Dim screen As Orders = Open(Of Orders)()
+        Dim screen As Orders = Ui.Open(Of Orders)()
         screen.CustomerID.Text = ""
         Assert.Equal({"Bill To Customer Required"}, LeaveBillTo(screen))
     End Sub
 
     <Fact>
     Public Sub ProductsShowsItsListsPriceAndDiscontinuedBox()
-        Dim screen As Products = Open(Of Products)()
+        Dim screen As Products = Ui.Open(Of Products)()
         Assert.Equal("$12.50", screen.UnitPrice_txt.Text)
         screen.btnNavNext.PerformClick()
         screen.btnNavNext.PerformClick()
@@ -100,7 +89,7 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub ProductListWalksTheProductsThroughTheScrollBar()
-        Dim screen As ProductList = Open(Of ProductList)()
+        Dim screen As ProductList = Ui.Open(Of ProductList)()
         Assert.Equal(7, screen.VScrollBar1.Maximum)
         screen.VScrollBar1.Value = 3
         GetType(VScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.VScrollBar1, {New ScrollEventArgs(ScrollEventType.SmallIncrement, 3)})
@@ -111,7 +100,7 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub SuppliersReviewProductsListsOnlyThatSuppliersProducts()
-        Dim screen As Suppliers = Open(Of Suppliers)()
+        Dim screen As Suppliers = Ui.Open(Of Suppliers)()
         screen.btnNavNext.PerformClick()
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.ReviewProducts.PerformClick()))
         Dim list As ProductList = Application.OpenForms.OfType(Of ProductList)().Single()
@@ -127,7 +116,7 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub SuppliersAddProductsOpensProductsAndClosesSuppliers()
-        Dim screen As Suppliers = Open(Of Suppliers)()
+        Dim screen As Suppliers = Ui.Open(Of Suppliers)()
         Ui.Activate(screen)
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.AddProducts.PerformClick()))
         Assert.True(screen.IsDisposed)
@@ -136,7 +125,7 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub SuppliersChecksTheCanadianPostalCodeBeforeASave()
-        Dim screen As Suppliers = Open(Of Suppliers)()
+        Dim screen As Suppliers = Ui.Open(Of Suppliers)()
         screen.btnNavLast.PerformClick()
         screen.btnNavPrev.PerformClick()
         Assert.Equal("Canada", screen.Country_txt.Text)
@@ -154,7 +143,7 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub SuppliersChecksTheLengthOfOtherCountriesCodes()
-        Dim screen As Suppliers = Open(Of Suppliers)()
+        Dim screen As Suppliers = Ui.Open(Of Suppliers)()
         Ui.Type(screen.PostalCode_txt, "6900")
         Assert.Equal({"Postal Code Error"}, Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         screen.btnNavLast.PerformClick()
@@ -164,14 +153,14 @@ Public Class RecordScreenTests
 
     <Fact>
     Public Sub CustomerPhoneListShowsTheCompaniesOfTheChosenInitial()
-        Dim screen As CustomerPhoneList = Open(Of CustomerPhoneList)()
-        Assert.Equal(6, Rows(screen.xdetail_).Count)
+        Dim screen As CustomerPhoneList = Ui.Open(Of CustomerPhoneList)()
+        Assert.Equal(6, Ui.Rows(screen.xdetail_).Count)
         screen.B.PerformClick()
-        Assert.Equal("Bay Market", Rows(screen.xdetail_).Cast(Of DataRow)().Single()("CompanyName"))
+        Assert.Equal("Bay Market", Ui.Rows(screen.xdetail_).Cast(Of DataRow)().Single()("CompanyName"))
         screen.Q.PerformClick()
-        Assert.Empty(Rows(screen.xdetail_))
+        Assert.Empty(Ui.Rows(screen.xdetail_))
         screen.All.PerformClick()
-        Assert.Equal(6, Rows(screen.xdetail_).Count)
+        Assert.Equal(6, Ui.Rows(screen.xdetail_).Count)
     End Sub
 
 End Class

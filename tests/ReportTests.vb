@@ -4,30 +4,23 @@
 ''' </summary>
 Public Class ReportTests
 
-    Private Shared Function Open(Of T As {Form, New})() As T
-        Ui.FreshDatabase()
-        Dim screen As New T()
-        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.Show()))
-        Return screen
-    End Function
-
     <Fact>
     Public Sub OrdersPrintInvoiceRequestsTheInvoice()
-        Dim screen As Orders = Open(Of Orders)()
+        Dim screen As Orders = Ui.Open(Of Orders)()
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.PrintInvoice.PerformClick()))
         Assert.Equal({"report=Invoice" & vbTab & "view=2" & vbTab & "filter=" & vbTab & "where="}, Ui.ReportRequests(1))
     End Sub
 
     <Fact>
     Public Sub ProductsOutputsTheProductListAsHtml()
-        Dim screen As Products = Open(Of Products)()
+        Dim screen As Products = Ui.Open(Of Products)()
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.OutputToHTML.PerformClick()))
         Assert.Equal({"report=Product List" & vbTab & "view=" & vbTab & "filter=" & vbTab & "where=" & vbTab & "format=HTML" & vbTab & "folder=c:\accessreports"}, Ui.ReportRequests(1))
     End Sub
 
     <Fact>
     Public Sub SalesReportsDialogEnablesTheCategoriesForSalesByCategoryAndPrintsIt()
-        Dim dialog As SalesReportsDialog = Open(Of SalesReportsDialog)()
+        Dim dialog As SalesReportsDialog = Ui.Open(Of SalesReportsDialog)()
         dialog.SalesByCategory.PerformClick()
         Assert.True(dialog.SelectCategory.Enabled)
         dialog.EmployeeSalesByCountry.PerformClick()
@@ -49,7 +42,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub CustomerLabelsDialogRequestsTheLabelsForTheChosenCountries()
-        Dim dialog As CustomerLabelsDialog = Open(Of CustomerLabelsDialog)()
+        Dim dialog As CustomerLabelsDialog = Ui.Open(Of CustomerLabelsDialog)()
         Assert.Equal(5, dialog.SelectCountry.Items.Count)
         dialog.SpecificCountry.PerformClick()
         dialog.SelectCountry.Text = "UK"

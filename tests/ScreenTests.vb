@@ -4,20 +4,9 @@
 ''' </summary>
 Public Class ScreenTests
 
-    Private Shared Function Open(Of T As {Form, New})() As T
-        Ui.FreshDatabase()
-        Dim screen As New T()
-        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.Show()))
-        Return screen
-    End Function
-
-    Private Shared Function Rows(ByVal grid As DataGrid) As Integer
-        Return CType(grid.DataSource, DataSet).Tables(grid.DataMember).Rows.Count
-    End Function
-
     <Fact>
     Public Sub StartupShowsTheLogoAndOkClosesIt()
-        Dim screen As Startup = Open(Of Startup)()
+        Dim screen As Startup = Ui.Open(Of Startup)()
         Assert.NotNull(screen.Logo.Image)
         Ui.Activate(screen)
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.OK.PerformClick()))
@@ -26,7 +15,7 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub MainSwitchboardOpensItsScreensAndClosesItself()
-        Dim board As MainSwitchboard = Open(Of MainSwitchboard)()
+        Dim board As MainSwitchboard = Ui.Open(Of MainSwitchboard)()
         Assert.NotNull(board.Logo.Image)
         For Each button As Button In {board.SalesReportsDialog, board.Categories, board.Products, board.Suppliers, board.Orders}
             Assert.Empty(Ui.CloseMessageBoxes(Sub() button.PerformClick()))
@@ -40,16 +29,16 @@ Public Class ScreenTests
         Assert.Empty(Ui.CloseMessageBoxes(Sub() board.DisplayDatabaseWindow.PerformClick()))
         Assert.True(board.IsDisposed)
 
-        board = Open(Of MainSwitchboard)()
+        board = Ui.Open(Of MainSwitchboard)()
         board.ExitMicrosoftAccess.PerformClick()
         Assert.True(board.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub CategoriesMovesThroughItsRecordsWithTheirProductsAndPicture()
-        Dim screen As Categories = Open(Of Categories)()
+        Dim screen As Categories = Ui.Open(Of Categories)()
         Assert.Equal("1 of  4", screen.lblNavLocation.Text)
-        Assert.Equal(2, Rows(screen.ProductList))
+        Assert.Equal(2, Ui.Rows(screen.ProductList).Count)
         Assert.NotNull(screen.Picture_.Image)
         screen.btnNavNext.PerformClick()
         Assert.Equal("2 of  4", screen.lblNavLocation.Text)
@@ -66,7 +55,7 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub CategoriesStoresAnAddedRowAndDropsADeletedOne()
-        Dim screen As Categories = Open(Of Categories)()
+        Dim screen As Categories = Ui.Open(Of Categories)()
         ' A new category has no picture yet, which LoadPictureBox reports in a message box.
         Ui.CloseMessageBoxes(Sub() screen.btnAdd.PerformClick())
         Assert.Equal("5 of  5", screen.lblNavLocation.Text)
@@ -91,7 +80,7 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub CustomersSetsTheCountryListToTheRowAndRefreshDropsAnEdit()
-        Dim screen As Customers = Open(Of Customers)()
+        Dim screen As Customers = Ui.Open(Of Customers)()
         Assert.Equal("Switzerland", screen.Country.Text)
         screen.btnNavNext.PerformClick()
         Assert.Equal("USA", screen.Country.Text)
@@ -112,28 +101,28 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub CustomerOrdersShowsTheCustomersOrdersAndTheChosenOrdersLines()
-        Dim screen As CustomerOrders = Open(Of CustomerOrders)()
+        Dim screen As CustomerOrders = Ui.Open(Of CustomerOrders)()
         screen.btnNavNext.PerformClick()
         Assert.Equal("Bay Market", screen.CompanyName_.Text)
-        Assert.Equal(2, Rows(screen.CustomerOrdersSubform1))
-        Assert.Equal(2, Rows(screen.CustomerOrdersSubform2))
+        Assert.Equal(2, Ui.Rows(screen.CustomerOrdersSubform1).Count)
+        Assert.Equal(2, Ui.Rows(screen.CustomerOrdersSubform2).Count)
         screen.CustomerOrdersSubform1.CurrentCell = New DataGridCell(1, 0)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.CustomerOrdersSubform1, {EventArgs.Empty})
-        Assert.Equal(3, Rows(screen.CustomerOrdersSubform2))
+        Assert.Equal(3, Ui.Rows(screen.CustomerOrdersSubform2).Count)
     End Sub
 
     <Fact>
     Public Sub SubformsShowTheirGrids()
-        Assert.Equal(5, Rows(Open(Of CustomerOrdersSubform1)().xdetail_))
-        Dim details As DataGrid = Open(Of CustomerOrdersSubform2)().xdetail_
-        Assert.Equal(11, Rows(details))
-        Assert.Equal(125.0, CDbl(CType(details.DataSource, DataSet).Tables(details.DataMember).Rows(0)("ExtendedPrice")))
-        Assert.Equal(11, Rows(Open(Of OrdersSubform)().xdetail_))
+        Assert.Equal(5, Ui.Rows(Ui.Open(Of CustomerOrdersSubform1)().xdetail_).Count)
+        Dim details As DataGrid = Ui.Open(Of CustomerOrdersSubform2)().xdetail_
+        Assert.Equal(11, Ui.Rows(details).Count)
+        Assert.Equal(125.0, CDbl(Ui.Rows(details)(0)("ExtendedPrice")))
+        Assert.Equal(11, Ui.Rows(Ui.Open(Of OrdersSubform)().xdetail_).Count)
     End Sub
 
     <Fact>
     Public Sub EmployeesShowsPhotoListsAndDatesAndStoresAnEdit()
-        Dim screen As Employees = Open(Of Employees)()
+        Dim screen As Employees = Ui.Open(Of Employees)()
         Assert.NotNull(screen.Photo.Image)
         Assert.Equal("14-Aug-1992", screen.HireDate_txt.Text)
         Assert.Equal(4, screen.TitleOfCourtesy.Items.Count)
@@ -152,7 +141,7 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub EmployeesPageBreakMovesToEachSection()
-        Dim screen As Employeespagebreak = Open(Of Employeespagebreak)()
+        Dim screen As Employeespagebreak = Ui.Open(Of Employeespagebreak)()
         Assert.Equal("19-Feb-1960", screen.BirthDate_txt.Text)
         screen.btnNavLast.PerformClick()
         Assert.Equal("Rowe, Nina", screen.ReportsTo.Text)
@@ -165,7 +154,7 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub SalesByYearOkHidesAndCancelCloses()
-        Dim screen As SalesbyYearDialog = Open(Of SalesbyYearDialog)()
+        Dim screen As SalesbyYearDialog = Ui.Open(Of SalesbyYearDialog)()
         screen.OK.PerformClick()
         Assert.False(screen.Visible)
         screen.Show()

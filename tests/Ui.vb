@@ -58,6 +58,19 @@ Module Ui
         Next
     End Sub
 
+    ''' <summary>Opens the screen as the menu does (New, then Show) on a fresh database; no message box.</summary>
+    Function Open(Of T As {Form, New})() As T
+        FreshDatabase()
+        Dim screen As New T()
+        Assert.Empty(CloseMessageBoxes(Sub() screen.Show()))
+        Return screen
+    End Function
+
+    ''' <summary>The rows that a grid shows.</summary>
+    Function Rows(ByVal grid As DataGrid) As DataRowCollection
+        Return CType(grid.DataSource, DataSet).Tables(grid.DataMember).Rows
+    End Function
+
     ''' <summary>Runs the action and closes every message box it shows; returns their captions.</summary>
     Function CloseMessageBoxes(ByVal action As Action) As List(Of String)
         Dim captions As New List(Of String)
