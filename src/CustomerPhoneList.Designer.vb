@@ -186,9 +186,9 @@ Partial Public Class CustomerPhoneList
         '
         Me.xdetail_.DataMember = ""
         Me.xdetail_.HeaderForeColor = System.Drawing.SystemColors.ControlText
-        Me.xdetail_.Location = New System.Drawing.Point(19, 28)
+        Me.xdetail_.Location = New System.Drawing.Point(19, 90)
         Me.xdetail_.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.xdetail_.Size = New System.Drawing.Size(545, 312)
+        Me.xdetail_.Size = New System.Drawing.Size(545, 270)
         Me.xdetail_.Name = "xdetail_"
         Me.xdetail_.TabIndex = 208
         '
@@ -242,7 +242,7 @@ Partial Public Class CustomerPhoneList
         Me.A.Cursor = System.Windows.Forms.Cursors.Default
         Me.A.ForeColor = System.Drawing.SystemColors.ControlText
         Me.A.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.A.Location = New System.Drawing.Point(22, 59)
+        Me.A.Location = New System.Drawing.Point(22, 11)
         Me.A.Name = "A"
         Me.A.Size = New System.Drawing.Size(17, 24)
         Me.A.TabIndex = 210
@@ -257,7 +257,7 @@ Partial Public Class CustomerPhoneList
         Me.B.Cursor = System.Windows.Forms.Cursors.Default
         Me.B.ForeColor = System.Drawing.SystemColors.ControlText
         Me.B.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.B.Location = New System.Drawing.Point(41, 59)
+        Me.B.Location = New System.Drawing.Point(41, 11)
         Me.B.Name = "B"
         Me.B.Size = New System.Drawing.Size(17, 24)
         Me.B.TabIndex = 211
@@ -272,7 +272,7 @@ Partial Public Class CustomerPhoneList
         Me.C.Cursor = System.Windows.Forms.Cursors.Default
         Me.C.ForeColor = System.Drawing.SystemColors.ControlText
         Me.C.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.C.Location = New System.Drawing.Point(60, 59)
+        Me.C.Location = New System.Drawing.Point(60, 11)
         Me.C.Name = "C"
         Me.C.Size = New System.Drawing.Size(17, 24)
         Me.C.TabIndex = 212
@@ -287,7 +287,7 @@ Partial Public Class CustomerPhoneList
         Me.D.Cursor = System.Windows.Forms.Cursors.Default
         Me.D.ForeColor = System.Drawing.SystemColors.ControlText
         Me.D.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.D.Location = New System.Drawing.Point(80, 59)
+        Me.D.Location = New System.Drawing.Point(80, 11)
         Me.D.Name = "D"
         Me.D.Size = New System.Drawing.Size(17, 24)
         Me.D.TabIndex = 213
@@ -302,7 +302,7 @@ Partial Public Class CustomerPhoneList
         Me.E.Cursor = System.Windows.Forms.Cursors.Default
         Me.E.ForeColor = System.Drawing.SystemColors.ControlText
         Me.E.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.E.Location = New System.Drawing.Point(100, 59)
+        Me.E.Location = New System.Drawing.Point(100, 11)
         Me.E.Name = "E"
         Me.E.Size = New System.Drawing.Size(17, 24)
         Me.E.TabIndex = 214
@@ -317,7 +317,7 @@ Partial Public Class CustomerPhoneList
         Me.F.Cursor = System.Windows.Forms.Cursors.Default
         Me.F.ForeColor = System.Drawing.SystemColors.ControlText
         Me.F.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.F.Location = New System.Drawing.Point(119, 59)
+        Me.F.Location = New System.Drawing.Point(119, 11)
         Me.F.Name = "F"
         Me.F.Size = New System.Drawing.Size(17, 24)
         Me.F.TabIndex = 215
@@ -332,7 +332,7 @@ Partial Public Class CustomerPhoneList
         Me.G.Cursor = System.Windows.Forms.Cursors.Default
         Me.G.ForeColor = System.Drawing.SystemColors.ControlText
         Me.G.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.G.Location = New System.Drawing.Point(138, 59)
+        Me.G.Location = New System.Drawing.Point(138, 11)
         Me.G.Name = "G"
         Me.G.Size = New System.Drawing.Size(17, 24)
         Me.G.TabIndex = 216
@@ -347,7 +347,7 @@ Partial Public Class CustomerPhoneList
         Me.H.Cursor = System.Windows.Forms.Cursors.Default
         Me.H.ForeColor = System.Drawing.SystemColors.ControlText
         Me.H.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.H.Location = New System.Drawing.Point(157, 59)
+        Me.H.Location = New System.Drawing.Point(157, 11)
         Me.H.Name = "H"
         Me.H.Size = New System.Drawing.Size(17, 24)
         Me.H.TabIndex = 217
@@ -362,7 +362,7 @@ Partial Public Class CustomerPhoneList
         Me.I.Cursor = System.Windows.Forms.Cursors.Default
         Me.I.ForeColor = System.Drawing.SystemColors.ControlText
         Me.I.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.I.Location = New System.Drawing.Point(177, 59)
+        Me.I.Location = New System.Drawing.Point(177, 11)
         Me.I.Name = "I"
         Me.I.Size = New System.Drawing.Size(17, 24)
         Me.I.TabIndex = 218
@@ -377,7 +377,7 @@ Partial Public Class CustomerPhoneList
         Me.J.Cursor = System.Windows.Forms.Cursors.Default
         Me.J.ForeColor = System.Drawing.SystemColors.ControlText
         Me.J.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.J.Location = New System.Drawing.Point(197, 59)
+        Me.J.Location = New System.Drawing.Point(197, 11)
         Me.J.Name = "J"
         Me.J.Size = New System.Drawing.Size(17, 24)
         Me.J.TabIndex = 219
@@ -392,7 +392,7 @@ Partial Public Class CustomerPhoneList
         Me.K.Cursor = System.Windows.Forms.Cursors.Default
         Me.K.ForeColor = System.Drawing.SystemColors.ControlText
         Me.K.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.K.Location = New System.Drawing.Point(216, 59)
+        Me.K.Location = New System.Drawing.Point(216, 11)
         Me.K.Name = "K"
         Me.K.Size = New System.Drawing.Size(17, 24)
         Me.K.TabIndex = 220
@@ -407,7 +407,7 @@ Partial Public Class CustomerPhoneList
         Me.L.Cursor = System.Windows.Forms.Cursors.Default
         Me.L.ForeColor = System.Drawing.SystemColors.ControlText
         Me.L.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.L.Location = New System.Drawing.Point(235, 59)
+        Me.L.Location = New System.Drawing.Point(235, 11)
         Me.L.Name = "L"
         Me.L.Size = New System.Drawing.Size(17, 24)
         Me.L.TabIndex = 221
@@ -422,7 +422,7 @@ Partial Public Class CustomerPhoneList
         Me.M.Cursor = System.Windows.Forms.Cursors.Default
         Me.M.ForeColor = System.Drawing.SystemColors.ControlText
         Me.M.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.M.Location = New System.Drawing.Point(254, 59)
+        Me.M.Location = New System.Drawing.Point(254, 11)
         Me.M.Name = "M"
         Me.M.Size = New System.Drawing.Size(20, 24)
         Me.M.TabIndex = 222
@@ -437,7 +437,7 @@ Partial Public Class CustomerPhoneList
         Me.N.Cursor = System.Windows.Forms.Cursors.Default
         Me.N.ForeColor = System.Drawing.SystemColors.ControlText
         Me.N.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.N.Location = New System.Drawing.Point(276, 59)
+        Me.N.Location = New System.Drawing.Point(276, 11)
         Me.N.Name = "N"
         Me.N.Size = New System.Drawing.Size(17, 24)
         Me.N.TabIndex = 223
@@ -452,7 +452,7 @@ Partial Public Class CustomerPhoneList
         Me.O.Cursor = System.Windows.Forms.Cursors.Default
         Me.O.ForeColor = System.Drawing.SystemColors.ControlText
         Me.O.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.O.Location = New System.Drawing.Point(295, 59)
+        Me.O.Location = New System.Drawing.Point(295, 11)
         Me.O.Name = "O"
         Me.O.Size = New System.Drawing.Size(17, 24)
         Me.O.TabIndex = 224
@@ -467,7 +467,7 @@ Partial Public Class CustomerPhoneList
         Me.P.Cursor = System.Windows.Forms.Cursors.Default
         Me.P.ForeColor = System.Drawing.SystemColors.ControlText
         Me.P.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.P.Location = New System.Drawing.Point(314, 59)
+        Me.P.Location = New System.Drawing.Point(314, 11)
         Me.P.Name = "P"
         Me.P.Size = New System.Drawing.Size(17, 24)
         Me.P.TabIndex = 225
@@ -482,7 +482,7 @@ Partial Public Class CustomerPhoneList
         Me.Q.Cursor = System.Windows.Forms.Cursors.Default
         Me.Q.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Q.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Q.Location = New System.Drawing.Point(333, 59)
+        Me.Q.Location = New System.Drawing.Point(333, 11)
         Me.Q.Name = "Q"
         Me.Q.Size = New System.Drawing.Size(17, 24)
         Me.Q.TabIndex = 226
@@ -497,7 +497,7 @@ Partial Public Class CustomerPhoneList
         Me.R.Cursor = System.Windows.Forms.Cursors.Default
         Me.R.ForeColor = System.Drawing.SystemColors.ControlText
         Me.R.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.R.Location = New System.Drawing.Point(352, 59)
+        Me.R.Location = New System.Drawing.Point(352, 11)
         Me.R.Name = "R"
         Me.R.Size = New System.Drawing.Size(17, 24)
         Me.R.TabIndex = 227
@@ -512,7 +512,7 @@ Partial Public Class CustomerPhoneList
         Me.S.Cursor = System.Windows.Forms.Cursors.Default
         Me.S.ForeColor = System.Drawing.SystemColors.ControlText
         Me.S.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.S.Location = New System.Drawing.Point(371, 59)
+        Me.S.Location = New System.Drawing.Point(371, 11)
         Me.S.Name = "S"
         Me.S.Size = New System.Drawing.Size(17, 24)
         Me.S.TabIndex = 228
@@ -527,7 +527,7 @@ Partial Public Class CustomerPhoneList
         Me.T.Cursor = System.Windows.Forms.Cursors.Default
         Me.T.ForeColor = System.Drawing.SystemColors.ControlText
         Me.T.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.T.Location = New System.Drawing.Point(390, 59)
+        Me.T.Location = New System.Drawing.Point(390, 11)
         Me.T.Name = "T"
         Me.T.Size = New System.Drawing.Size(17, 24)
         Me.T.TabIndex = 229
@@ -542,7 +542,7 @@ Partial Public Class CustomerPhoneList
         Me.U.Cursor = System.Windows.Forms.Cursors.Default
         Me.U.ForeColor = System.Drawing.SystemColors.ControlText
         Me.U.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.U.Location = New System.Drawing.Point(409, 59)
+        Me.U.Location = New System.Drawing.Point(409, 11)
         Me.U.Name = "U"
         Me.U.Size = New System.Drawing.Size(17, 24)
         Me.U.TabIndex = 230
@@ -557,7 +557,7 @@ Partial Public Class CustomerPhoneList
         Me.V.Cursor = System.Windows.Forms.Cursors.Default
         Me.V.ForeColor = System.Drawing.SystemColors.ControlText
         Me.V.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.V.Location = New System.Drawing.Point(428, 59)
+        Me.V.Location = New System.Drawing.Point(428, 11)
         Me.V.Name = "V"
         Me.V.Size = New System.Drawing.Size(17, 24)
         Me.V.TabIndex = 231
@@ -572,7 +572,7 @@ Partial Public Class CustomerPhoneList
         Me.W.Cursor = System.Windows.Forms.Cursors.Default
         Me.W.ForeColor = System.Drawing.SystemColors.ControlText
         Me.W.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.W.Location = New System.Drawing.Point(447, 59)
+        Me.W.Location = New System.Drawing.Point(447, 11)
         Me.W.Name = "W"
         Me.W.Size = New System.Drawing.Size(23, 24)
         Me.W.TabIndex = 232
@@ -587,7 +587,7 @@ Partial Public Class CustomerPhoneList
         Me.X.Cursor = System.Windows.Forms.Cursors.Default
         Me.X.ForeColor = System.Drawing.SystemColors.ControlText
         Me.X.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.X.Location = New System.Drawing.Point(472, 59)
+        Me.X.Location = New System.Drawing.Point(472, 11)
         Me.X.Name = "X"
         Me.X.Size = New System.Drawing.Size(17, 24)
         Me.X.TabIndex = 233
@@ -602,7 +602,7 @@ Partial Public Class CustomerPhoneList
         Me.Y.Cursor = System.Windows.Forms.Cursors.Default
         Me.Y.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Y.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Y.Location = New System.Drawing.Point(491, 59)
+        Me.Y.Location = New System.Drawing.Point(491, 11)
         Me.Y.Name = "Y"
         Me.Y.Size = New System.Drawing.Size(17, 24)
         Me.Y.TabIndex = 234
@@ -617,7 +617,7 @@ Partial Public Class CustomerPhoneList
         Me.Z.Cursor = System.Windows.Forms.Cursors.Default
         Me.Z.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Z.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Z.Location = New System.Drawing.Point(510, 59)
+        Me.Z.Location = New System.Drawing.Point(510, 11)
         Me.Z.Name = "Z"
         Me.Z.Size = New System.Drawing.Size(17, 24)
         Me.Z.TabIndex = 235
@@ -632,7 +632,7 @@ Partial Public Class CustomerPhoneList
         Me.All.Cursor = System.Windows.Forms.Cursors.Default
         Me.All.ForeColor = System.Drawing.SystemColors.ControlText
         Me.All.Font = New System.Drawing.Font("Arial", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.All.Location = New System.Drawing.Point(538, 59)
+        Me.All.Location = New System.Drawing.Point(538, 11)
         Me.All.Name = "All"
         Me.All.Size = New System.Drawing.Size(30, 24)
         Me.All.TabIndex = 236
