@@ -62,19 +62,13 @@ Public Class ScreenTests
         Ui.Type(screen.CategoryName_, "Seafood")
         Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick())
         Assert.Equal("5 of  5", screen.lblNavLocation.Text)
-        screen.Close()
-
-        screen = New Categories()
-        screen.Show()
+        screen = Ui.Reopen(screen)
         Ui.CloseMessageBoxes(Sub() screen.btnNavLast.PerformClick())
         Assert.Equal("Seafood", screen.CategoryName_.Text)
         screen.btnDelete.PerformClick()
         Assert.Equal("4 of  4", screen.lblNavLocation.Text)
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
-        screen.Close()
-
-        screen = New Categories()
-        screen.Show()
+        screen = Ui.Reopen(screen)
         Assert.Equal("1 of  4", screen.lblNavLocation.Text)
     End Sub
 
@@ -91,9 +85,7 @@ Public Class ScreenTests
         Ui.Type(screen.CustomerID_txt, "GARDN")
         Ui.Type(screen.CompanyName_, "Garden Larder")
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
-        screen.Close()
-        screen = New Customers()
-        screen.Show()
+        screen = Ui.Reopen(screen)
         screen.btnNavLast.PerformClick()
         Assert.Equal("7 of  7", screen.lblNavLocation.Text)
         Assert.Equal("Garden Larder", screen.CompanyName_.Text)
@@ -132,9 +124,7 @@ Public Class ScreenTests
         Ui.Type(screen.Extension_txt, "4000")
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         Assert.Equal("29-May-1968", screen.BirthDate_txt.Text)
-        screen.Close()
-        screen = New Employees()
-        screen.Show()
+        screen = Ui.Reopen(screen)
         screen.btnNavNext.PerformClick()
         Assert.Equal("4000", screen.Extension_txt.Text)
     End Sub

@@ -66,6 +66,14 @@ Module Ui
         Return screen
     End Function
 
+    ''' <summary>Closes the screen and opens it anew on the same database, as the menu does.</summary>
+    Function Reopen(Of T As {Form, New})(ByVal screen As T) As T
+        screen.Close()
+        screen = New T()
+        screen.Show()
+        Return screen
+    End Function
+
     ''' <summary>The rows that a grid shows.</summary>
     Function Rows(ByVal grid As DataGrid) As DataRowCollection
         Return CType(grid.DataSource, DataSet).Tables(grid.DataMember).Rows
