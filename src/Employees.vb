@@ -15,6 +15,8 @@ Public Class Employees
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        AddHandler HireDate_txt.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
+        AddHandler BirthDate_txt.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
     End Sub
 
     Friend Sub Form_AfterUpdate()

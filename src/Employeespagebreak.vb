@@ -14,6 +14,8 @@ Public Class Employeespagebreak
     Public Sub New()
         MyBase.New()
         InitializeComponent()
+        AddHandler BirthDate_txt.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
+        AddHandler HireDate_txt.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
     End Sub
 
     Friend Sub Form_Current()

@@ -17,6 +17,10 @@ Partial Public Class Orders
         MyBase.New()
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        ' The dates and Freight that SetTextBoxes formats are read back into their columns.
+        For Each box As Control In New Control() {OrderDate_txt, RequiredDate_txt, ShippedDate_txt, Freight_txt}
+            AddHandler box.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
+        Next
     End Sub
 
 #Region "  event handlers"

@@ -14,6 +14,7 @@ Public Class ProductList
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        AddHandler UnitPrice_txt.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
 
     End Sub
 

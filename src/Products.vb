@@ -24,6 +24,7 @@ Public Class Products
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        AddHandler UnitPrice_txt.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
 
     End Sub
 

@@ -195,6 +195,21 @@ Public _strwhere As String = ""
             GetValue = 0
         End Try
     End Function
+    ''' <summary>
+    ''' Handles Binding.Parse of a bound box whose text the screen formats: "$1,234.50" goes back
+    ''' into its money column as 1234.50, a dd-MMM-yyyy date into its date column, and an empty box
+    ''' is null.
+    ''' </summary>
+    Public Sub ParseFormatted(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        Dim text As String = e.Value.ToString()
+        If text = "" Then
+            e.Value = DBNull.Value
+        ElseIf e.DesiredType Is GetType(Date) Then
+            e.Value = Date.Parse(text)
+        Else
+            e.Value = System.Convert.ChangeType(Decimal.Parse(text.Replace("$", "")), e.DesiredType)
+        End If
+    End Sub
     Public Sub SetintListBox(ByVal objlistbox As Object, ByVal v As String)
         Dim objdata As clCombointIDName
         If v = "" Then
