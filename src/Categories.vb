@@ -17,12 +17,13 @@ Public Class Categories
 
 #Region "Events"
     ''' <summary>
-    ''' The database is not re-read here; only the uncommitted edit on the current row is dropped
+    ''' The database is not re-read here; the current row is put back as it was loaded or saved
     ''' before the screen is redrawn.
     ''' </summary>
     Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         ' Refresh data
         ' Clear any pending edits.
+        northwind_m.RejectCurrentRow(BindingContext(objCategoriesDataSet, "Categories"))
         BindingContext(objCategoriesDataSet, "Categories").CancelCurrentEdit()
         objCategoriesDataSet_PositionChanged()
     End Sub

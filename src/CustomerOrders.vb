@@ -24,8 +24,9 @@ Public Class CustomerOrders
     Private Sub btnRefresh_Click(ByVal sender As Object, _
     ByVal e As System.EventArgs) Handles btnRefresh.Click
 
-        ' CancelCurrentEdit reverts only the edit still open on the current row; values committed
-        ' earlier stay in the dataset until saved.
+        ' The current row goes back to its loaded or saved values; other rows' changes stay in the
+        ' dataset until saved.
+        northwind_m.RejectCurrentRow(BindingContext(objCustomerOrdersDataSet, "Customers"))
         BindingContext(objCustomerOrdersDataSet, "Customers").CancelCurrentEdit()
         objCustomerOrdersDataSet_PositionChanged()
 

@@ -8,9 +8,9 @@ Imports northwind.northwind
 ''' to, with a single currency manager deciding which row the form shows. Each button handler
 ''' moves, edits, adds or deletes through that manager and then calls
 ''' objCustomersDataSet_PositionChanged, which redraws the position label and the Country box.
-''' Country is not data-bound, so it is set by hand from the current row. Loading fills a
-''' separate data set and merges it into the bound one. Saving sends only the changed rows
-''' through the adapter, then marks everything unchanged.
+''' Country is not data-bound, so it is set by hand from the current row and put back into it
+''' before a save. Loading fills a separate data set and merges it into the bound one. Saving
+''' sends only the changed rows through the adapter, then marks everything unchanged.
 ''' </summary>
 Public Class Customers
 
@@ -23,6 +23,7 @@ Public Class Customers
 
 	Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
 		' This call removes any changes done ( before it is updated )
+		RejectCurrentRow(BindingContext(Me.objCustomersDataSet, "Customers"))
 		BindingContext(Me.objCustomersDataSet, "Customers").CancelCurrentEdit()
 
 		objCustomersDataSet_PositionChanged()
@@ -239,6 +240,7 @@ Public Class Customers
 		Dim ds As northwind.CustomersDataSet = New northwind.CustomersDataSet
 
 		' close current editable record
+		SetComboColumns(BindingContext(Me.objCustomersDataSet, "Customers"), Country)
 		BindingContext(Me.objCustomersDataSet, "Customers").EndCurrentEdit()
 
 		' Get Changed Rows

@@ -28,6 +28,7 @@ Public Class Employees
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         ' Discards unsaved edits on the current row, then redraws. Nothing is read again from the
         ' database.
+        northwind_m.RejectCurrentRow(Me.BindingContext(objEmployeesDataSet, "Employees"))
         Me.BindingContext(objEmployeesDataSet, "Employees").CancelCurrentEdit()
         objEmployeesDataSet_PositionChanged()
     End Sub
@@ -258,6 +259,7 @@ Public Class Employees
 
         ' Ends the current edit so the row being typed into is included in GetChanges. GetChanges
         ' returns Nothing when there is nothing to save, which skips the update.
+        northwind_m.SetComboColumns(Me.BindingContext(objEmployeesDataSet, "Employees"), ReportsTo, TitleOfCourtesy)
         Me.BindingContext(objEmployeesDataSet, "Employees").EndCurrentEdit()
 
 

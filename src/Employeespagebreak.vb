@@ -30,9 +30,10 @@ Public Class Employeespagebreak
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         '{ceVBArgsCnv Message = VBH_BTNREFRESH}
 
+        northwind_m.RejectCurrentRow(Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees"))
         Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").CancelCurrentEdit()
-        ' CancelCurrentEdit discards only the edit still open on the current row and does not
-        ' reread the database, so rows already changed stay pending until a save.
+        ' The current row goes back to its loaded or saved values. The database is not reread, so
+        ' other rows already changed stay pending until a save.
         objEmployeespagebreakDataSet_PositionChanged()
     End Sub
 
@@ -369,6 +370,7 @@ Public Class Employeespagebreak
         Dim ChangedRecords As New Global.northwind.northwind.EmployeesDataSet
         ' Ending the edit first moves text still being typed in bound boxes into the row. Without
         ' it, GetChanges would miss that edit.
+        northwind_m.SetComboColumns(Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees"), ReportsTo, TitleOfCourtesy)
         Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").EndCurrentEdit()
 
         ' Check to see if the DataSet object has been changed by calling the

@@ -82,6 +82,11 @@ Partial Public Class Orders
         ShipRegion_txt.Text = Region_.Text
         ShipPostalCode_txt.Text = PostalCode_txt.Text
         ShipCountry_txt.Text = Country_txt.Text
+        ' What is shown and copied goes into the row, as typed text does when its box is left.
+        For Each box As Control In New Control() {Address_txt, City_txt, Region_, PostalCode_txt, Country_txt, _
+                ShipName_, ShipAddress_txt, ShipCity_txt, ShipRegion_txt, ShipPostalCode_txt, ShipCountry_txt}
+            box.DataBindings("Text").WriteValue()
+        Next
     End Sub
     '
     '   Date: 11/7/97
@@ -124,8 +129,9 @@ L1:
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
-        ' This discards only the uncommitted edit on the current row. Rows already committed with
-        ' EndCurrentEdit, and the database itself, are left alone, so nothing is reloaded.
+        ' This puts the current row back as it was loaded or saved. Other rows' changes, and the
+        ' database itself, are left alone, so nothing is reloaded.
+        northwind_m.RejectCurrentRow(Me.BindingContext(Me.objOrdersDataSet, "Orders Qry"))
         Me.BindingContext(Me.objOrdersDataSet, "Orders Qry").CancelCurrentEdit()
 
 
@@ -535,6 +541,7 @@ L1:
         Dim dataSetChanges As New Global.northwind.northwind.OrdersQryDataSet()
 
         ' Commit current edits.
+        northwind_m.SetComboColumns(Me.BindingContext(Me.objOrdersDataSet, "Orders Qry"), CustomerID, EmployeeID)
         Me.BindingContext(Me.objOrdersDataSet, "Orders Qry").EndCurrentEdit()
 
         ' Get the dataset's changes.

@@ -75,6 +75,7 @@ errOutputToHTML_Click:
     ''' the database here.
     ''' </summary>
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+        RejectCurrentRow(Me.BindingContext.Item(objProductsDataSet, "Products"))
         Me.BindingContext.Item(objProductsDataSet, "Products").CancelCurrentEdit()
         objProductsDataSet_PositionChanged()
     End Sub
@@ -338,6 +339,7 @@ errOutputToHTML_Click:
         Dim ChangedRows As New Global.northwind.northwind.ProductsDataSet
 
         'End the editing.
+        SetComboColumns(Me.BindingContext.Item(objProductsDataSet, "Products"), CategoryID, SupplierID)
         Me.BindingContext.Item(objProductsDataSet, "Products").EndCurrentEdit()
 
 

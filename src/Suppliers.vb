@@ -204,6 +204,7 @@ ReviewProducts_Click_Error:
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         ' CancelCurrentEdit throws away uncommitted edits to the current row. It does not reread
         ' the database; only LoadDataSet does that.
+        northwind_m.RejectCurrentRow(Me.BindingContext(Me.objSuppliersDataSet, "Suppliers"))
         Me.BindingContext(Me.objSuppliersDataSet, "Suppliers").CancelCurrentEdit()
         Me.objSuppliersDataSet_PositionChanged()
     End Sub

@@ -210,6 +210,33 @@ Public _strwhere As String = ""
             e.Value = System.Convert.ChangeType(Decimal.Parse(text.Replace("$", "")), e.DesiredType)
         End If
     End Sub
+    ''' <summary>
+    ''' Refresh: puts the record that the currency manager shows back as it was last loaded or
+    ''' saved. Under Mono a value typed after a move is already in the row, where
+    ''' CancelCurrentEdit does not reach it.
+    ''' </summary>
+    Public Sub RejectCurrentRow(ByVal manager As BindingManagerBase)
+        If manager.Count > 0 Then CType(manager.Current, DataRowView).Row.RejectChanges()
+    End Sub
+
+    ''' <summary>
+    ''' Before a save, puts the value chosen in each list into the column of the current row that
+    ''' bears the list's name: the ID of the clCombointIDName or clCombostrIDName item that the list
+    ''' shows, or else its text. An empty list leaves the column null.
+    ''' </summary>
+    Public Sub SetComboColumns(ByVal manager As BindingManagerBase, ByVal ParamArray combos() As System.Windows.Forms.ComboBox)
+        If manager.Count = 0 Then Exit Sub
+        Dim row As DataRowView = manager.Current
+        For Each objcombo As System.Windows.Forms.ComboBox In combos
+            Dim v As Object = DBNull.Value
+            If objcombo.Text <> "" Then v = objcombo.Text
+            For Each objdata As Object In objcombo.Items
+                If Not TypeOf objdata Is String AndAlso objdata.Name = objcombo.Text Then v = objdata.ID
+            Next
+            If Not row(objcombo.Name).Equals(v) Then row(objcombo.Name) = v
+        Next
+    End Sub
+
     Public Sub SetintListBox(ByVal objlistbox As Object, ByVal v As String)
         Dim objdata As clCombointIDName
         If v = "" Then

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Edits on the record screens, made after a move as a user makes them: the boxes that a screen
-''' formats read back into their columns.
+''' formats read back into their columns, Refresh, and the value chosen in a list.
 ''' </summary>
 Public Class EditTests
 
@@ -30,6 +30,32 @@ Public Class EditTests
         Assert.Equal(New Date(1996, 9, 5), row("RequiredDate"))
         Assert.True(IsDBNull(row("ShippedDate")))
         Assert.Equal("", screen.ShippedDate_txt.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RefreshPutsTheCurrentRecordBackAsItWasLoaded()
+        Dim screen As Customers = Ui.Open(Of Customers)()
+        screen.btnNavNext.PerformClick()
+        screen.btnNavNext.PerformClick()
+        Ui.Type(screen.ContactName_, "Zed Zimmer")
+        screen.btnRefresh.PerformClick()
+        Assert.Equal("Ruth Cole", screen.ContactName_.Text)
+        Assert.Equal("Ruth Cole", screen.objCustomersDataSet.Tables("Customers").Rows(2)("ContactName"))
+        Assert.Null(screen.objCustomersDataSet.GetChanges())
+    End Sub
+
+    <Fact>
+    Public Sub TheCountryChosenInTheListIsSaved()
+        Dim screen As Customers = Ui.Open(Of Customers)()
+        screen.btnNavLast.PerformClick()
+        screen.btnNavPrev.PerformClick()
+        screen.Country.Text = "Norway"
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen = Ui.Reopen(screen)
+        screen.btnNavLast.PerformClick()
+        screen.btnNavPrev.PerformClick()
+        Assert.Equal("Etoile Epicerie", screen.CompanyName_.Text)
+        Assert.Equal("Norway", screen.Country.Text)
     End Sub
 
 End Class

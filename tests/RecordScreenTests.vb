@@ -46,14 +46,25 @@ Public Class RecordScreenTests
     End Function
 
     <Fact>
-    Public Sub OrdersCopiesANewBillToIntoShipTo()
+    Public Sub OrdersStoresANewOrderWithItsListsAndTheCopiedShipTo()
         Dim screen As Orders = Ui.Open(Of Orders)()
+        screen.btnAdd.PerformClick()
         screen.CustomerID.SelectedIndex = 2
         Assert.Empty(LeaveBillTo(screen))
         Assert.Equal("Corner Grocer", screen.ShipName_.Text)
         Assert.Equal("3 High Street", screen.ShipAddress_txt.Text)
         Assert.Equal("Leeds", screen.ShipCity_txt.Text)
         Assert.Equal("UK", screen.ShipCountry_txt.Text)
+        screen.EmployeeID.SelectedIndex = 1
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen = Ui.Reopen(screen)
+        screen.btnNavLast.PerformClick()
+        Dim row As DataRow = screen.objOrdersDataSet.Tables("Orders Qry").Rows(5)
+        Assert.Equal("CORNR", row("CustomerID"))
+        Assert.Equal(3, row("EmployeeID"))
+        Assert.Equal("Leeds", row("ShipCity"))
+        Assert.Equal("CORNR|Corner Grocer", screen.CustomerID.Text)
+        Assert.Equal("Ellis, Mara", screen.EmployeeID.Text)
     End Sub
 
     <Fact>
