@@ -108,8 +108,8 @@ Public Class Categories
 
     ''' <summary>
     ''' With position 0 of 8 categories the label reads "1 of  8". An empty list has position -1,
-    ''' which shows "0 of  0" and skips the grid and picture. The binding position is used directly
-    ''' as an index into the table's Rows collection. Exceptions raised here are swallowed without a
+    ''' which shows "0 of  0" and skips the grid and picture. The grid and picture come from the row
+    ''' that the binding position shows. Exceptions raised here are swallowed without a
     ''' message.
     ''' </summary>
     Private Sub objCategoriesDataSet_PositionChanged()
@@ -120,11 +120,12 @@ Public Class Categories
             iCurrent = BindingContext(objCategoriesDataSet, "Categories").Position
             lblNavLocation.Text = (iCurrent + 1).ToString + " of  " + BindingContext(objCategoriesDataSet, "Categories").Count.ToString()
             If iCurrent >= 0 Then
+                Dim row As DataRow = northwind_m.CurrentRow(BindingContext(objCategoriesDataSet, "Categories"))
                 ' The current row's CategoryID is written into the SQL text, so 3 gives "... Where
                 ' [CategoryID]=3".
-                strSql = "Select [ProductName],[QuantityPerUnit],[UnitPrice],[Discontinued] From [Products] Where [CategoryID]=" + objCategoriesDataSet.Tables("Categories").Rows(iCurrent).Item("CategoryID").ToString
+                strSql = "Select [ProductName],[QuantityPerUnit],[UnitPrice],[Discontinued] From [Products] Where [CategoryID]=" + row.Item("CategoryID").ToString
                 northwind_m.LoadDataGrid(ProductList, "ProductList", strSql)
-                LoadPictureBox(iCurrent, Me.Picture_, "Categories", "Picture")
+                LoadPictureBox(row, Me.Picture_, "Categories", "Picture")
             End If
         Catch ex As Exception
         End Try
@@ -132,13 +133,15 @@ Public Class Categories
 
     ''' <summary>
     ''' Reads the byte array stored in the given field, skips its first 78 bytes and decodes the
-    ''' remainder as a Bitmap. A null field fails the cast, and an array shorter than 78 bytes fails
-    ''' the write; either failure is shown as a message.
+    ''' remainder as a Bitmap. A null field, as a new row has, leaves the picture empty; an array
+    ''' shorter than 78 bytes fails the write, and that failure is shown as a message.
     ''' </summary>
-    Private Sub LoadPictureBox(ByVal icurrent As Integer, ByVal p As PictureBox, ByVal tablename As String, ByVal fieldname As String)
+    Private Sub LoadPictureBox(ByVal row As DataRow, ByVal p As PictureBox, ByVal tablename As String, ByVal fieldname As String)
         Try
+            p.Image = Nothing
+            If IsDBNull(row.Item(fieldname)) Then Exit Sub
             Dim by() As Byte
-            by = CType(objCategoriesDataSet.Tables(tablename).Rows(icurrent).Item(fieldname), Byte())
+            by = CType(row.Item(fieldname), Byte())
             Dim memstr As New System.IO.MemoryStream
             memstr.Write(by, 78, by.Length - 78)
             p.Image = New Bitmap(memstr)

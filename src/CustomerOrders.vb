@@ -154,7 +154,7 @@ Public Class CustomerOrders
                 ' 'O''K'.
                 strSQL = "Select [OrderID],[OrderDate],[RequiredDate],[ShippedDate] " & _
                 "From [Orders] Where [CustomerID]='" & _
-                objCustomerOrdersDataSet.Tables("Customers").Rows(intRec)("CustomerID").ToString().Replace("'", "''") & "'"
+                CurrentRow(BindingContext(objCustomerOrdersDataSet, "Customers"))("CustomerID").ToString().Replace("'", "''") & "'"
                 LoadDataGrid(CustomerOrdersSubform1, "CustomerOrdersSubform1", strSQL)
                 ' Column 0 of the orders grid's current row is OrderID, the first column of the
                 ' query above, so this must follow that reload; the ID goes in unquoted, as a

@@ -130,8 +130,8 @@ Public Class Customers
 
 			' Verify we are not dealing with an empty record set.
 			If intCurrentRow >= 0 Then
-				' Reads Country from the table row at the same index as the bound position.
-				SetComboBoxes(intCurrentRow)
+				' Reads Country from the row that the currency manager shows.
+				SetComboBoxes(CurrentRow(BindingContext(Me.objCustomersDataSet, "Customers")))
 			End If
 
 		Catch ex As Exception
@@ -154,12 +154,12 @@ Public Class Customers
 
 	End Sub
 
-	Private Sub SetComboBoxes(ByVal icurrent As Integer)
+	Private Sub SetComboBoxes(ByVal row As DataRow)
 		' This routine sets the combo boxes to the values of the current record
 
 		Dim strCurrent As String
 
-		strCurrent = objCustomersDataSet.Tables("Customers").Rows(icurrent).Item("Country").ToString
+		strCurrent = row.Item("Country").ToString
 		SetstrComboBox((Me.Country), strCurrent)
 	End Sub
 

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Shows the Employees table of an Access database one record at a time, using the form's binding
-''' position as the row index for the photo, text boxes and combo boxes. Every button handler
+''' Shows the Employees table of an Access database one record at a time, filling the photo, text
+''' boxes and combo boxes from the row at the form's binding position. Every button handler
 ''' changes the binding position or the dataset and then calls objEmployeesDataSet_PositionChanged,
 ''' which redraws the counter, photo and fields. Loading fills a fresh dataset and merges it into
 ''' the bound one. Saving sends only the changed rows through the data adapter, then merges the
@@ -108,22 +108,25 @@ Public Class Employees
             I = Me.BindingContext(objEmployeesDataSet, "Employees").Position
             lblNavLocation.Text = (I + 1).ToString & " of  " & Me.BindingContext(objEmployeesDataSet, "Employees").Count.ToString
             If (I >= 0) Then
-                LoadPictureBox(I, Photo, "Employees", "Photo")
-                SetTextBoxes(I)
-                SetComboBoxes(I)
+                Dim row As DataRow = northwind_m.CurrentRow(Me.BindingContext(objEmployeesDataSet, "Employees"))
+                LoadPictureBox(row, Photo, "Employees", "Photo")
+                SetTextBoxes(row)
+                SetComboBoxes(row)
             End If
         Catch ex As Exception
         End Try
     End Sub
 
     ''' <summary>
-    ''' Reads the named field of the row at index icurrent as a byte array. It skips the first 78
-    ''' bytes and decodes the rest as a bitmap, so a 10,078-byte field yields a 10,000-byte image
-    ''' stream. A null field or bad data ends up in the message box.
+    ''' Reads the named field of the row as a byte array. It skips the first 78 bytes and decodes
+    ''' the rest as a bitmap, so a 10,078-byte field yields a 10,000-byte image stream. A null field
+    ''' leaves the picture empty; bad data ends up in the message box.
     ''' </summary>
-    Private Sub LoadPictureBox(ByVal icurrent As Integer, ByVal p As PictureBox, ByVal tablename As String, ByVal fieldname As String)
+    Private Sub LoadPictureBox(ByVal row As DataRow, ByVal p As PictureBox, ByVal tablename As String, ByVal fieldname As String)
         Try
-            Dim b() As Byte = CType(objEmployeesDataSet.Tables(tablename).Rows(icurrent).Item(fieldname), Byte())
+            p.Image = Nothing
+            If IsDBNull(row.Item(fieldname)) Then Exit Sub
+            Dim b() As Byte = CType(row.Item(fieldname), Byte())
             Dim ms As New System.IO.MemoryStream
             ms.Write(b, 78, b.Length - 78)
             With p
@@ -158,35 +161,35 @@ Public Class Employees
     ''' ReportsTo goes through SetintComboBox as the row's value in text form. TitleOfCourtesy just
     ''' takes the stored text.
     ''' </summary>
-    Private Sub SetComboBoxes(ByVal icurrent As Integer)
+    Private Sub SetComboBoxes(ByVal row As DataRow)
         Dim rowvalue As String
 
-        rowvalue = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("ReportsTo").ToString
+        rowvalue = row.Item("ReportsTo").ToString
         SetintComboBox(ReportsTo, rowvalue)
-        TitleOfCourtesy.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("TitleOfCourtesy").ToString
+        TitleOfCourtesy.Text = row.Item("TitleOfCourtesy").ToString
 
     End Sub
 
-    Private Sub SetTextBoxes(ByVal icurrent As Integer)
+    Private Sub SetTextBoxes(ByVal row As DataRow)
 
         Try
 
             EmployeeName_.Text = FirstName_.Text & " " & LastName_.Text
 
-            EmployeeID_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("EmployeeID").ToString
-            FirstName_.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("FirstName").ToString
-            LastName_.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("LastName").ToString
-            Title_.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Title").ToString
-            HireDate_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("HireDate").ToString
-            Extension_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Extension").ToString
-            Address_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Address").ToString
-            City_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("City").ToString
-            Region_.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Region").ToString
-            PostalCode_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("PostalCode").ToString
-            Country_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Country").ToString
-            HomePhone_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("HomePhone").ToString
-            BirthDate_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("BirthDate").ToString
-            Notes_txt.Text = objEmployeesDataSet.Tables("Employees").Rows(icurrent).Item("Notes").ToString
+            EmployeeID_txt.Text = row.Item("EmployeeID").ToString
+            FirstName_.Text = row.Item("FirstName").ToString
+            LastName_.Text = row.Item("LastName").ToString
+            Title_.Text = row.Item("Title").ToString
+            HireDate_txt.Text = row.Item("HireDate").ToString
+            Extension_txt.Text = row.Item("Extension").ToString
+            Address_txt.Text = row.Item("Address").ToString
+            City_txt.Text = row.Item("City").ToString
+            Region_.Text = row.Item("Region").ToString
+            PostalCode_txt.Text = row.Item("PostalCode").ToString
+            Country_txt.Text = row.Item("Country").ToString
+            HomePhone_txt.Text = row.Item("HomePhone").ToString
+            BirthDate_txt.Text = row.Item("BirthDate").ToString
+            Notes_txt.Text = row.Item("Notes").ToString
 
             ' Reformats both dates as dd-MMM-yyyy. An empty date makes Convert.ToDateTime throw,
             ' and the catch leaves the raw text. A failure on HireDate also skips the BirthDate
@@ -209,7 +212,7 @@ Public Class Employees
         Try
             LoadDataSet()
             InitComboBoxes()
-            SetTextBoxes(-1)
+            SetTextBoxes(Nothing)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -131,12 +131,12 @@ Public Class Employeespagebreak
             lblNavLocation.Text = CStr(icurrent + 1) & " of  " & CStr(Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Count.ToString)
 
             If icurrent >= 0 Then
-                ' The helpers use icurrent as an index into Tables("Employees").Rows, so they
-                ' assume the binding position equals the table's row index. That holds only with
-                ' no sort, filter or deleted rows ahead of the current one.
-                LoadPictureBox(icurrent, Me.Photo, "Employees", "Photo")
-                SetTextBoxes(icurrent)
-                SetComboBoxes(icurrent)
+                ' The helpers read the row that the currency manager shows, not Rows(icurrent):
+                ' a deleted row stays in Rows and a new one is not there yet.
+                Dim row As DataRow = northwind_m.CurrentRow(Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees"))
+                LoadPictureBox(row, Me.Photo, "Employees", "Photo")
+                SetTextBoxes(row)
+                SetComboBoxes(row)
             End If
 
         Catch ex As Exception
@@ -147,13 +147,15 @@ Public Class Employeespagebreak
     '---------------------------------------------------------------------
     'FUNCTIONS AND SUBROUTINES TO SET CONTROL CONTENT FROM THE DATASET
     '---------------------------------------------------------------------
-    Private Sub LoadPictureBox(ByVal icurrent As Integer, ByVal p As PictureBox, ByVal tablename As String, ByVal fieldname As String)
+    Private Sub LoadPictureBox(ByVal row As DataRow, ByVal p As PictureBox, ByVal tablename As String, ByVal fieldname As String)
         Try
-            ' The field arrives as a byte array, and a DBNull photo fails this cast and is
-            ' reported by the message box below. For example, a 10,078-byte field leaves 10,000
+            ' The field arrives as a byte array; a DBNull photo, as a new row has, leaves the
+            ' picture empty. For example, a 10,078-byte field leaves 10,000
             ' bytes of image data once the header is skipped. An array shorter than 78 bytes makes
             ' Write throw.
-            Dim ar As Byte() = CType(Me.objEmployeespagebreakDataSet.Tables(tablename).Rows(icurrent).Item(fieldname), Byte())
+            p.Image = Nothing
+            If IsDBNull(row.Item(fieldname)) Then Exit Sub
+            Dim ar As Byte() = CType(row.Item(fieldname), Byte())
             Dim m As New System.IO.MemoryStream
             'Skip the 78 byte OLE header that precedes the image data
             m.Write(ar, 78, ar.Length - 78)
@@ -202,18 +204,18 @@ Public Class Employeespagebreak
     ''' through Text rather than by selection, and its DropDown style lets a title outside the four
     ''' listed still show.
     ''' </summary>
-    Private Sub SetComboBoxes(ByVal icurrent As Integer)
+    Private Sub SetComboBoxes(ByVal row As DataRow)
 
         Dim strValue As String
 
         'set the value for the ReportsTo combobox
-        strValue = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("ReportsTo").ToString
+        strValue = row.Item("ReportsTo").ToString
 
         'set combo to desired value
         northwind_m.SetintComboBox(Me.ReportsTo, strValue)
 
         'set the value for the title of courtesy combobox
-        Me.TitleOfCourtesy.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("TitleOfCourtesy").ToString
+        Me.TitleOfCourtesy.Text = row.Item("TitleOfCourtesy").ToString
 
 
     End Sub
@@ -223,7 +225,7 @@ Public Class Employeespagebreak
     ''' Convert.ToDateTime, ends the method and is discarded, so the boxes after it keep the text
     ''' they already had.
     ''' </summary>
-    Private Sub SetTextBoxes(ByVal icurrent As Integer)
+    Private Sub SetTextBoxes(ByVal row As DataRow)
         Try
             ' The header is built from FirstName_ and LastName_ before the lines below rewrite
             ' them, and both boxes are also bound to those columns.
@@ -231,20 +233,20 @@ Public Class Employeespagebreak
 
             ' Most of these boxes are bound to the same columns they are filled from here, so
             ' these writes repeat what the binding already shows.
-            Me.EmployeeID_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("EmployeeID").ToString
-            Me.LastName_.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("LastName").ToString
-            Me.FirstName_.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("FirstName").ToString
-            Me.Title_.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("Title").ToString
-            Me.BirthDate_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("BirthDate").ToString
-            Me.HireDate_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("HireDate").ToString
-            Me.Address_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("Address").ToString
-            Me.City_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("City").ToString
-            Me.Region_.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("Region").ToString
-            Me.PostalCode_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("PostalCode").ToString
-            Me.Country_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("Country").ToString
-            Me.HomePhone_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("HomePhone").ToString
-            Me.Extension_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("Extension").ToString
-            Me.Notes_txt.Text = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows(icurrent).Item("Notes").ToString
+            Me.EmployeeID_txt.Text = row.Item("EmployeeID").ToString
+            Me.LastName_.Text = row.Item("LastName").ToString
+            Me.FirstName_.Text = row.Item("FirstName").ToString
+            Me.Title_.Text = row.Item("Title").ToString
+            Me.BirthDate_txt.Text = row.Item("BirthDate").ToString
+            Me.HireDate_txt.Text = row.Item("HireDate").ToString
+            Me.Address_txt.Text = row.Item("Address").ToString
+            Me.City_txt.Text = row.Item("City").ToString
+            Me.Region_.Text = row.Item("Region").ToString
+            Me.PostalCode_txt.Text = row.Item("PostalCode").ToString
+            Me.Country_txt.Text = row.Item("Country").ToString
+            Me.HomePhone_txt.Text = row.Item("HomePhone").ToString
+            Me.Extension_txt.Text = row.Item("Extension").ToString
+            Me.Notes_txt.Text = row.Item("Notes").ToString
 
             'Format the date textboxes as day-month-year e.g. "20-Oct-2003"
             Me.BirthDate_txt.Text = Convert.ToDateTime(Me.BirthDate_txt.Text).ToString("dd-MMM-yyyy")
@@ -290,11 +292,11 @@ Public Class Employeespagebreak
         InitComboBoxes()
         Try
             ' The dataset must be filled before the combo boxes are loaded and before the final
-            ' refresh, which reads rows by index. A load failure is shown in a message box and the
+            ' refresh, which reads the current row. A load failure is shown in a message box and the
             ' refresh below still runs, leaving "0 of  0" if no rows arrived.
             LoadDataSet()
             InitComboBoxes()
-            SetTextBoxes(-1)
+            SetTextBoxes(Nothing)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

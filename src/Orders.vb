@@ -237,21 +237,22 @@ L1:
             ' sets the update flag.
             CustomerIDChanged = False
             ' Position 0 of 12 rows shows "1 of  12". An empty table gives -1, shown as "0 of  0",
-            ' and the refresh block below is skipped. Position is also used directly as an index
-            ' into the table's Rows, so the bound list and the table must keep the same row order.
+            ' and the refresh block below is skipped. The block reads the row at that position,
+            ' which after an unsaved delete or add is not Rows(Position).
             Dim iCurrent As Integer = Me.BindingContext(Me.objOrdersDataSet, "Orders Qry").Position
             ' Set the navigator text.
             lblNavLocation.Text = CStr(iCurrent + 1) & " of  " & Me.BindingContext(Me.objOrdersDataSet, "Orders Qry").Count.ToString
 
             ' If we have rows...
             If iCurrent >= 0 Then
+                Dim row As DataRow = northwind_m.CurrentRow(Me.BindingContext(Me.objOrdersDataSet, "Orders Qry"))
                 ' Load the order info into everything on the form.
-                northwind_m.LoadDataGrid((Me.OrdersSubform), "OrdersSubform", "Select [UnitPrice],[Quantity],[Discount],[ExtendedPrice],[ProductID] From [Order Details Extended] Where [OrderID]=" & objOrdersDataSet.Tables("Orders Qry").Rows(iCurrent).Item("OrderID").ToString())
+                northwind_m.LoadDataGrid((Me.OrdersSubform), "OrdersSubform", "Select [UnitPrice],[Quantity],[Discount],[ExtendedPrice],[ProductID] From [Order Details Extended] Where [OrderID]=" & row.Item("OrderID").ToString())
                 ' Ship Via, then the text fields and totals, then the combos are all refreshed
-                ' from the same row index.
-                SetGroupBoxes(iCurrent)
-                SetTextBoxes(iCurrent)
-                SetComboBoxes(iCurrent)
+                ' from the same row.
+                SetGroupBoxes(row)
+                SetTextBoxes(row)
+                SetComboBoxes(row)
             End If
 
         Catch ex As System.Exception
@@ -298,7 +299,7 @@ L1:
         northwind_m.LoadComboBox("T", strSQL, EmployeeID, iRowCount)
     End Sub
 
-    Private Sub SetComboBoxes(ByVal icurrent As Integer)
+    Private Sub SetComboBoxes(ByVal row As DataRow)
         ' This sets the combo values to the values in the current
         ' row of the dataset.
 
@@ -306,14 +307,14 @@ L1:
 
         ' CustomerID is a text key and EmployeeID is a number, so each goes through the helper for
         ' its type. A null field becomes an empty string through ToString.
-        strDataField = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("CustomerID").ToString()
+        strDataField = row.Item("CustomerID").ToString()
         northwind_m.SetstrComboBox((Me.CustomerID), strDataField)
 
-        strDataField = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("EmployeeID").ToString()
+        strDataField = row.Item("EmployeeID").ToString()
         northwind_m.SetintComboBox((Me.EmployeeID), strDataField)
 
     End Sub
-    Private Sub SetGroupBoxes(ByVal icurrent As Integer)
+    Private Sub SetGroupBoxes(ByVal row As DataRow)
 
         '
         ' Set the Ship Via value
@@ -322,7 +323,7 @@ L1:
 
         ' Set the option buttons to the current value of Ship Via.
 
-        strRadioValue = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("ShipVia").ToString
+        strRadioValue = row.Item("ShipVia").ToString
         ' Val reads the leading number and gives 0 for empty or null text. An order with no
         ' shipper therefore leaves all three boxes unchecked.
         iRadioValue = CInt(Val(strRadioValue))
@@ -336,11 +337,11 @@ L1:
 
     End Sub
     ''' <summary>
-    ''' This copies each field of row icurrent into its text box, then works out Subtotal and Total
+    ''' This copies each field of the row into its text box, then works out Subtotal and Total
     ''' and reformats the dates and money. An exception at any step silently stops all the steps
     ''' after it.
     ''' </summary>
-    Private Sub SetTextBoxes(ByVal icurrent As Integer)
+    Private Sub SetTextBoxes(ByVal row As DataRow)
 
         ' All problems should be solved if you just retrieve the
         ' data and return it. Don't try to build it formatted from
@@ -350,39 +351,39 @@ L1:
         Try
             ' Load the text fields from text boxes on the form.
 
-            Me.OrderID_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("OrderID").ToString()
+            Me.OrderID_txt.Text = row.Item("OrderID").ToString()
 
             ' The dates are written here as raw values and reformatted further down, after the
             ' totals have been calculated.
-            Me.OrderDate_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("OrderDate").ToString()
+            Me.OrderDate_txt.Text = row.Item("OrderDate").ToString()
 
-            Me.RequiredDate_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("RequiredDate").ToString()
+            Me.RequiredDate_txt.Text = row.Item("RequiredDate").ToString()
 
-            Me.ShippedDate_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("ShippedDate").ToString()
+            Me.ShippedDate_txt.Text = row.Item("ShippedDate").ToString()
 
-            Me.Freight_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("Freight").ToString()
+            Me.Freight_txt.Text = row.Item("Freight").ToString()
 
-            Me.ShipName_.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("ShipName").ToString()
+            Me.ShipName_.Text = row.Item("ShipName").ToString()
 
-            Me.ShipAddress_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("ShipAddress").ToString()
+            Me.ShipAddress_txt.Text = row.Item("ShipAddress").ToString()
 
-            Me.ShipCity_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("ShipCity").ToString()
+            Me.ShipCity_txt.Text = row.Item("ShipCity").ToString()
 
-            Me.ShipRegion_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("ShipRegion").ToString()
+            Me.ShipRegion_txt.Text = row.Item("ShipRegion").ToString()
 
-            Me.ShipPostalCode_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("ShipPostalCode").ToString()
+            Me.ShipPostalCode_txt.Text = row.Item("ShipPostalCode").ToString()
 
-            Me.ShipCountry_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("ShipCountry").ToString()
+            Me.ShipCountry_txt.Text = row.Item("ShipCountry").ToString()
 
-            Me.Address_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("Address").ToString()
+            Me.Address_txt.Text = row.Item("Address").ToString()
 
-            Me.City_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("City").ToString
+            Me.City_txt.Text = row.Item("City").ToString
 
-            Me.Region_.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("Region").ToString()
+            Me.Region_.Text = row.Item("Region").ToString()
 
-            Me.PostalCode_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("PostalCode").ToString()
+            Me.PostalCode_txt.Text = row.Item("PostalCode").ToString()
 
-            Me.Country_txt.Text = objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("Country").ToString()
+            Me.Country_txt.Text = row.Item("Country").ToString()
 
             '
             ' The following calculate the totals down the bottom of the form, the Subtotal
@@ -396,7 +397,7 @@ L1:
             ' The subtotal is the sum of ExtendedPrice over this order's line items, read from the
             ' database by a separate query. Line changes that have not been saved are not
             ' included.
-            strSQL = "SELECT Sum([ExtendedPrice]) FROM [Order Details Extended] WHERE [OrderID] =" & objOrdersDataSet.Tables("Orders Qry").Rows(icurrent).Item("OrderID").ToString()
+            strSQL = "SELECT Sum([ExtendedPrice]) FROM [Order Details Extended] WHERE [OrderID] =" & row.Item("OrderID").ToString()
 
             ' This gets the row of data we need.
             dblTemp = northwind_m.GetValue(strSQL)
@@ -428,7 +429,7 @@ L1:
     End Sub
 
     Private Sub CustomerID_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomerID.SelectedIndexChanged
-        SetTextBoxes(-1)
+        SetTextBoxes(Nothing)
     End Sub
 
     Private Sub DoCmdQuit()
@@ -448,7 +449,7 @@ L1:
             'Fill the DataSet.
             LoadDataSet()
             InitComboBoxes()
-            SetTextBoxes(-1)
+            SetTextBoxes(Nothing)
 
         Catch ex As System.Exception
 

@@ -38,33 +38,34 @@ Public Class ProductList
         Try
             icurrent = BindingContext(objProductListDataSet, "Products").Position
             If icurrent >= 0 Then
-                SetTextBoxes(icurrent)
-                SetCheckBoxes(icurrent)
+                Dim row As DataRow = northwind_m.CurrentRow(BindingContext(objProductListDataSet, "Products"))
+                SetTextBoxes(row)
+                SetCheckBoxes(row)
             End If
         Catch ex As Exception
         End Try
     End Sub
     ''' <summary>
-    ''' If icurrent is -1, the first Rows lookup throws before anything is assigned, so the boxes
+    ''' Without a row (Nothing), the first lookup throws before anything is assigned, so the boxes
     ''' keep their text.
     ''' </summary>
-    Private Sub SetTextBoxes(ByVal icurrent As Integer)
+    Private Sub SetTextBoxes(ByVal row As DataRow)
         Try
-            ProductName_.Text = objProductListDataSet.Tables("Products").Rows(icurrent)("ProductName").ToString()
-            QuantityPerUnit_txt.Text = objProductListDataSet.Tables("Products").Rows(icurrent)("QuantityPerUnit").ToString()
-            UnitPrice_txt.Text = objProductListDataSet.Tables("Products").Rows(icurrent)("UnitPrice").ToString()
+            ProductName_.Text = row("ProductName").ToString()
+            QuantityPerUnit_txt.Text = row("QuantityPerUnit").ToString()
+            UnitPrice_txt.Text = row("UnitPrice").ToString()
             ' Val turns the raw price text into a number for formatting: 1234.5 shows as
             ' "$1,234.50".
             UnitPrice_txt.Text = Val(UnitPrice_txt.Text).ToString("$#,##0.00")
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub SetCheckBoxes(ByVal icurrent As Integer)
+    Private Sub SetCheckBoxes(ByVal row As DataRow)
         ' With no caption, the box becomes a square of its own height: 24 by 24 at the designer
         ' size.
         If Discontinued.Text = "" Then Discontinued.Width = Discontinued.Height
         ' CBool parses "True" or "False"; any exception here is caught by the caller's Try.
-        Discontinued.Checked = CBool(objProductListDataSet.Tables("Products").Rows(icurrent)("Discontinued").ToString())
+        Discontinued.Checked = CBool(row("Discontinued").ToString())
     End Sub
 
 
@@ -101,7 +102,7 @@ Public Class ProductList
             ' With 10 rows, Maximum is 9.
             VScrollBar1.Maximum = BindingContext(objProductListDataSet, "Products").Count - 1
             VScrollBar1.Value = 0
-            SetTextBoxes(-1)
+            SetTextBoxes(Nothing)
             objProductListDataSet_PositionChanged()
         Catch ex As Exception
         End Try

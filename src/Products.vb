@@ -162,11 +162,11 @@ errOutputToHTML_Click:
             If ilocation < 0 Then
                 'No records
             Else
-                ' The currency position is used directly as an index into the table's Rows
-                ' collection.
-                SetTextBoxes(ilocation)
-                SetCheckBoxes(ilocation)
-                SetComboBoxes(ilocation)
+                ' The controls are filled from the row at the currency position.
+                Dim row As DataRow = CurrentRow(Me.BindingContext.Item(objProductsDataSet, "Products"))
+                SetTextBoxes(row)
+                SetCheckBoxes(row)
+                SetComboBoxes(row)
             End If
         Catch ex As Exception
         End Try
@@ -193,27 +193,26 @@ errOutputToHTML_Click:
     ''' <summary>
     ''' Each foreign key is passed as text; a null key becomes an empty string.
     ''' </summary>
-    Private Sub SetComboBoxes(ByVal icurrent As Integer)
+    Private Sub SetComboBoxes(ByVal row As DataRow)
         Dim svalue As String
-        svalue = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("CategoryID").ToString
+        svalue = row.Item("CategoryID").ToString
         SetintComboBox(Me.CategoryID, svalue)
-        svalue = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("SupplierID").ToString
+        svalue = row.Item("SupplierID").ToString
         SetintComboBox(Me.SupplierID, svalue)
     End Sub
 
     ''' <summary>
-    ''' If icurrent lies outside the rows, the first Rows lookup throws and every box is left as it
-    ''' was.
+    ''' Without a row (Nothing), the first lookup throws and every box is left as it was.
     ''' </summary>
-    Private Sub SetTextBoxes(ByVal icurrent As Integer)
+    Private Sub SetTextBoxes(ByVal row As DataRow)
         Try
-            Me.ProductID_txt.Text = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("ProductID").ToString
-            Me.ProductName_.Text = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("ProductName").ToString
-            Me.QuantityPerUnit_txt.Text = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("QuantityPerUnit").ToString
-            Me.UnitPrice_txt.Text = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("UnitPrice").ToString
-            Me.UnitsInStock_txt.Text = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("UnitsInStock").ToString
-            Me.UnitsOnOrder_txt.Text = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("UnitsOnOrder").ToString
-            Me.ReorderLevel_txt.Text = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("ReorderLevel").ToString
+            Me.ProductID_txt.Text = row.Item("ProductID").ToString
+            Me.ProductName_.Text = row.Item("ProductName").ToString
+            Me.QuantityPerUnit_txt.Text = row.Item("QuantityPerUnit").ToString
+            Me.UnitPrice_txt.Text = row.Item("UnitPrice").ToString
+            Me.UnitsInStock_txt.Text = row.Item("UnitsInStock").ToString
+            Me.UnitsOnOrder_txt.Text = row.Item("UnitsOnOrder").ToString
+            Me.ReorderLevel_txt.Text = row.Item("ReorderLevel").ToString
 
             ' The raw price is reformatted for display: "18" gives "$18.00" and "1234.5" gives
             ' "$1,234.50"; Val reads only the leading number, so text it cannot parse shows as
@@ -225,7 +224,7 @@ errOutputToHTML_Click:
 
     End Sub
 
-    Private Sub SetCheckBoxes(ByVal icurrent As Integer)
+    Private Sub SetCheckBoxes(ByVal row As DataRow)
         'check box is the height of the 3 boxes below.
         If Me.Discontinued.Text = "" Then
             ' With no caption the 15 by 24 box becomes 24 by 24.
@@ -233,7 +232,7 @@ errOutputToHTML_Click:
         End If
         ' Under Option Strict Off the text "True" or "False" converts to Boolean; a null value
         ' gives "", the conversion throws, and the caller's Catch absorbs it.
-        Me.Discontinued.Checked = Me.objProductsDataSet.Tables("Products").Rows(icurrent).Item("Discontinued").ToString
+        Me.Discontinued.Checked = row.Item("Discontinued").ToString
     End Sub
 
     Private Sub DoCmdQuit()
@@ -266,7 +265,7 @@ errOutputToHTML_Click:
         Try
             Call LoadDataSet()
             Call InitComboBoxes()
-            Call SetTextBoxes(-1)
+            Call SetTextBoxes(Nothing)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -216,8 +216,16 @@ Public _strwhere As String = ""
     ''' CancelCurrentEdit does not reach it.
     ''' </summary>
     Public Sub RejectCurrentRow(ByVal manager As BindingManagerBase)
-        If manager.Count > 0 Then CType(manager.Current, DataRowView).Row.RejectChanges()
+        If manager.Count > 0 Then CurrentRow(manager).RejectChanges()
     End Sub
+
+    ''' <summary>
+    ''' The row that the currency manager shows. The position does not index the table's Rows: a
+    ''' deleted row stays in Rows and a row just added is not there yet.
+    ''' </summary>
+    Public Function CurrentRow(ByVal manager As BindingManagerBase) As DataRow
+        Return CType(manager.Current, DataRowView).Row
+    End Function
 
     ''' <summary>
     ''' Before a save, puts the value chosen in each list into the column of the current row that

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Edits on the record screens, made after a move as a user makes them: the boxes that a screen
-''' formats read back into their columns, Refresh, and the value chosen in a list.
+''' formats read back into their columns, Refresh, the value chosen in a list, and the record shown
+''' after an unsaved Delete.
 ''' </summary>
 Public Class EditTests
 
@@ -56,6 +57,19 @@ Public Class EditTests
         screen.btnNavPrev.PerformClick()
         Assert.Equal("Etoile Epicerie", screen.CompanyName_.Text)
         Assert.Equal("Norway", screen.Country.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AfterAnUnsavedDeleteTheListsShowTheShownRecordsValues()
+        Dim screen As Customers = Ui.Open(Of Customers)()
+        screen.btnNavNext.PerformClick()
+        screen.btnDelete.PerformClick()
+        Assert.Equal("Corner Grocer", screen.CompanyName_.Text)
+        Assert.Equal("UK", screen.Country.Text)
+        screen.btnNavNext.PerformClick()
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("Etoile Epicerie", screen.CompanyName_.Text)
+        Assert.Equal("France", screen.Country.Text)
     End Sub
 
 End Class

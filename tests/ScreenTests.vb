@@ -56,15 +56,17 @@ Public Class ScreenTests
     <Fact>
     Public Sub CategoriesStoresAnAddedRowAndDropsADeletedOne()
         Dim screen As Categories = Ui.Open(Of Categories)()
-        ' A new category has no picture yet, which LoadPictureBox reports in a message box.
-        Ui.CloseMessageBoxes(Sub() screen.btnAdd.PerformClick())
+        ' A new category has no picture yet: the picture box is empty, with no message.
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnAdd.PerformClick()))
         Assert.Equal("5 of  5", screen.lblNavLocation.Text)
+        Assert.Null(screen.Picture_.Image)
         Ui.Type(screen.CategoryName_, "Seafood")
-        Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick())
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         Assert.Equal("5 of  5", screen.lblNavLocation.Text)
         screen = Ui.Reopen(screen)
-        Ui.CloseMessageBoxes(Sub() screen.btnNavLast.PerformClick())
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnNavLast.PerformClick()))
         Assert.Equal("Seafood", screen.CategoryName_.Text)
+        Assert.Null(screen.Picture_.Image)
         screen.btnDelete.PerformClick()
         Assert.Equal("4 of  4", screen.lblNavLocation.Text)
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
