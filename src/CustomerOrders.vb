@@ -158,10 +158,10 @@ Public Class CustomerOrders
                 LoadDataGrid(CustomerOrdersSubform1, "CustomerOrdersSubform1", strSQL)
                 ' Column 0 of the orders grid's current row is OrderID, the first column of the
                 ' query above, so this must follow that reload; the ID goes in unquoted, as a
-                ' number.
+                ' number. A customer without orders gives 0, which no order has.
                 strSQL = "Select [ProductName],[UnitPrice],[Quantity],[Discount],[ExtendedPrice] " & _
                 "From [Order Details Extended] Where [OrderID]= " & _
-                CustomerOrdersSubform1.Item(CustomerOrdersSubform1.CurrentCell.RowNumber, 0).ToString()
+                Val(CustomerOrdersSubform1.Item(CustomerOrdersSubform1.CurrentCell.RowNumber, 0).ToString())
                 LoadDataGrid(CustomerOrdersSubform2, "CustomerOrdersSubform2", strSQL)
             End If
         Catch ex As Exception
@@ -202,7 +202,7 @@ Public Class CustomerOrders
         Dim strSQL As String
         strSQL = "Select [ProductName],[UnitPrice],[Quantity],[Discount],[ExtendedPrice] " & _
             "From [Order Details Extended] Where [OrderID]= " & _
-            CustomerOrdersSubform1.Item(CustomerOrdersSubform1.CurrentCell.RowNumber, 0).ToString()
+            Val(CustomerOrdersSubform1.Item(CustomerOrdersSubform1.CurrentCell.RowNumber, 0).ToString())
         LoadDataGrid(CustomerOrdersSubform2, "CustomerOrdersSubform2", strSQL)
     End Sub
 

@@ -31,6 +31,17 @@ Public Class Products
     'Making centralized updating solves VB6 ADO limitation in updating multi-table views.
     Dim ProductName_Changed As Boolean = False
 
+    Sub PreviewReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreviewReport.Click
+        On Error GoTo errPreviewReport_Click
+        DoCmdOpenReport("Product List", 2)
+exitPreviewReport_Click:
+        Exit Sub
+errPreviewReport_Click:
+        If Err.Number = 2501 Then Resume exitPreviewReport_Click
+        MessageBox.Show(Err.Description)
+        Resume exitPreviewReport_Click
+    End Sub
+
     Sub OutputToHTML_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutputToHTML.Click
         On Error GoTo errOutputToHTML_Click
         ' A View other than 0 (print) and 2 (preview) sends the report down DoCmdOpenReport's

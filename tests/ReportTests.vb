@@ -12,10 +12,13 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub ProductsOutputsTheProductListAsHtml()
+    Public Sub ProductsPreviewsTheProductListAndOutputsItAsHtml()
         Dim screen As Products = Ui.Open(Of Products)()
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.PreviewReport.PerformClick()))
+        Ui.ReportRequests(1)
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.OutputToHTML.PerformClick()))
-        Assert.Equal({"report=Product List" & vbTab & "view=" & vbTab & "filter=" & vbTab & "where=" & vbTab & "format=HTML" & vbTab & "folder=c:\accessreports"}, Ui.ReportRequests(1))
+        Assert.Equal({"report=Product List" & vbTab & "view=2" & vbTab & "filter=" & vbTab & "where=",
+                      "report=Product List" & vbTab & "view=" & vbTab & "filter=" & vbTab & "where=" & vbTab & "format=HTML" & vbTab & "folder=c:\accessreports"}, Ui.ReportRequests(2))
     End Sub
 
     <Fact>

@@ -106,6 +106,15 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub CustomerOrdersShowsEmptyGridsForACustomerWithoutOrders()
+        Dim screen As CustomerOrders = Ui.Open(Of CustomerOrders)()
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnNavLast.PerformClick()))
+        Assert.Equal("Fjord Foods", screen.CompanyName_.Text)
+        Assert.Empty(Ui.Rows(screen.CustomerOrdersSubform1))
+        Assert.Empty(Ui.Rows(screen.CustomerOrdersSubform2))
+    End Sub
+
+    <Fact>
     Public Sub SubformsShowTheirGrids()
         Assert.Equal(5, Ui.Rows(Ui.Open(Of CustomerOrdersSubform1)().xdetail_).Count)
         Dim details As DataGrid = Ui.Open(Of CustomerOrdersSubform2)().xdetail_
