@@ -92,8 +92,8 @@ Partial Public Class Orders
     '   Date: 11/7/97
     '
     '   Handles the BeforeUpdate event of the Customer ID combo box
-    Friend Sub CustomerID_BeforeUpdate(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-        Dim Cancel As Object 'Return value
+    Friend Function CustomerID_BeforeUpdate(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) As Boolean
+        Dim Cancel As Boolean 'Return value
         Dim MsgText As String
         Dim Style As Short
         Dim Title As String
@@ -105,7 +105,8 @@ Partial Public Class Orders
             System.Windows.Forms.MessageBox.Show(MsgText, Title)
             Cancel = True
         End If
-    End Sub
+        Return Cancel
+    End Function
     '
     '   Date: 11/6/97
     '
@@ -151,6 +152,9 @@ L1:
         End If
     End Sub
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
+        ' An order with an empty Bill To is not saved, as Cancel on Access's BeforeUpdate keeps it
+        ' out of the record.
+        If CustomerID_BeforeUpdate(sender, e) Then Exit Sub
         Try
             ' Any database error is shown to the user, and the dataset keeps its pending changes
             ' so the save can be tried again.

@@ -213,10 +213,11 @@ Public _strwhere As String = ""
     ''' <summary>
     ''' Refresh: puts the record that the currency manager shows back as it was last loaded or
     ''' saved. Under Mono a value typed after a move is already in the row, where
-    ''' CancelCurrentEdit does not reach it.
+    ''' CancelCurrentEdit does not reach it. A record just added is not in its table yet: it is
+    ''' left to CancelCurrentEdit, which drops it.
     ''' </summary>
     Public Sub RejectCurrentRow(ByVal manager As BindingManagerBase)
-        If manager.Count > 0 Then CurrentRow(manager).RejectChanges()
+        If manager.Count > 0 AndAlso CurrentRow(manager).RowState <> DataRowState.Detached Then CurrentRow(manager).RejectChanges()
     End Sub
 
     ''' <summary>

@@ -46,6 +46,18 @@ Public Class EditTests
     End Sub
 
     <Fact>
+    Public Sub RefreshDropsARecordJustAdded()
+        Dim screen As Categories = Ui.Open(Of Categories)()
+        screen.btnAdd.PerformClick()
+        Ui.Type(screen.CategoryName_, "Snacks")
+        screen.btnRefresh.PerformClick()
+        Assert.False(screen.IsDisposed)
+        Assert.Equal("4 of  4", screen.lblNavLocation.Text)
+        Assert.Equal(4, screen.objCategoriesDataSet.Tables("Categories").Rows.Count)
+        Assert.Null(screen.objCategoriesDataSet.GetChanges())
+    End Sub
+
+    <Fact>
     Public Sub TheCountryChosenInTheListIsSaved()
         Dim screen As Customers = Ui.Open(Of Customers)()
         screen.btnNavLast.PerformClick()

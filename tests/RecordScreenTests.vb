@@ -29,6 +29,7 @@ Public Class RecordScreenTests
         screen.btnDelete.PerformClick()
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         screen.btnAdd.PerformClick()
+        screen.CustomerID.SelectedIndex = 5
         Ui.Type(screen.ShipName_, "Fjord Foods")
         Ui.Type(screen.OrderDate_txt, "1996-08-02")
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
@@ -68,10 +69,16 @@ Public Class RecordScreenTests
     End Sub
 
     <Fact>
-    Public Sub OrdersRefusesAnEmptyBillTo()
+    Public Sub OrdersRefusesAnEmptyBillToWhenItIsLeftAndAtEveryUpdate()
         Dim screen As Orders = Ui.Open(Of Orders)()
+        screen.btnNavNext.PerformClick()
         screen.CustomerID.Text = ""
         Assert.Equal({"Bill To Customer Required"}, LeaveBillTo(screen))
+        Assert.Equal({"Bill To Customer Required"}, Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        Assert.Equal({"Bill To Customer Required"}, Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen = Ui.Reopen(screen)
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("ETOIL", screen.objOrdersDataSet.Tables("Orders Qry").Rows(1)("CustomerID"))
     End Sub
 
     <Fact>
