@@ -109,8 +109,7 @@ Public Class Categories
     ''' <summary>
     ''' With position 0 of 8 categories the label reads "1 of  8". An empty list has position -1,
     ''' which shows "0 of  0" and skips the grid and picture. The grid and picture come from the row
-    ''' that the binding position shows. Exceptions raised here are swallowed without a
-    ''' message.
+    ''' that the binding position shows. An exception raised here is shown as a message.
     ''' </summary>
     Private Sub objCategoriesDataSet_PositionChanged()
         ' Display the current position data in controls bound to this table's dataset
@@ -128,6 +127,7 @@ Public Class Categories
                 LoadPictureBox(row, Me.Picture_, "Categories", "Picture")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -216,8 +216,8 @@ Public Class Categories
             Throw ex  'Throw execption to the method caller
         Finally
             ' Close connection
-            dataSet.EnforceConstraints = True
             OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
     End Sub
 

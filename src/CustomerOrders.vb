@@ -244,8 +244,8 @@ Public Class CustomerOrders
         Catch ex As Exception
             Throw (ex)
         Finally
-            dataSet.EnforceConstraints = True
             OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
 
     End Sub

@@ -76,8 +76,8 @@ ErrorHandler:
         Catch ex As Exception
             Throw ex
         Finally
-            dataSet.EnforceConstraints = True
             OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
     End Sub
 

@@ -57,8 +57,8 @@ Public Class CustomerOrdersSubform2
         Catch ex As Exception
             Throw ex
         Finally
-            dataSet.EnforceConstraints = True
             OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
     End Sub
 

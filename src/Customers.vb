@@ -228,10 +228,10 @@ Public Class Customers
 		Catch ex As Exception
 			Throw ex
 		Finally
-			dataSet.EnforceConstraints = True
 			' The connection is opened only around each Fill or Update and is always closed
 			' here, even when the call fails.
 			OleDbConnection1.Close()
+			dataSet.EnforceConstraints = True
 		End Try
 
 	End Sub

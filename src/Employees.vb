@@ -114,6 +114,7 @@ Public Class Employees
                 SetComboBoxes(row)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -251,8 +252,8 @@ Public Class Employees
         Catch exc As Exception
             Throw exc
         Finally
-            dataSet.EnforceConstraints = True
             OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
     End Sub
 

@@ -123,7 +123,7 @@ Public Class Employeespagebreak
     Private Sub objEmployeespagebreakDataSet_PositionChanged()
         ' Position is 0-based, so with the third of 9 rows current the label reads "3 of  9". With
         ' no rows the position is -1, the label reads "0 of  0" and the row loaders are skipped.
-        ' The empty Catch discards any exception and leaves the controls as they were.
+        ' An exception is shown, and the controls after it keep what they showed.
         Try
             'Set the current position
             Dim icurrent As Integer = Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Position
@@ -140,7 +140,7 @@ Public Class Employeespagebreak
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -357,10 +357,10 @@ Public Class Employeespagebreak
 
         Finally
 
-            ' Turn on constraints enforcement
-            dataSet.EnforceConstraints = True
             ' Close connection 
             Me.OleDbConnection1.Close()
+            ' Turn on constraints enforcement
+            dataSet.EnforceConstraints = True
 
         End Try
 

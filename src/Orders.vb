@@ -228,8 +228,8 @@ L1:
     End Sub
     ''' <summary>
     ''' No event is wired to this method. Every handler that moves or changes rows calls it, and it
-    ''' is the only place the unbound fields are refreshed. All exceptions inside are swallowed, so
-    ''' the fields keep what they showed before.
+    ''' is the only place the unbound fields are refreshed. An exception inside is shown, and the
+    ''' fields keep what they showed before.
     ''' </summary>
     Private Sub objOrdersDataSet_PositionChanged()
         Try
@@ -238,7 +238,7 @@ L1:
             ' then loads the Line Items and Ship Via option buttons.
             '
             ' We've got to reset this flag because a data load event triggers the combo, which
-            ' sets the update flag.
+            ' sets the update flag; SetComboBoxes below sets the combo too, so it is reset again there.
             CustomerIDChanged = False
             ' Position 0 of 12 rows shows "1 of  12". An empty table gives -1, shown as "0 of  0",
             ' and the refresh block below is skipped. The block reads the row at that position,
@@ -257,9 +257,11 @@ L1:
                 SetGroupBoxes(row)
                 SetTextBoxes(row)
                 SetComboBoxes(row)
+                CustomerIDChanged = False
             End If
 
         Catch ex As System.Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -341,6 +343,16 @@ L1:
 
     End Sub
     ''' <summary>
+    ''' The three boxes work as one option group: the box clicked becomes the current order's Ship
+    ''' Via, which Update saves, and the form is drawn again from the row.
+    ''' </summary>
+    Private Sub ShipVia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Speedy.Click, United.Click, Federal.Click
+        If Me.BindingContext(Me.objOrdersDataSet, "Orders Qry").Count = 0 Then Exit Sub
+        Dim row As DataRow = northwind_m.CurrentRow(Me.BindingContext(Me.objOrdersDataSet, "Orders Qry"))
+        row.Item("ShipVia") = If(sender Is Speedy, 1, If(sender Is United, 2, 3))
+        Me.objOrdersDataSet_PositionChanged()
+    End Sub
+    ''' <summary>
     ''' This copies each field of the row into its text box, then works out Subtotal and Total
     ''' and reformats the dates and money. An exception at any step silently stops all the steps
     ''' after it.
@@ -406,10 +418,10 @@ L1:
             ' This gets the row of data we need.
             dblTemp = northwind_m.GetValue(strSQL)
             Subtotal_txt.Text = CStr(dblTemp)
-            ' The total is calculated while both boxes still hold plain numbers, because after the
-            ' "$" formatting below Val would read them as 0. For example, a subtotal of 440 and
-            ' freight of 32.38 give 472.38.
-            dblTemp2 = Val(Subtotal_txt.Text) + Val(Freight_txt.Text)
+            ' The total is calculated from the numbers, not from the boxes' text, which follows the
+            ' culture's decimal separator. For example, a subtotal of 440 and freight of 32.38 give
+            ' 472.38; no freight counts as 0.
+            dblTemp2 = dblTemp + CDbl(Nz(row.Item("Freight")))
             Total_.Text = CStr(dblTemp2)
 
             ' Dates are shown as dd-MMM-yyyy, for example 04-Jul-1996. An empty order date or
@@ -424,9 +436,9 @@ L1:
             End If
 
             ' A value of 1234.5 is shown as $1,234.50.
-            Freight_txt.Text = Val(Freight_txt.Text).ToString("$#,##0.00")
-            Subtotal_txt.Text = Val(Subtotal_txt.Text).ToString("$#,##0.00")
-            Total_.Text = Val(Total_.Text).ToString("$#,##0.00")
+            Freight_txt.Text = CDbl(Nz(row.Item("Freight"))).ToString("$#,##0.00")
+            Subtotal_txt.Text = dblTemp.ToString("$#,##0.00")
+            Total_.Text = dblTemp2.ToString("$#,##0.00")
 
         Catch ex As System.Exception
         End Try
@@ -528,12 +540,12 @@ L1:
 
         Finally
 
+            ' The connection is closed first: turning EnforceConstraints back on checks all the
+            ' filled rows at once, so a constraint error can be raised at this point.
+            Me.OleDbConnection1.Close()
+
             ' Re-enable constraint checking.
             dataSet.EnforceConstraints = True
-
-            ' Turning EnforceConstraints back on checks all the filled rows at once, so a
-            ' constraint error can be raised at this point.
-            Me.OleDbConnection1.Close()
         End Try
     End Sub
 

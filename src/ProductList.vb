@@ -54,9 +54,8 @@ Public Class ProductList
             ProductName_.Text = row("ProductName").ToString()
             QuantityPerUnit_txt.Text = row("QuantityPerUnit").ToString()
             UnitPrice_txt.Text = row("UnitPrice").ToString()
-            ' Val turns the raw price text into a number for formatting: 1234.5 shows as
-            ' "$1,234.50".
-            UnitPrice_txt.Text = Val(UnitPrice_txt.Text).ToString("$#,##0.00")
+            ' The row's price is formatted: 1234.5 shows as "$1,234.50".
+            UnitPrice_txt.Text = CDbl(Nz(row("UnitPrice"))).ToString("$#,##0.00")
         Catch ex As Exception
         End Try
     End Sub
@@ -89,11 +88,13 @@ Public Class ProductList
         Try
 
             ' The shared filter is a where condition without the word WHERE, such as
-            ' "[SupplierID] = 3" from Suppliers' Review Products. A blank filter leaves the previous
-            ' command text in place.
+            ' "[SupplierID] = 3" from Suppliers' Review Products. A blank filter lists every product.
             If northwind_m._strwhere.Trim <> "" Then
                 OleDbSelectCommand1.CommandText = "SELECT ProductID, ProductName, SupplierID, CategoryID, QuantityPerUnit, UnitPrice" & _
        ", UnitsInStock, UnitsOnOrder, ReorderLevel, Discontinued FROM Products WHERE " & northwind_m._strwhere
+            Else
+                OleDbSelectCommand1.CommandText = "SELECT ProductID, ProductName, SupplierID, CategoryID, QuantityPerUnit, UnitPrice" & _
+       ", UnitsInStock, UnitsOnOrder, ReorderLevel, Discontinued FROM Products"
             End If
             LoadDataSet()
             VScrollBar1.SmallChange = 1
@@ -105,6 +106,7 @@ Public Class ProductList
             SetTextBoxes(Nothing)
             objProductListDataSet_PositionChanged()
         Catch ex As Exception
+            Throw ex
         End Try
     End Sub
     ''' <summary>
@@ -138,8 +140,8 @@ Public Class ProductList
         Catch ex As Exception
             Throw ex
         Finally
-            dataSet.EnforceConstraints = True
             Me.OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
     End Sub
 End Class

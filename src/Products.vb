@@ -225,10 +225,9 @@ errOutputToHTML_Click:
             Me.UnitsOnOrder_txt.Text = row.Item("UnitsOnOrder").ToString
             Me.ReorderLevel_txt.Text = row.Item("ReorderLevel").ToString
 
-            ' The raw price is reformatted for display: "18" gives "$18.00" and "1234.5" gives
-            ' "$1,234.50"; Val reads only the leading number, so text it cannot parse shows as
-            ' "$0.00".
-            UnitPrice_txt.Text = Val(Me.UnitPrice_txt.Text).ToString("$#,##0.00")
+            ' The row's price is formatted for display: 18 gives "$18.00" and 1234.5 gives
+            ' "$1,234.50"; no price shows as "$0.00".
+            UnitPrice_txt.Text = CDbl(Nz(row.Item("UnitPrice"))).ToString("$#,##0.00")
         Catch ex As Exception
             'too early to fill this
         End Try
@@ -334,8 +333,8 @@ errOutputToHTML_Click:
         Catch ex As Exception
             Throw ex
         Finally
-            dataSet.EnforceConstraints = True
             OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
 
     End Sub

@@ -115,7 +115,7 @@ AddProducts_Click_Error:
         ' The criteria is [SupplierID] = n, where n is the value in the
         ' SupplierID_txt on the Suppliers form.
 
-        If IsDBNull(Me.CompanyName_.Text) Then
+        If IsDBNull(Me.CompanyName_.Text) Or Me.CompanyName_.Text = "" Then
             Exit Sub
 
         Else
@@ -157,7 +157,7 @@ Form_Current_Error:
         ' Open a form and filter it to display the products
         ' the current supplier supplies.
 
-        If IsDBNull(Me.CompanyName_.Text) Then
+        If IsDBNull(Me.CompanyName_.Text) Or Me.CompanyName_.Text = "" Then
             MessageBox.Show("Move to the supplier record whose products you want to see, then press the Review Products button again.", "Select a Supplier")
             Me.CompanyName_.Focus()
 
@@ -335,8 +335,8 @@ ReviewProducts_Click_Error:
         Catch ex As Exception
             Throw ex
         Finally
-            dataSet.EnforceConstraints = True
             Me.OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
     End Sub
 

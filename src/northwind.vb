@@ -80,7 +80,8 @@ Public _strwhere As String = ""
             Case "Startup"
                 Return True
             Case "Sales Analysis"
-                Return True
+                ' set_Form makes no such screen yet.
+                MsgBox("Under Conversion!")
             Case "Categories"
                 Return True
             Case "Customer Labels Dialog"
@@ -96,9 +97,11 @@ Public _strwhere As String = ""
             Case "Product List"
                 Return True
             Case "Quarterly Orders"
-                Return True
+                ' set_Form makes no such screen yet.
+                MsgBox("Under Conversion!")
             Case "Quarterly Orders Subform"
-                Return True
+                ' set_Form makes no such screen yet.
+                MsgBox("Under Conversion!")
             Case "Customer Orders Subform1"
                 Return True
             Case "Employees"
@@ -185,14 +188,15 @@ Public _strwhere As String = ""
     End Sub
     Public Function GetValue(ByRef strsql As String) As Double
         Dim objcmd As OleDbCommand
+        Dim objconn As New OleDb.OleDbConnection(northwindconnstr)
         Try
-            Dim objconn As New OleDb.OleDbConnection(northwindconnstr)
             objconn.Open()
             objcmd = New OleDbCommand(strsql, objconn)
             GetValue = objcmd.ExecuteScalar()
-            objconn.Close()
         Catch ex As Exception
             GetValue = 0
+        Finally
+            objconn.Close()
         End Try
     End Function
     ''' <summary>
@@ -281,9 +285,10 @@ Public _strwhere As String = ""
 
     Public Function getComboCol(ByVal objComboBox As System.Windows.Forms.ComboBox, ByVal ith As Integer) As String
 
-        Dim strdata() As String = Split(objComboBox.Text, "|", 2)
+        Dim strdata() As String = Split(objComboBox.Text, "|")
         getComboCol = ""
-        If ith >= 0 Then
+        ' A column that the text does not have, as in text typed without "|", gives "".
+        If ith >= 0 And ith <= UBound(strdata) Then
             getComboCol = strdata(ith)
         End If
 
@@ -406,12 +411,16 @@ Public _strwhere As String = ""
                     .DisplayMember = "Name"
                 End With
                 objconnect.Close()
-                cntrl.DataBind()
+                cntrl.Refresh()
             End If
 
 
         Catch ex As Exception
             ierror = 1
+        Finally
+            ' A failed query or read leaves neither the reader nor the connection open.
+            If Not objdatareader Is Nothing Then objdatareader.Close()
+            If Not objconnect Is Nothing Then objconnect.Close()
         End Try
 
 

@@ -21,6 +21,36 @@ Public Class RecordScreenTests
     End Sub
 
     <Fact>
+    Public Sub OrdersAndProductsShowMoneyInACommaCulture()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Dim screen As Orders = Ui.Open(Of Orders)()
+            Assert.Equal("$160,10", screen.Subtotal_txt.Text)
+            Assert.Equal("$32,38", screen.Freight_txt.Text)
+            Assert.Equal("$192,48", screen.Total_.Text)
+            Assert.Equal("$12,50", Ui.Open(Of Products)().UnitPrice_txt.Text)
+            Assert.Equal("$12,50", Ui.Open(Of ProductList)().UnitPrice_txt.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OrdersStoresTheShipperChosenInShipVia()
+        Dim screen As Orders = Ui.Open(Of Orders)()
+        screen.btnNavNext.PerformClick()
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.Federal, {EventArgs.Empty})
+        Assert.False(screen.Speedy.Checked)
+        Assert.True(screen.Federal.Checked)
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen = Ui.Reopen(screen)
+        screen.btnNavNext.PerformClick()
+        Assert.True(screen.Federal.Checked)
+        Assert.False(screen.Speedy.Checked)
+    End Sub
+
+    <Fact>
     Public Sub OrdersStoresAnAddAnEditAndADeleteThroughOrdersQry()
         Dim screen As Orders = Ui.Open(Of Orders)()
         Ui.Type(screen.ShipName_, "Bay Market Annex")
@@ -69,6 +99,17 @@ Public Class RecordScreenTests
     End Sub
 
     <Fact>
+    Public Sub LeavingBillToCopiesOnlyAChangedCustomerAndTakesTypedText()
+        Dim screen As Orders = Ui.Open(Of Orders)()
+        screen.btnNavNext.PerformClick()
+        Ui.Type(screen.ShipName_, "Etoile Depot")
+        Assert.Empty(LeaveBillTo(screen))
+        Assert.Equal("Etoile Depot", screen.ShipName_.Text)
+        screen.CustomerID.Text = "Nobody"
+        Assert.Empty(LeaveBillTo(screen))
+    End Sub
+
+    <Fact>
     Public Sub OrdersRefusesAnEmptyBillToWhenItIsLeftAndAtEveryUpdate()
         Dim screen As Orders = Ui.Open(Of Orders)()
         screen.btnNavNext.PerformClick()
@@ -113,6 +154,13 @@ Public Class RecordScreenTests
     End Sub
 
     <Fact>
+    Public Sub ProductListShowsALoadFailure()
+        Dim root As String = Ui.FreshDatabase()
+        IO.File.Delete(IO.Path.Combine(root, "Data", "northwind.sql"))
+        Assert.Single(Ui.CloseMessageBoxes(Sub() Call New ProductList().Show()))
+    End Sub
+
+    <Fact>
     Public Sub SuppliersReviewProductsListsOnlyThatSuppliersProducts()
         Dim screen As Suppliers = Ui.Open(Of Suppliers)()
         screen.btnNavNext.PerformClick()
@@ -120,6 +168,9 @@ Public Class RecordScreenTests
         Dim list As ProductList = Application.OpenForms.OfType(Of ProductList)().Single()
         Assert.Equal(2, list.VScrollBar1.Maximum)
         Assert.Equal("Lemon Cordial", list.ProductName_.Text)
+        northwind_m._strwhere = ""
+        list.setrecordsource()
+        Assert.Equal(7, list.VScrollBar1.Maximum)
 
         Using menu As New FormMenu()
             menu.MfrmProductList.PerformClick()
@@ -151,6 +202,17 @@ Public Class RecordScreenTests
         screen.btnNavLast.PerformClick()
         screen.btnNavPrev.PerformClick()
         Assert.Equal("H2X 1X9", screen.PostalCode_txt.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SuppliersSavesACountryWithoutAPostalCodeRule()
+        Dim screen As Suppliers = Ui.Open(Of Suppliers)()
+        screen.btnNavNext.PerformClick()
+        Ui.Type(screen.Country_txt, "Germany")
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        screen = Ui.Reopen(screen)
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("Germany", screen.Country_txt.Text)
     End Sub
 
     <Fact>

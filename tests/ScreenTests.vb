@@ -130,6 +130,7 @@ Public Class ScreenTests
         Assert.Equal("14-Aug-1992", screen.HireDate_txt.Text)
         Assert.Equal(4, screen.TitleOfCourtesy.Items.Count)
         screen.btnNavNext.PerformClick()
+        Assert.Equal("Tom Baker", screen.EmployeeName_.Text)
         Assert.Equal("Rowe, Nina", screen.ReportsTo.Text)
         Assert.Equal("Mr.", screen.TitleOfCourtesy.Text)
         Ui.Type(screen.Extension_txt, "4000")
@@ -145,12 +146,20 @@ Public Class ScreenTests
         Dim screen As Employeespagebreak = Ui.Open(Of Employeespagebreak)()
         Assert.Equal("19-Feb-1960", screen.BirthDate_txt.Text)
         screen.btnNavLast.PerformClick()
+        Assert.Equal("Paul Quinn", screen.EmployeeName_.Text)
         Assert.Equal("Rowe, Nina", screen.ReportsTo.Text)
         Ui.Activate(screen)
         screen.PersonalInfo.PerformClick()
         Assert.Same(screen.Address_txt, screen.ActiveControl)
         screen.CompanyInfo.PerformClick()
         Assert.Same(screen.EmployeeID_txt, screen.ActiveControl)
+    End Sub
+
+    <Fact>
+    Public Sub AScreenThatIsNotConvertedIsReportedNotOpened()
+        Ui.FreshDatabase()
+        Assert.Single(Ui.CloseMessageBoxes(Sub() northwind_m.DoCmdOpenForm("Sales Analysis", 0, "", "", 0, 0, "")))
+        Assert.Empty(Application.OpenForms)
     End Sub
 
     <Fact>
