@@ -14,7 +14,7 @@ Public Class OrdersSubform
     ''' The string passed to IsLoaded matches the form's Name set in InitializeComponent, so
     ''' renaming the form means changing it here and in the two update handlers below.
     ''' </summary>
-    Friend Sub Form_BeforeDelConfirm(ByVal Cancel As Short, ByVal Response As Short)
+    Friend Sub Form_BeforeDelConfirm(ByRef Cancel As Short, ByVal Response As Short)
         ' Display a message and cancel if the form is displayed.
         If IsLoaded("Orders Subform") Then
             MessageBox.Show( _
@@ -25,13 +25,14 @@ Public Class OrdersSubform
         End If
     End Sub
 
-    Friend Sub Form_BeforeUpdate(ByVal Cancel As Short)
-        ' Display a message if the form is displayed.
+    Friend Sub Form_BeforeUpdate(ByRef Cancel As Short)
+        ' Display a message and cancel if the form is displayed.
         If IsLoaded("Orders Subform") Then
             MessageBox.Show( _
                 "You can't add or edit a record when you open Orders Subform " _
                 & "as a standalone form.", _
                 "Can't Add or Change Record")
+            Cancel = True
         End If
     End Sub
 
@@ -52,13 +53,14 @@ ProductID_AfterUpdate_Err:
         Resume ProductID_AfterUpdate_Exit
     End Sub
 
-    Friend Sub ProductID_BeforeUpdate(ByVal Cancel As Short)
-        ' Display a message if the form is displayed.
+    Friend Sub ProductID_BeforeUpdate(ByRef Cancel As Short)
+        ' Display a message and cancel if the form is displayed.
         If IsLoaded("Orders Subform") Then
             MessageBox.Show( _
                 "You can't add or edit a Product Name when you open " _
                 & "Orders Subform as a standalone form.", _
                 "Can't Add or Change Product Name")
+            Cancel = True
         End If
     End Sub
 
@@ -114,9 +116,9 @@ ProductID_AfterUpdate_Err:
         Catch oException As System.Exception
             Throw oException
         Finally
-            dataSet.EnforceConstraints = True
             ' Closing in Finally releases the connection whether Fill succeeds or throws.
             Me.OleDbConnection1.Close()
+            dataSet.EnforceConstraints = True
         End Try
     End Sub
 

@@ -49,8 +49,9 @@ PrintReports_Exit:
 		Exit Sub
 
 PrintReports_Err:
-		' Any error, whether opening the report or closing, resumes at the exit without a message,
-		' so a failed open also skips DoCmdClose.
+		' Any error, whether opening the report or closing, is shown and resumes at the exit, so a
+		' failed open also skips DoCmdClose.
+		MessageBox.Show(Err.Description)
 		Resume PrintReports_Exit
 	End Sub
 
@@ -62,7 +63,7 @@ cancelbutton_Click_Exit:
 		Exit Sub
 
 Cancel_Click_Err:
-		' Unlike PrintReports, a failure here is shown to the user.
+		' As in PrintReports, a failure here is shown to the user.
 		MessageBox.Show(Err.Description)
 		Resume cancelbutton_Click_Exit
 	End Sub
