@@ -11,6 +11,7 @@ Public Class DatabaseTests
         form.Show()
         Dim ierror As Integer
         northwind_m.LoadComboBox("T", sql, combo, ierror)
+        Assert.Equal(0, ierror)
         Return combo
     End Function
 

@@ -105,6 +105,7 @@ Public Class RecordScreenTests
         Ui.Type(screen.ShipName_, "Etoile Depot")
         Assert.Empty(LeaveBillTo(screen))
         Assert.Equal("Etoile Depot", screen.ShipName_.Text)
+        screen.CustomerID.SelectedIndex = 3
         screen.CustomerID.Text = "Nobody"
         Assert.Empty(LeaveBillTo(screen))
     End Sub
