@@ -238,7 +238,8 @@ L1:
             ' then loads the Line Items and Ship Via option buttons.
             '
             ' We've got to reset this flag because a data load event triggers the combo, which
-            ' sets the update flag; SetComboBoxes below sets the combo too, so it is reset again there.
+            ' sets the update flag; SetComboBoxes below sets the combo too, so it is reset again
+            ' there.
             CustomerIDChanged = False
             ' Position 0 of 12 rows shows "1 of  12". An empty table gives -1, shown as "0 of  0",
             ' and the refresh block below is skipped. The block reads the row at that position,
