@@ -115,11 +115,7 @@ Public Class Customers
 
 	Private Sub objCustomersDataSet_PositionChanged()
 
-		Dim strPictureField As String
-
 		Dim intCurrentRow As Integer
-
-		Dim strPath As String
 
 		Try
 			' Grab the current row in the Data Set
@@ -160,7 +156,7 @@ Public Class Customers
 		Dim strCurrent As String
 
 		strCurrent = row.Item("Country").ToString
-		SetstrComboBox((Me.Country), strCurrent)
+		SetstrComboBox(Me.Country, strCurrent)
 	End Sub
 
 	Private Sub DoCmdQuit()

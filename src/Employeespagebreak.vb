@@ -128,7 +128,7 @@ Public Class Employeespagebreak
             'Set the current position
             Dim icurrent As Integer = Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Position
             'display the current record and total count of records in the datset
-            lblNavLocation.Text = CStr(icurrent + 1) & " of  " & CStr(Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Count.ToString)
+            lblNavLocation.Text = CStr(icurrent + 1) & " of  " & Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Count.ToString
 
             If icurrent >= 0 Then
                 ' The helpers read the row that the currency manager shows, not Rows(icurrent):

@@ -85,9 +85,6 @@ Err_Exit_Click:
         ' a message box, and the handler returns through Exit_doc_Click.
         On Error GoTo Err_doc_Click
 
-        Dim strName As String
-        strName = "Categories"
-
         DoCmdClose()
 
 Exit_doc_Click:
@@ -128,28 +125,23 @@ Err_doc_Click:
         ' Each button handler passes a literal form name to OpenForms, and that name is what
         ' Find_Form and set_Form look up. Renaming a target form means changing its string here
         ' too.
-        Dim i As Integer
-        i = OpenForms("Sales Reports Dialog")
+        OpenForms("Sales Reports Dialog")
     End Sub
 
     Public Sub Categories_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Categories.Click
-        Dim i As Integer
-        i = OpenForms("Categories")
+        OpenForms("Categories")
     End Sub
 
     Public Sub Products_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Products.Click
-        Dim i As Integer
-        i = OpenForms("Products")
+        OpenForms("Products")
     End Sub
 
     Public Sub Suppliers_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Suppliers.Click
-        Dim i As Integer
-        i = OpenForms("Suppliers")
+        OpenForms("Suppliers")
     End Sub
 
     Public Sub Orders_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Orders.Click
-        Dim i As Integer
-        i = OpenForms("Orders")
+        OpenForms("Orders")
     End Sub
 
     Private Sub MainSwitchboard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

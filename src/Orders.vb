@@ -3,7 +3,6 @@ Option Explicit On
 
 Partial Public Class Orders
     Inherits System.Windows.Forms.Form
-    Dim Me_ShipVia As Integer
 
 
     ' have they changed the customer ID?
@@ -95,13 +94,11 @@ Partial Public Class Orders
     Friend Function CustomerID_BeforeUpdate(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) As Boolean
         Dim Cancel As Boolean 'Return value
         Dim MsgText As String
-        Dim Style As Short
         Dim Title As String
         ' An empty Bill To entry shows the message box with Title as its caption.
         If IsDBNull(CustomerID.Text) Or CustomerID.Text = "" Then
             MsgText = "You must pick a value from the Bill To list."
             Title = "Bill To Customer Required"
-            Style = 0
             System.Windows.Forms.MessageBox.Show(MsgText, Title)
             Cancel = True
         End If
@@ -252,7 +249,7 @@ L1:
             If iCurrent >= 0 Then
                 Dim row As DataRow = northwind_m.CurrentRow(Me.BindingContext(Me.objOrdersDataSet, "Orders Qry"))
                 ' Load the order info into everything on the form.
-                northwind_m.LoadDataGrid((Me.OrdersSubform), "OrdersSubform", "Select [UnitPrice],[Quantity],[Discount],[ExtendedPrice],[ProductID] From [Order Details Extended] Where [OrderID]=" & row.Item("OrderID").ToString())
+                northwind_m.LoadDataGrid(Me.OrdersSubform, "OrdersSubform", "Select [UnitPrice],[Quantity],[Discount],[ExtendedPrice],[ProductID] From [Order Details Extended] Where [OrderID]=" & row.Item("OrderID").ToString())
                 ' Ship Via, then the text fields and totals, then the combos are all refreshed
                 ' from the same row.
                 SetGroupBoxes(row)
@@ -315,10 +312,10 @@ L1:
         ' CustomerID is a text key and EmployeeID is a number, so each goes through the helper for
         ' its type. A null field becomes an empty string through ToString.
         strDataField = row.Item("CustomerID").ToString()
-        northwind_m.SetstrComboBox((Me.CustomerID), strDataField)
+        northwind_m.SetstrComboBox(Me.CustomerID, strDataField)
 
         strDataField = row.Item("EmployeeID").ToString()
-        northwind_m.SetintComboBox((Me.EmployeeID), strDataField)
+        northwind_m.SetintComboBox(Me.EmployeeID, strDataField)
 
     End Sub
     Private Sub SetGroupBoxes(ByVal row As DataRow)

@@ -31,9 +31,7 @@ Public Class ProductList
     ''' A position of -1 (no rows) skips both updates, and any error is swallowed.
     ''' </summary>
     Private Sub objProductListDataSet_PositionChanged()
-        Dim estr As String
         Dim icurrent As Integer
-        Dim estr1 As String
 
         Try
             icurrent = BindingContext(objProductListDataSet, "Products").Position
@@ -53,7 +51,6 @@ Public Class ProductList
         Try
             ProductName_.Text = row("ProductName").ToString()
             QuantityPerUnit_txt.Text = row("QuantityPerUnit").ToString()
-            UnitPrice_txt.Text = row("UnitPrice").ToString()
             ' The row's price is formatted: 1234.5 shows as "$1,234.50".
             UnitPrice_txt.Text = CDbl(Nz(row("UnitPrice"))).ToString("$#,##0.00")
         Catch ex As Exception

@@ -220,7 +220,6 @@ errOutputToHTML_Click:
             Me.ProductID_txt.Text = row.Item("ProductID").ToString
             Me.ProductName_.Text = row.Item("ProductName").ToString
             Me.QuantityPerUnit_txt.Text = row.Item("QuantityPerUnit").ToString
-            Me.UnitPrice_txt.Text = row.Item("UnitPrice").ToString
             Me.UnitsInStock_txt.Text = row.Item("UnitsInStock").ToString
             Me.UnitsOnOrder_txt.Text = row.Item("UnitsOnOrder").ToString
             Me.ReorderLevel_txt.Text = row.Item("ReorderLevel").ToString

@@ -17,11 +17,8 @@ Public Class Startup
     ''' Bound to the OK button through Handles, so the designer code adds no separate click wiring.
     ''' </summary>
     Public Sub OK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim SuppressErrors As Boolean
-        Dim bRetVal As Integer
-
         ' Close current form.
-        bRetVal = CloseForm()
+        CloseForm()
     End Sub
 
     Private Sub Startup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -44,7 +44,7 @@ AddProducts_Click_Error:
 
         ' Check the postal code for countries with known postal code formats.
 
-        Dim ctrl As Object
+        Dim Cancel As Boolean
         ' Local variables.
 
         Select Case Me.Country_txt.Text
@@ -56,7 +56,7 @@ AddProducts_Click_Error:
                 ' back in the postal code box.
                 If Len(PostalCode_txt.Text) <> 5 Then
                     MessageBox.Show("Postal Code must be 5 characters", "Postal Code Error")
-                    ctrl = True
+                    Cancel = True
                     PostalCode_txt.Focus()
 
                 End If
@@ -64,7 +64,7 @@ AddProducts_Click_Error:
             Case "Australia", "Singapore"
                 If Len(PostalCode_txt.Text) <> 4 Then
                     MessageBox.Show("Postal Code must be 4 characters", "Postal Code Error")
-                    ctrl = True
+                    Cancel = True
                     PostalCode_txt.Focus()
 
                 End If
@@ -75,13 +75,13 @@ AddProducts_Click_Error:
                     ' "H1J 1C3" matches the pattern: a letter, a digit and a letter, then a space,
                     ' then a digit, a letter and a digit. "H1J1C3" fails because it has no space.
                     MessageBox.Show("Postal Code not valid. Example of Canadian code: H1J 1C3", "Postal Code Error")
-                    ctrl = True
+                    Cancel = True
                     PostalCode_txt.Focus()
 
                 End If
         End Select
         ' True cancels the save.
-        Form_BeforeUpdate = CBool(ctrl)
+        Form_BeforeUpdate = Cancel
     End Function
     Friend Sub Form_Close()
         Dim stDocName As String

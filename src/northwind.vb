@@ -139,7 +139,6 @@ Public _strwhere As String = ""
         'This was written to avoid problems with the dialogs or wizards that open and do
         'something automatically
         Dim strcmd As String
-        Dim lngRetVal As Object
 
         If View = 0 Or View = 2 Then 'we just use print preview to display it
             strcmd = """../runaccessreport.exe"" /dbname:""c:\northwind\northwind.mdb"" /report:""" & Reportname & _
@@ -155,7 +154,7 @@ Public _strwhere As String = ""
                     " /format:HTML /folder:""c:\accessreports"" /extension:htm"
 
     End If
-        lngRetVal = Shell(strcmd, AppWinStyle.Hide, False, -1)
+        Shell(strcmd, AppWinStyle.Hide, False, -1)
 
     End Sub
 
