@@ -15,12 +15,12 @@ Public Class CustomerLabelsDialog
     '    event that caused this form to be selected. You should modify these
     '    routines to provide any additional processing required.
     Private Sub InitComboBoxes()
-        Dim successful_load As Integer
+        Dim ierror As Integer
         Dim strSQL As String
         ' DISTINCT lists each country once, and ORDER BY sets the list order, because
         ' SelectCountry has Sorted = False and keeps the order the rows arrive in.
         strSQL = "SELECT DISTINCT Customers.Country FROM Customers " + "ORDER BY [Customers].[Country]; "
-        LoadComboBox("T", strSQL, SelectCountry, successful_load)
+        LoadComboBox("T", strSQL, SelectCountry, ierror)
 
     End Sub
 

@@ -130,22 +130,22 @@ Public Class CustomerPhoneList
         If radiobutton Is All Then
             Me_CompanyNameFilters = 27
         End If
-        Dim From As String = "Select [ContactName],[Phone],[Fax],[CompanyName] FROM [Customers]"
+        Dim strSQL As String = "Select [ContactName],[Phone],[Fax],[CompanyName] FROM [Customers]"
         If Me_CompanyNameFilters = 27 Then
-            LoadDataGrid(xdetail_, " ", From)
+            LoadDataGrid(xdetail_, " ", strSQL)
         Else
             ' 1 is A, so the letter is Chr(64 + n); the name must begin with it.
-            LoadDataGrid(xdetail_, " ", From & " WHERE [CompanyName] LIKE ?", Chr(64 + Me_CompanyNameFilters) & "%")
+            LoadDataGrid(xdetail_, " ", strSQL & " WHERE [CompanyName] LIKE ?", Chr(64 + Me_CompanyNameFilters) & "%")
         End If
     End Sub
 
     Private Sub CustomerPhoneList_Load(ByVal sender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Try
-            Dim From As String
+            Dim strSQL As String
             ' There is no WHERE clause, so every customer row is selected until a letter is
             ' chosen.
-            From = "Select [ContactName],[Phone],[Fax],[CompanyName] FROM [Customers]"
-            LoadDataGrid(xdetail_, " ", From)
+            strSQL = "Select [ContactName],[Phone],[Fax],[CompanyName] FROM [Customers]"
+            LoadDataGrid(xdetail_, " ", strSQL)
         Catch exp As System.Exception
             MessageBox.Show(exp.Message)
         End Try

@@ -142,11 +142,11 @@ Public Class Customers
 		' This routine will populate any Dynamic combo windows with data
 
 		Dim SQLString As String
-		Dim icount As Integer
+		Dim ierror As Integer
 
 		SQLString = "SELECT DISTINCT Customers.Country FROM Customers; "
 		' DISTINCT lists each stored country once.
-		LoadComboBox("T", SQLString, Me.Country, icount)
+		LoadComboBox("T", SQLString, Me.Country, ierror)
 
 	End Sub
 

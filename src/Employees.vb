@@ -144,17 +144,17 @@ Public Class Employees
 
     ''' <summary>
     ''' Fills ReportsTo from a query giving each employee's ID and "Last, First" name, and fills
-    ''' TitleOfCourtesy from a fixed semicolon-separated list. lngSelectedItem is never assigned, so
-    ''' 0 is passed both times.
+    ''' TitleOfCourtesy from a fixed semicolon-separated list. LoadComboBox sets ierror to 1 when a
+    ''' list cannot be loaded.
     ''' </summary>
     Private Sub InitComboBoxes()
-        Dim lngSelectedItem As Integer
+        Dim ierror As Integer
         Dim strRowSource As String
 
         strRowSource = "SELECT Employees.EmployeeID, [LastName] & ', ' & [FirstName] AS ReportsTo FROM Employees ORDER BY [Employees].[LastName], [Employees].[FirstName]; "
-        LoadComboBox("T", strRowSource, ReportsTo, lngSelectedItem)
+        LoadComboBox("T", strRowSource, ReportsTo, ierror)
         strRowSource = "Dr.;Mr.;Mrs.;Ms."
-        LoadComboBox("V", strRowSource, TitleOfCourtesy, lngSelectedItem)
+        LoadComboBox("V", strRowSource, TitleOfCourtesy, ierror)
 
 
     End Sub

@@ -167,13 +167,13 @@ Public Class Employeespagebreak
     End Sub
 
     ''' <summary>
-    ''' cbselect is never assigned, so both calls pass 0. The manager list returns EmployeeID as its
-    ''' first column and is ordered by last name and then first name.
+    ''' LoadComboBox sets ierror to 1 when a list cannot be loaded. The manager list returns
+    ''' EmployeeID as its first column and is ordered by last name and then first name.
     ''' </summary>
     Private Sub InitComboBoxes()
         '{ceVBArgsCnv Message = VBH_ININITCOMBOSFORM}
 
-        Dim cbselect As Integer
+        Dim ierror As Integer
         Dim strSQLStatement As String
 
         'The "ReportsTo" combo box gets the employeeid field from the Employees table because the
@@ -189,12 +189,12 @@ Public Class Employeespagebreak
         strSQLStatement = "SELECT Employees.EmployeeID, [LastName] & ', ' & [FirstName] AS ReportsTo " & _
                           "FROM Employees ORDER BY [LastName], [FirstName]; "
 
-        Call northwind_m.LoadComboBox("T", strSQLStatement, Me.ReportsTo, cbselect)
+        Call northwind_m.LoadComboBox("T", strSQLStatement, Me.ReportsTo, ierror)
 
         ' The second list is a fixed set of four titles separated by semicolons, not a query.
         strSQLStatement = "Dr.;Mr.;Mrs.;Ms."
 
-        Call northwind_m.LoadComboBox("V", strSQLStatement, Me.TitleOfCourtesy, cbselect)
+        Call northwind_m.LoadComboBox("V", strSQLStatement, Me.TitleOfCourtesy, ierror)
 
     End Sub
 

@@ -60,17 +60,17 @@ Err_OpenForms:
 
     Public Sub ExitMicrosoftAccess_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitMicrosoftAccess.Click
         ' Errors raised while disposing are caught here and shown the same way as in OpenForms,
-        ' and the handler then returns through Exit_Exit_Click.
-        On Error GoTo Err_Exit_Click
+        ' and the handler then returns through Exit_ExitMicrosoftAccess_Click.
+        On Error GoTo Err_ExitMicrosoftAccess_Click
         ' This procedure exits the application.
 
         DoCmdQuit()
-Exit_Exit_Click:
+Exit_ExitMicrosoftAccess_Click:
         Exit Sub
 
-Err_Exit_Click:
+Err_ExitMicrosoftAccess_Click:
         MessageBox.Show(Err.Description)
-        Resume Exit_Exit_Click
+        Resume Exit_ExitMicrosoftAccess_Click
     End Sub
 
     '------------------------------------------------------------------------------------------
@@ -82,17 +82,17 @@ Err_Exit_Click:
 
     Public Sub DisplayDatabaseWindow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DisplayDatabaseWindow.Click
         ' The only action this handler takes is DoCmdClose. Any error that call raises is shown in
-        ' a message box, and the handler returns through Exit_doc_Click.
-        On Error GoTo Err_doc_Click
+        ' a message box, and the handler returns through Exit_DisplayDatabaseWindow_Click.
+        On Error GoTo Err_DisplayDatabaseWindow_Click
 
         DoCmdClose()
 
-Exit_doc_Click:
+Exit_DisplayDatabaseWindow_Click:
         Exit Sub
 
-Err_doc_Click:
+Err_DisplayDatabaseWindow_Click:
         MessageBox.Show(Err.Description)
-        Resume Exit_doc_Click
+        Resume Exit_DisplayDatabaseWindow_Click
 
     End Sub
 

@@ -274,12 +274,10 @@ L1:
         ' This code fills the combo boxes on the orders form. The logic lives
         ' in a shared module (northwind_m) so it can be reused in multiple places.
         '
-        ' Pass the combobox a Data Range Name in a string, an SQL string, the combobox
-        ' reference and a control variable to loop around the rows in the combo.
+        ' Pass the list's source type ("T" for a query), an SQL string, the combobox
+        ' reference and a variable that LoadComboBox sets to 1 when the list cannot be loaded.
         '
-        ' How many rows do we have? I use this so we don't hit
-        ' the limit on combo rows and crash the control.
-        Dim iRowCount As Integer
+        Dim ierror As Integer
         '
         ' We declare a sql string and load it with the combo's sql string.
         Dim strSQL As String
@@ -293,14 +291,14 @@ L1:
         ' column would display. Consult northwind_m for more information.
 
         ' Load the combo with its SQL string.
-        northwind_m.LoadComboBox("T", strSQL, CustomerID, iRowCount)
+        northwind_m.LoadComboBox("T", strSQL, CustomerID, ierror)
 
         ' The salesperson list puts EmployeeID first and shows "LastName, FirstName" as a single
         ' Salesperson column, sorted by that combined name.
         strSQL = "SELECT DISTINCT [Employees].[EmployeeID], " & _
         "[LastName] & ', ' & [FirstName] AS Salesperson FROM Employees ORDER BY [LastName] & ', ' & [FirstName]; "
 
-        northwind_m.LoadComboBox("T", strSQL, EmployeeID, iRowCount)
+        northwind_m.LoadComboBox("T", strSQL, EmployeeID, ierror)
     End Sub
 
     Private Sub SetComboBoxes(ByVal row As DataRow)

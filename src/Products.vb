@@ -189,15 +189,15 @@ errOutputToHTML_Click:
     ''' company name, so they must be loaded before SetComboBoxes selects an ID in them.
     ''' </summary>
     Private Sub InitComboBoxes()
-        Dim icount As Integer
+        Dim ierror As Integer
         Dim sSQL As String
         sSQL = "SELECT DISTINCT Categories.CategoryID, Categories.CategoryName" & _
                              " FROM Categories ORDER BY [Categories].[CategoryName]; "
-        LoadComboBox("T", sSQL, Me.CategoryID, icount)
+        LoadComboBox("T", sSQL, Me.CategoryID, ierror)
 
         sSQL = "SELECT DISTINCT Suppliers.SupplierID, Suppliers.CompanyName" & _
                              " FROM Suppliers ORDER BY [Suppliers].[CompanyName]; "
-        LoadComboBox("T", sSQL, Me.SupplierID, icount)
+        LoadComboBox("T", sSQL, Me.SupplierID, ierror)
 
     End Sub
 

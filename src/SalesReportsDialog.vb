@@ -59,13 +59,13 @@ PrintReports_Err:
 		On Error GoTo Cancel_Click_Err
 
 		DoCmdClose()
-cancelbutton_Click_Exit:
+Cancel_Click_Exit:
 		Exit Sub
 
 Cancel_Click_Err:
 		' As in PrintReports, a failure here is shown to the user.
 		MessageBox.Show(Err.Description)
-		Resume cancelbutton_Click_Exit
+		Resume Cancel_Click_Exit
 	End Sub
 
 	Public Sub Preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Preview.Click
@@ -89,14 +89,14 @@ Cancel_Click_Err:
 	End Sub
 
 	Private Sub InitComboBoxes()
-		Dim iretcur As Integer
+		Dim ierror As Integer
 
 		Dim stsql As String
 		stsql = "SELECT DISTINCT Categories.CategoryName FROM Categories" & _
 		 " ORDER BY [Categories].[CategoryName]; "
 		' Runs on Load, so the list holds each category name once, sorted, before the user can
 		' pick.
-		LoadComboBox("T", stsql, SelectCategory, iretcur)
+		LoadComboBox("T", stsql, SelectCategory, ierror)
 	End Sub
 
 

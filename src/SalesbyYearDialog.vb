@@ -49,7 +49,7 @@ L1:
       ' </EhHeader>
 
       ' <EhFooter>
-      Catch THE_Exception As Exception
+      Catch ex As Exception
       End Try
       ' </EhFooter>
    End Sub

@@ -23,7 +23,7 @@ Public Class Suppliers
         ' an earlier Review Products click.
         _strwhere = ""
         If Find_Form(stDocName) Then
-            Set_Form(stDocName).Show()
+            set_Form(stDocName).Show()
         End If
         ' Suppliers closes whether or not Find_Form found the form. It closes itself: the active
         ' form that DoCmdClose would close can already be the Products form just shown.
@@ -128,7 +128,7 @@ AddProducts_Click_Error:
                     ' _strwhere is cleared before the lookup and set to the criteria only after
                     ' Find_Form returns True, so a failed lookup leaves it empty.
                     _strwhere = stLinkCriteria
-                    Set_Form(stDocName).Show()
+                    set_Form(stDocName).Show()
                 Else
                     Exit Sub
                 End If
@@ -173,7 +173,7 @@ Form_Current_Error:
 
             If Find_Form(stDocName) Then
                 _strwhere = stLinkCriteria
-                Set_Form(stDocName).Show()
+                set_Form(stDocName).Show()
             Else
                 Exit Sub
             End If
