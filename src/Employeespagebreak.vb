@@ -19,8 +19,6 @@ Public Class Employeespagebreak
     End Sub
 
     Friend Sub Form_Current()
-        '{ceVBArgsCnv Message = VBH_FORMCURRENT}
-
 
     End Sub
 
@@ -28,8 +26,6 @@ Public Class Employeespagebreak
     ' BUTTON CLICK EVENTS
     '-----------------------------------------------------------------
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
-        '{ceVBArgsCnv Message = VBH_BTNREFRESH}
-
         northwind_m.RejectCurrentRow(Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees"))
         Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").CancelCurrentEdit()
         ' The current row goes back to its loaded or saved values. The database is not reread, so
@@ -38,8 +34,6 @@ Public Class Employeespagebreak
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
-        '{ceVBArgsCnv Message = VBH_BTNDELETE}
-
         If Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Count > 0 Then
             ' RemoveAt marks the row as deleted in the dataset, and the database row goes only
             ' when btnUpdate sends the changes. The Count guard stops RemoveAt from being called
@@ -50,8 +44,6 @@ Public Class Employeespagebreak
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-        '{ceVBArgsCnv Message = VBH_BTNUPDATE}
-
         Try
             ' A failed save is shown in a message box but not rethrown, and the display is
             ' refreshed either way.
@@ -63,14 +55,10 @@ Public Class Employeespagebreak
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        '{ceVBArgsCnv Message = VBH_BTNCLOSE}
-
         Me.Close()
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        '{ceVBArgsCnv Message = VBH_BTNADD}
-
         Try
             ' Ending the current edit first commits the row being typed into, so it is not lost
             ' when AddNew moves the position to a new blank row.
@@ -86,15 +74,11 @@ Public Class Employeespagebreak
     ' BUTTON NAVIGATION BAR CLICK EVENTS
     '-----------------------------------------------------------------
     Private Sub btnNavFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavFirst.Click
-        '{ceVBArgsCnv Message = VBH_BTNNAVFIRST}
-
         Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Position = 0
         objEmployeespagebreakDataSet_PositionChanged()
     End Sub
 
     Private Sub btnNavLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavLast.Click
-        '{ceVBArgsCnv Message = VBH_BTNNAVLAST}
-
         Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Position = Me.objEmployeespagebreakDataSet.Tables("Employees").Rows.Count - 1
         ' This uses the table's row count, and the currency manager clamps the position it is
         ' given, so with 9 rows this asks for position 8.
@@ -102,8 +86,6 @@ Public Class Employeespagebreak
     End Sub
 
     Private Sub btnNavPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavPrev.Click
-        '{ceVBArgsCnv Message = VBH_BTNNAVPREV}
-
         Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Position -= 1
         ' At the first record the currency manager clamps 0 - 1 back to 0, so the button has no
         ' effect there. Next clamps the same way at the last record.
@@ -111,8 +93,6 @@ Public Class Employeespagebreak
     End Sub
 
     Private Sub btnNavNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNavNext.Click
-        '{ceVBArgsCnv Message = VBH_BTNNAVNEXT}
-
         Me.BindingContext(Me.objEmployeespagebreakDataSet, "Employees").Position += 1
         objEmployeespagebreakDataSet_PositionChanged()
     End Sub
@@ -171,8 +151,6 @@ Public Class Employeespagebreak
     ''' EmployeeID as its first column and is ordered by last name and then first name.
     ''' </summary>
     Private Sub InitComboBoxes()
-        '{ceVBArgsCnv Message = VBH_ININITCOMBOSFORM}
-
         Dim ierror As Integer
         Dim strSQLStatement As String
 
@@ -265,8 +243,6 @@ Public Class Employeespagebreak
     ''' This disposes the form directly, rather than going through Close as btnClose does.
     ''' </summary>
     Private Sub DoCmdQuit()
-        '{ceVBArgsCnv Message = VBH_DOCMDQUIT}
-
         Me.Dispose()
     End Sub
 
@@ -286,8 +262,6 @@ Public Class Employeespagebreak
     Private Sub Employeespagebreak_Load( _
         ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles MyBase.Load
-
-        '{ceVBArgsCnv Message = VBH_FORMLOAD}
 
         InitComboBoxes()
         Try

@@ -7,18 +7,14 @@ Partial Public Class SalesbyYearDialog
    ''' then leaves through ExitRoutine.
    ''' </summary>
    Public Sub Cancel_Click(sender As System.Object, e As System.EventArgs) Handles Cancel.Click
-      ' <EhHeader>
       On Error GoTo L1
-      ' </EhHeader>
       DoCmdClose()
-      ' <EhFooter>
 ExitRoutine:
       ' Exit Sub keeps the normal path from falling into the handler below.
       Exit Sub
 L1:
       MessageBox.Show(Err.Description)
       Resume ExitRoutine
-      ' </EhFooter>
    End Sub
 
    ''' <summary>
@@ -26,11 +22,8 @@ L1:
    ''' their values.
    ''' </summary>
    Public Sub OK_Click(sender As System.Object, e As System.EventArgs) Handles OK.Click
-      ' <EhHeader>
       On Error GoTo L1
-      ' </EhHeader>
       Me.Visible = False
-      ' <EhFooter>
 ExitRoutine:
       Exit Sub
 ' If hiding fails, the user gets a fixed message rather than the error text.
@@ -40,18 +33,13 @@ L1:
       Dim title As String = "Open from Report"
       MessageBox.Show(message, title)
       Resume ExitRoutine
-      ' </EhFooter>
    End Sub
 
    Private Sub SetTextBoxes(icurrent As Integer)
-      ' <EhHeader>
       Try
-      ' </EhHeader>
 
-      ' <EhFooter>
       Catch ex As Exception
       End Try
-      ' </EhFooter>
    End Sub
 
 
