@@ -40,7 +40,7 @@ Public Class RecordScreenTests
     Public Sub OrdersStoresTheShipperChosenInShipVia()
         Dim screen As Orders = Ui.Open(Of Orders)()
         screen.btnNavNext.PerformClick()
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.Federal, {EventArgs.Empty})
+        Ui.Raise(screen.Federal, "OnClick", EventArgs.Empty)
         Assert.False(screen.Speedy.Checked)
         Assert.True(screen.Federal.Checked)
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
@@ -72,8 +72,7 @@ Public Class RecordScreenTests
     End Sub
 
     Private Shared Function LeaveBillTo(ByVal screen As Orders) As List(Of String)
-        Return Ui.CloseMessageBoxes(
-            Sub() GetType(Control).GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.CustomerID, {EventArgs.Empty}))
+        Return Ui.CloseMessageBoxes(Sub() Ui.Raise(screen.CustomerID, "OnLostFocus", EventArgs.Empty))
     End Function
 
     <Fact>
@@ -148,7 +147,7 @@ Public Class RecordScreenTests
         Dim screen As ProductList = Ui.Open(Of ProductList)()
         Assert.Equal(7, screen.VScrollBar1.Maximum)
         screen.VScrollBar1.Value = 3
-        GetType(VScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.VScrollBar1, {New ScrollEventArgs(ScrollEventType.SmallIncrement, 3)})
+        Ui.Raise(screen.VScrollBar1, "OnScroll", New ScrollEventArgs(ScrollEventType.SmallIncrement, 3))
         Assert.Equal("Chili Relish", screen.ProductName_.Text)
         Assert.Equal("$14.00", screen.UnitPrice_txt.Text)
         Assert.True(screen.Discontinued.Checked)

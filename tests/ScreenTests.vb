@@ -101,7 +101,7 @@ Public Class ScreenTests
         Assert.Equal(2, Ui.Rows(screen.CustomerOrdersSubform1).Count)
         Assert.Equal(2, Ui.Rows(screen.CustomerOrdersSubform2).Count)
         screen.CustomerOrdersSubform1.CurrentCell = New DataGridCell(1, 0)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.CustomerOrdersSubform1, {EventArgs.Empty})
+        Ui.Raise(screen.CustomerOrdersSubform1, "OnClick", EventArgs.Empty)
         Assert.Equal(3, Ui.Rows(screen.CustomerOrdersSubform2).Count)
     End Sub
 

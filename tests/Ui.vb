@@ -50,6 +50,11 @@ Module Ui
         End While
     End Sub
 
+    ''' <summary>Raises a control's event through its protected On method (OnClick, OnLostFocus, OnScroll), as the user's action does.</summary>
+    Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
     ''' <summary>Types into a bound box and leaves it: its bindings write the text to the row.</summary>
     Sub Type(ByVal box As Control, ByVal text As String)
         box.Text = text
