@@ -340,13 +340,13 @@ L1:
     End Sub
     ''' <summary>
     ''' The three boxes work as one option group: the box clicked becomes the current order's Ship
-    ''' Via, which Update saves, and the form is drawn again from the row.
+    ''' Via, which Update saves, and only the three boxes are set again from the row.
     ''' </summary>
     Private Sub ShipVia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Speedy.Click, United.Click, Federal.Click
         If Me.BindingContext(Me.objOrdersDataSet, "Orders Qry").Count = 0 Then Exit Sub
         Dim row As DataRow = northwind_m.CurrentRow(Me.BindingContext(Me.objOrdersDataSet, "Orders Qry"))
         row.Item("ShipVia") = If(sender Is Speedy, 1, If(sender Is United, 2, 3))
-        Me.objOrdersDataSet_PositionChanged()
+        SetGroupBoxes(row)
     End Sub
     ''' <summary>
     ''' This copies each field of the row into its text box, then works out Subtotal and Total

@@ -37,17 +37,26 @@ Public Class RecordScreenTests
     End Sub
 
     <Fact>
-    Public Sub OrdersStoresTheShipperChosenInShipVia()
+    Public Sub OrdersStoresTheShipperChosenInShipViaWithTheListsChosenBefore()
         Dim screen As Orders = Ui.Open(Of Orders)()
         screen.btnNavNext.PerformClick()
+        screen.CustomerID.SelectedIndex = 3
+        Assert.Empty(LeaveBillTo(screen))
+        screen.EmployeeID.SelectedIndex = 2
         Ui.Raise(screen.Federal, "OnClick", EventArgs.Empty)
         Assert.False(screen.Speedy.Checked)
         Assert.True(screen.Federal.Checked)
+        Assert.Equal("DUNES|Dunes Pantry", screen.CustomerID.Text)
+        Assert.Equal("Quinn, Paul", screen.EmployeeID.Text)
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         screen = Ui.Reopen(screen)
         screen.btnNavNext.PerformClick()
         Assert.True(screen.Federal.Checked)
         Assert.False(screen.Speedy.Checked)
+        Dim row As DataRow = screen.objOrdersDataSet.Tables("Orders Qry").Rows(1)
+        Assert.Equal("DUNES", row("CustomerID"))
+        Assert.Equal(4, row("EmployeeID"))
+        Assert.Equal("Portland", row("ShipCity"))
     End Sub
 
     <Fact>
