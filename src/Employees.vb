@@ -167,6 +167,7 @@ Public Class Employees
 
         rowvalue = row.Item("ReportsTo").ToString
         SetintComboBox(ReportsTo, rowvalue)
+        TitleOfCourtesy.SelectedIndex = -1
         TitleOfCourtesy.Text = row.Item("TitleOfCourtesy").ToString
 
     End Sub

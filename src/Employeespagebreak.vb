@@ -193,6 +193,7 @@ Public Class Employeespagebreak
         northwind_m.SetintComboBox(Me.ReportsTo, strValue)
 
         'set the value for the title of courtesy combobox
+        Me.TitleOfCourtesy.SelectedIndex = -1
         Me.TitleOfCourtesy.Text = row.Item("TitleOfCourtesy").ToString
 
 

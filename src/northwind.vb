@@ -296,6 +296,10 @@ Public _strwhere As String = ""
     Public Sub SetintComboBox(ByVal objcombo As System.Windows.Forms.ComboBox, ByVal v As String)
         Dim objdata As clCombointIDName
         If v = "" Then
+            ' No entry stays selected, so that picking any entry shows it. Under Mono a list filled
+            ' through DataSource goes to its first entry at the first -1, and to none at the second.
+            objcombo.SelectedIndex = -1
+            objcombo.SelectedIndex = -1
             objcombo.Text = ""
         Else
             Dim i As Short
@@ -313,6 +317,9 @@ Public _strwhere As String = ""
     Public Sub SetstrComboBox(ByVal objcombo As System.Windows.Forms.ComboBox, ByVal v As String)
         Dim objdata As clCombostrIDName
         If v = "" Then
+            ' As in SetintComboBox, the second -1 leaves no entry selected.
+            objcombo.SelectedIndex = -1
+            objcombo.SelectedIndex = -1
             objcombo.Text = ""
         Else
             Dim i As Short

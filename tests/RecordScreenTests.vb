@@ -88,22 +88,23 @@ Public Class RecordScreenTests
     Public Sub OrdersStoresANewOrderWithItsListsAndTheCopiedShipTo()
         Dim screen As Orders = Ui.Open(Of Orders)()
         screen.btnAdd.PerformClick()
-        screen.CustomerID.SelectedIndex = 2
+        screen.CustomerID.SelectedIndex = 1
+        Assert.Equal("BAYMA|Bay Market", screen.CustomerID.Text)
         Assert.Empty(LeaveBillTo(screen))
-        Assert.Equal("Corner Grocer", screen.ShipName_.Text)
-        Assert.Equal("3 High Street", screen.ShipAddress_txt.Text)
-        Assert.Equal("Leeds", screen.ShipCity_txt.Text)
-        Assert.Equal("UK", screen.ShipCountry_txt.Text)
-        screen.EmployeeID.SelectedIndex = 1
+        Assert.Equal("Bay Market", screen.ShipName_.Text)
+        Assert.Equal("77 Shore Road", screen.ShipAddress_txt.Text)
+        Assert.Equal("Seattle", screen.ShipCity_txt.Text)
+        Assert.Equal("USA", screen.ShipCountry_txt.Text)
+        screen.EmployeeID.SelectedIndex = 0
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
         screen = Ui.Reopen(screen)
         screen.btnNavLast.PerformClick()
         Dim row As DataRow = screen.objOrdersDataSet.Tables("Orders Qry").Rows(5)
-        Assert.Equal("CORNR", row("CustomerID"))
-        Assert.Equal(3, row("EmployeeID"))
-        Assert.Equal("Leeds", row("ShipCity"))
-        Assert.Equal("CORNR|Corner Grocer", screen.CustomerID.Text)
-        Assert.Equal("Ellis, Mara", screen.EmployeeID.Text)
+        Assert.Equal("BAYMA", row("CustomerID"))
+        Assert.Equal(2, row("EmployeeID"))
+        Assert.Equal("Seattle", row("ShipCity"))
+        Assert.Equal("BAYMA|Bay Market", screen.CustomerID.Text)
+        Assert.Equal("Baker, Tom", screen.EmployeeID.Text)
     End Sub
 
     <Fact>
