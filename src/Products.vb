@@ -24,7 +24,9 @@ Public Class Products
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
-        AddHandler UnitPrice_txt.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
+        For Each box As Control In New Control() {UnitPrice_txt, UnitsInStock_txt, UnitsOnOrder_txt, ReorderLevel_txt}
+            AddHandler box.DataBindings("Text").Parse, AddressOf northwind_m.ParseFormatted
+        Next
 
     End Sub
 
@@ -239,9 +241,8 @@ errOutputToHTML_Click:
             ' With no caption the 15 by 24 box becomes 24 by 24.
             Me.Discontinued.Width = Me.Discontinued.Height
         End If
-        ' Under Option Strict Off the text "True" or "False" converts to Boolean; a null value
-        ' gives "", the conversion throws, and the caller's Catch absorbs it.
-        Me.Discontinued.Checked = row.Item("Discontinued").ToString
+        ' A null value is taken as False, through Nz's 0.
+        Me.Discontinued.Checked = Nz(row.Item("Discontinued"))
     End Sub
 
     Private Sub DoCmdQuit()

@@ -200,7 +200,7 @@ Public _strwhere As String = ""
     End Function
     ''' <summary>
     ''' Handles Binding.Parse of a bound box whose text the screen formats: "$1,234.50" goes back
-    ''' into its money column as 1234.50, a dd-MMM-yyyy date into its date column, and an empty box
+    ''' into its number column as 1234.50, a dd-MMM-yyyy date into its date column, and an empty box
     ''' is null.
     ''' </summary>
     Public Sub ParseFormatted(ByVal sender As Object, ByVal e As ConvertEventArgs)

@@ -145,11 +145,26 @@ Public Class RecordScreenTests
         Assert.True(screen.Discontinued.Checked)
         screen.btnAdd.PerformClick()
         Ui.Type(screen.ProductName_, "Oat Crackers")
+        screen.SupplierID.SelectedIndex = 1
+        screen.CategoryID.SelectedIndex = 0
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
-        screen = Ui.Reopen(screen)
+        screen.btnNavPrev.PerformClick()
+        screen.btnNavNext.PerformClick()
+        Assert.Equal("Erable Fin", screen.SupplierID.Text)
+        Assert.Equal("Beverages", screen.CategoryID.Text)
+        Assert.False(screen.Discontinued.Checked)
+        Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
+        Dim added As Products = screen
+        added.btnClose.PerformClick()
+        Assert.True(added.IsDisposed)
+        screen = Ui.Reopen(added)
         screen.btnNavLast.PerformClick()
         Assert.Equal("9 of  9", screen.lblNavLocation.Text)
         Assert.Equal("Oat Crackers", screen.ProductName_.Text)
+        Dim row As DataRow = screen.objProductsDataSet.Tables("Products").Rows(8)
+        Assert.Equal(4, row("SupplierID"))
+        Assert.Equal(1, row("CategoryID"))
+        Assert.True(IsDBNull(row("UnitsInStock")))
     End Sub
 
     <Fact>
