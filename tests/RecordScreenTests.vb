@@ -154,10 +154,9 @@ Public Class RecordScreenTests
         Assert.Equal("Beverages", screen.CategoryID.Text)
         Assert.False(screen.Discontinued.Checked)
         Assert.Empty(Ui.CloseMessageBoxes(Sub() screen.btnUpdate.PerformClick()))
-        Dim added As Products = screen
-        added.btnClose.PerformClick()
-        Assert.True(added.IsDisposed)
-        screen = Ui.Reopen(added)
+        screen.btnClose.PerformClick()
+        Assert.True(screen.IsDisposed)
+        screen = Ui.Reopen(screen)
         screen.btnNavLast.PerformClick()
         Assert.Equal("9 of  9", screen.lblNavLocation.Text)
         Assert.Equal("Oat Crackers", screen.ProductName_.Text)
